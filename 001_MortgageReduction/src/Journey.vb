@@ -1,0 +1,69 @@
+Public Class Journey
+
+    
+    ''' <summary>
+    ''' Either choice enables Continue, but Continue is not disabled at design time, so clicking it
+    ''' with neither option checked takes the Else branch.
+    ''' </summary>
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+        ContinueBtn.Enabled = True
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        ContinueBtn.Enabled = True
+    End Sub
+
+    
+    Private Sub Exitbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Exitbtn.Click
+
+        Instance.BooleanCheck = True
+
+        Me.Close()
+
+        Application.Exit()
+
+    End Sub
+
+    Private Sub ContinueBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContinueBtn.Click
+        If RadioButton1.Checked = True Then
+            'read file if = running - fails
+
+            Dim fileReader As String = My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Mortgage Reduction Files\JourneyComplete\JourneyRunning.txt")
+            ' Only the exact text "Running" counts as the journey program being open; any other
+            ' content opens it.
+            If fileReader = "Running" Then
+
+                Instance.BooleanCheck = True
+                MsgBox("This application occurs to already be running.", , "Already Running!")
+                Application.Exit()
+
+            Else
+                Dim Journey As New MortgageReduction2012.FormStartup
+                Journey.Show()
+                ' Set before Close so that FormClosing sees a non-empty choice and does not exit
+                ' the application.
+                Instance.JourneyCheck = "Journey"
+                Me.Close()
+                Instance.BooleanCheck = True
+            End If
+
+        Else
+            Instance.JourneyCheck = "Mortgage"
+            Me.Close()
+        End If
+
+    End Sub
+
+    
+    ''' <summary>
+    ''' Closing from the title bar leaves JourneyCheck empty, so the whole application exits.
+    ''' </summary>
+    Private Sub Journey_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If Instance.JourneyCheck = "" Then
+            Application.Exit()
+
+        End If
+
+
+    End Sub
+End Class

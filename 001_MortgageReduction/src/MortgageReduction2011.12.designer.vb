@@ -1,0 +1,57 @@
+Partial Class MortgageReduction2011
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroceryFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents ChildCareFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents MedicationsFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents LifeInsuranceFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents HealthInsuranceFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents HomePhoneFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents TelevisionFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents InternetFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents BundleFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents CellPhoneFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents WaterFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents NaturalGasFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents ElectricityFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents GasolineFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents SecuredDebtsFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents CreditFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents AutoPaymentFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents HomePhoneFinallbl As System.Windows.Forms.Label
+    Friend WithEvents TelevisionFinallbl As System.Windows.Forms.Label
+    Friend WithEvents InternetFinallbl As System.Windows.Forms.Label
+    Friend WithEvents BundleFinallbl As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Beginbtn As System.Windows.Forms.Button
+    Friend WithEvents Backbtn2 As System.Windows.Forms.Button
+    Friend WithEvents Nextbtn2 As System.Windows.Forms.Button
+    Friend WithEvents CoBorrowersFinalBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CoGrossIncomeFinaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class MortgageReduction2011
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents NextBtn As System.Windows.Forms.Button
+    Friend WithEvents BackBtn As System.Windows.Forms.Button
+    Friend WithEvents ResultsBtn As System.Windows.Forms.Button
+    Friend WithEvents MonthlyBtn As System.Windows.Forms.Button
+    Friend WithEvents PropertyBtn As System.Windows.Forms.Button
+    Friend WithEvents PersonalBtn As System.Windows.Forms.Button
+    Friend WithEvents Page4 As System.Windows.Forms.Panel
+    Friend WithEvents InvestmentIncometxt As System.Windows.Forms.TextBox
+    Friend WithEvents WelfareIncometxt As System.Windows.Forms.TextBox
+    Friend WithEvents UnemploymentIncometxt As System.Windows.Forms.TextBox
+    Friend WithEvents RentsReceivedtxt As System.Windows.Forms.TextBox
+    Friend WithEvents TipsIncometxt As System.Windows.Forms.TextBox
+    Friend WithEvents OtherIncometxt As System.Windows.Forms.TextBox
+    Friend WithEvents SocialIncometxt As System.Windows.Forms.TextBox
+    Friend WithEvents NetIncometxt As System.Windows.Forms.TextBox
+    Friend WithEvents GrossIncometxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Page1 As System.Windows.Forms.Panel
+    Friend WithEvents PropertyAddresstxt As System.Windows.Forms.TextBox
+    Friend WithEvents MortgageBalancetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Lendertxt As System.Windows.Forms.TextBox
+    Friend WithEvents LoanIDtxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Page6 As System.Windows.Forms.Panel
+    Friend WithEvents SecondMortgagetb As System.Windows.Forms.TextBox
+    Friend WithEvents HomeownerAssociationtb As System.Windows.Forms.TextBox
+    Friend WithEvents HomeownerInsurancePaymenttb As System.Windows.Forms.TextBox
+    Friend WithEvents PropertTaxPaymenttb As System.Windows.Forms.TextBox
+    Friend WithEvents MortgagePaymenttb As System.Windows.Forms.TextBox
+    Friend WithEvents SecondMortgagelbl As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents HomeownerInsurancelbl As System.Windows.Forms.Label
+    Friend WithEvents PropertyTaxlbl As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents ScndNoRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ScndYesRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents NeitherRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents PropertyTaxRadio As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,56 @@
+Partial Class MortgageReduction2011
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents InsuranceRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents BothRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Page7 As System.Windows.Forms.Panel
+    Friend WithEvents MonthlyPaylbl As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents OtherSecuredDebtstxt As System.Windows.Forms.TextBox
+    Friend WithEvents CreditCardPaymentstxt As System.Windows.Forms.TextBox
+    Friend WithEvents AutoPaymenttxt As System.Windows.Forms.TextBox
+    Friend WithEvents SecuredMonthlyNo As System.Windows.Forms.RadioButton
+    Friend WithEvents SecuredMonthlyYes As System.Windows.Forms.RadioButton
+    Friend WithEvents Page8 As System.Windows.Forms.Panel
+    Friend WithEvents NaturalGastxt As System.Windows.Forms.TextBox
+    Friend WithEvents WaterSewagetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Electricitytxt As System.Windows.Forms.TextBox
+    Friend WithEvents Gasolinetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Page9 As System.Windows.Forms.Panel
+    Friend WithEvents Othertxt As System.Windows.Forms.TextBox
+    Friend WithEvents Groceriestxt As System.Windows.Forms.TextBox
+    Friend WithEvents ChildCaretxt As System.Windows.Forms.TextBox
+    Friend WithEvents Medicationtxt As System.Windows.Forms.TextBox
+    Friend WithEvents LifeInsurancetxt As System.Windows.Forms.TextBox
+    Friend WithEvents HealthInsurancetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents MailingChkNo As System.Windows.Forms.RadioButton
+    Friend WithEvents MailingChkYes As System.Windows.Forms.RadioButton
+    Friend WithEvents MailingAddresstxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents AlimonyIncometxt As System.Windows.Forms.TextBox
+    Friend WithEvents Page5 As System.Windows.Forms.Panel
+    Friend WithEvents OtherRealEstatetxt As System.Windows.Forms.TextBox
+    Friend WithEvents OtherCashtxt As System.Windows.Forms.TextBox
+    Friend WithEvents Stocktxt As System.Windows.Forms.TextBox
+    Friend WithEvents Cdtxt As System.Windows.Forms.TextBox
+    Friend WithEvents MoneyMarkettxt As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,26 @@
+Partial Class MortgageReduction2011
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Dim serverstring As String = "Data Source=sqlserver.example;Initial Catalog=RegKeyTest;User Id=<USER_ID>;Password=<PASSWORD>"
+    Dim sqlconn As New SqlClient.SqlConnection
+
+End Class
