@@ -79,9 +79,9 @@ namespace MortgageReduction2012
         private void bDocMissing_Click(object sender, EventArgs e)
         {
             MessageBox.Show("Your car progress will not continue until you have faxed the required documents to you lender. It is advisable to always try to send documents within 72 hours to your lender waiting to long could potentially get your modification request denied.");
-            FormQueryDays1 f2 = new FormQueryDays1();
+            FormQueryDays2 f2 = new FormQueryDays2();
             f2.ShowDialog();
-            // FormQueryDays1 sets the delay flag during the modal dialog. Only then does the
+            // FormQueryDays2 sets the delay flag during the modal dialog. Only then does the
             // window switch to the fax state and this form close.
             if (Progress.me.delay)
             {

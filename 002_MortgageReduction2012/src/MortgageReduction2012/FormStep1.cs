@@ -28,7 +28,7 @@ namespace MortgageReduction2012
         {
             // The result is checked after the modal picker returns. The step closes only when a
             // delay is in effect.
-            FormQueryDays1 Delay = new FormQueryDays1();
+            FormQueryDays2 Delay = new FormQueryDays2();
 
             Delay.ShowDialog();
 

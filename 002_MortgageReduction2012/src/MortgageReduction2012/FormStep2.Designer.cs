@@ -27,7 +27,7 @@ namespace MortgageReduction2012
 
 		private void bDelay_Click(object sender, EventArgs e)
 		{
-			FormQueryDays1 queryDays = new FormQueryDays1();
+			FormQueryDays2 queryDays = new FormQueryDays2();
 			queryDays.ShowDialog();
 			if (Progress.me.delay) Close();
 		}
