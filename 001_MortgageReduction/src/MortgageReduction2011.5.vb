@@ -964,7 +964,7 @@ Partial Public Class MortgageReduction2011
                     TvBox1.Visible = False
 
                     'Lets check and clear the tip box
-                    Dim fnt As New Font("Segoe Print", 11, FontStyle.Regular)
+                    Dim fnt As New System.Drawing.Font("Segoe Print", 11, FontStyle.Regular)
 
                     HardshipTipBox.Font = fnt
                     HardshipTipBox.Clear()

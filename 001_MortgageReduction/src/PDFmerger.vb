@@ -1,0 +1,28 @@
+''' <summary>
+''' Merges PDF files, in the order given, into one PDF.
+''' </summary>
+Public Class PDFmerger
+
+    ''' <summary>
+    ''' Writes every page of each file in files, in order, to output. Throws when an input is
+    ''' missing or not a PDF.
+    ''' </summary>
+    Public Sub PDFmerge(ByVal files As List(Of String), ByVal output As String)
+        Dim doc As New iTextSharp.text.Document()
+        Dim copy As New iTextSharp.text.pdf.PdfCopy(doc, New System.IO.FileStream(output, System.IO.FileMode.Create))
+        doc.Open()
+        Try
+            For Each file As String In files
+                Dim reader As New iTextSharp.text.pdf.PdfReader(file)
+                For page As Integer = 1 To reader.NumberOfPages
+                    copy.AddPage(copy.GetImportedPage(reader, page))
+                Next
+                copy.FreeReader(reader)
+                reader.Close()
+            Next
+        Finally
+            doc.Close()
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,100 @@
+using System;
+using System.Collections.Concurrent;
+using System.Linq;
+using System.Threading;
+using System.Windows.Forms;
+using Xunit;
+
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
+
+namespace MortgageReduction2012.Tests
+{
+    /// <summary>
+    /// Runs test bodies on one UI thread, so the program's forms, timers and shared instances all
+    /// live on the same message queue, and answers message boxes as a user would.
+    /// </summary>
+    public static class Ui
+    {
+        static readonly BlockingCollection<Action> work = new BlockingCollection<Action>();
+
+        static Ui()
+        {
+            Thread thread = new Thread(() => { foreach (Action a in work.GetConsumingEnumerable()) a(); });
+            thread.SetApartmentState(ApartmentState.STA);
+            thread.IsBackground = true;
+            thread.Start();
+        }
+
+        public static void Run(Action body)
+        {
+            Exception failure = null;
+            using (ManualResetEvent done = new ManualResetEvent(false))
+            {
+                work.Add(() =>
+                {
+                    try { body(); }
+                    catch (Exception e) { failure = e; }
+                    finally
+                    {
+                        foreach (Form f in Application.OpenForms.Cast<Form>().ToList()) f.Hide();
+                        done.Set();
+                    }
+                });
+                done.WaitOne();
+            }
+            if (failure != null)
+                throw new Exception("On the UI thread: " + failure.Message, failure);
+        }
+
+        /// <summary>
+        /// Pumps messages until the condition holds, at most ms milliseconds; returns the condition.
+        /// </summary>
+        public static bool Until(Func<bool> condition, int ms = 5000)
+        {
+            DateTime end = DateTime.Now.AddMilliseconds(ms);
+            while (!condition() && DateTime.Now < end)
+            {
+                Application.DoEvents();
+                Thread.Sleep(10);
+            }
+            return condition();
+        }
+
+        /// <summary>
+        /// Clicks the button named answer on the next message box, and keeps its text in Last.
+        /// </summary>
+        public static void Answer(string answer)
+        {
+            System.Windows.Forms.Timer timer = new System.Windows.Forms.Timer();
+            timer.Interval = 50;
+            timer.Tick += (s, e) =>
+            {
+                Form box = Application.OpenForms.Cast<Form>().FirstOrDefault(f => f.GetType().Name == "MessageBoxForm" && f.Visible);
+                if (box == null) return;
+                timer.Dispose();
+                Last = string.Join(" ", box.Controls.Cast<Control>().Select(c => c.Text)) + " " + MessageText(box);
+                box.Controls.OfType<Button>().First(b => b.Text == answer).PerformClick();
+            };
+            timer.Start();
+        }
+
+        public static string Last = "";
+
+        static string MessageText(Form box)
+        {
+            System.Reflection.FieldInfo field = box.GetType().GetField("msgbox_text", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance);
+            return field == null ? "" : (string)field.GetValue(box);
+        }
+
+        public static T Open<T>() where T : Form
+        {
+            return Application.OpenForms.OfType<T>().LastOrDefault(f => f.Visible);
+        }
+
+        public static void Click(Control owner, string name)
+        {
+            Control c = owner.Controls.Find(name, true).Single();
+            typeof(Control).GetMethod("OnClick", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance).Invoke(c, new object[] { EventArgs.Empty });
+        }
+    }
+}

@@ -1,0 +1,21 @@
+#!/usr/bin/env bash
+# Builds everything and runs all the tests, each test assembly with a new temporary HOME (the
+# user's Documents under Mono).
+set -uo pipefail
+cd "$(dirname "$0")"
+./setup.sh || exit 1
+runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+status=0 passed=0 failed=0
+for tests in 002_MortgageReduction2012/tests/bin/Debug/net48/MortgageReduction2012.Tests.dll \
+             001_MortgageReduction/tests/bin/Debug/net48/MortgageReduction.Tests.dll; do
+  log=$(mktemp)
+  HOME=$(mktemp -d) ./with-display.sh mono "$runner" "$tests" -noshadow 2>&1 | tee "$log" || status=1
+  total=$(sed -n 's/.*Total: \([0-9]*\),.*/\1/p' "$log" | tail -1)
+  bad=$(sed -n 's/.*Errors: \([0-9]*\), Failed: \([0-9]*\),.*/\1 \2/p' "$log" | tail -1)
+  [ -n "$total" ] || { status=1; continue; }
+  set -- $bad
+  failed=$((failed + $1 + $2)) passed=$((passed + total - $1 - $2))
+done
+echo "tests: $passed passed, $failed failed"
+[ "$failed" -eq 0 ] || status=1
+exit $status
