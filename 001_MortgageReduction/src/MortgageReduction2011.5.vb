@@ -793,7 +793,7 @@ Partial Public Class MortgageReduction2011
                 CarForward()
                 ' Show does not block, so the wizard stays usable while the results form is open.
                 ' CarForward has already run.
-                Dim results As New WindowsPlayer
+                Dim results As WindowsPlayer = WindowsPlayer
                 results.Show()
                 results.BringToFront()
 

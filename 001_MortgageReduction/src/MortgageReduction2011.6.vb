@@ -312,7 +312,7 @@ Partial Public Class MortgageReduction2011
                 Page11.Visible = True
                 Page11.BringToFront()
                 TvBox1.Visible = False
-                Dim WindowsMediaPlayer As New WindowsPlayer
+                Dim WindowsMediaPlayer As WindowsPlayer = WindowsPlayer
                 WindowsMediaPlayer.Show()
                 AxWindowsMediaPlayer1.Visible = False
                 Dim SeventhPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia("")

@@ -20,7 +20,7 @@ Partial Class MortgageReduction2011
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Dim serverstring As String = "Data Source=sqlserver.example;Initial Catalog=RegKeyTest;User Id=<USER_ID>;Password=<PASSWORD>"
+    Dim serverstring As String = My.Settings.serverstring
     Dim sqlconn As New SqlClient.SqlConnection
 
 End Class

@@ -73,7 +73,8 @@ namespace MortgageReduction2012.Tests
                 if (box == null) return;
                 timer.Dispose();
                 Last = string.Join(" ", box.Controls.Cast<Control>().Select(c => c.Text)) + " " + MessageText(box);
-                box.Controls.OfType<Button>().First(b => b.Text == answer).PerformClick();
+                Button button = box.Controls.OfType<Button>().FirstOrDefault(b => b.Text == answer);
+                if (button == null) box.Close(); else button.PerformClick();
             };
             timer.Start();
         }
@@ -93,7 +94,14 @@ namespace MortgageReduction2012.Tests
 
         public static void Click(Control owner, string name)
         {
-            Control c = owner.Controls.Find(name, true).Single();
+            Click(owner.Controls.Find(name, true).Single());
+        }
+
+        /// <summary>
+        /// Clicks a control as the user does, whether or not its page is in front.
+        /// </summary>
+        public static void Click(Control c)
+        {
             typeof(Control).GetMethod("OnClick", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance).Invoke(c, new object[] { EventArgs.Empty });
         }
     }

@@ -38,6 +38,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=sqlserver.example;Initial Catalog=RegKeyTest;User Id=<USER_ID>;Password=<PASSWORD>")>  _
+        Public ReadOnly Property serverstring() As String
+            Get
+                Return CType(Me("serverstring"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

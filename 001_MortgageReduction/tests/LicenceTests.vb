@@ -1,0 +1,47 @@
+''' <summary>
+''' The licence key check, against the stand-in licence server that holds no keys.
+''' </summary>
+Public Class LicenceTests
+
+    Shared Function KeyText() As String
+        Return File.ReadAllText(Files & "SaveFiles/LicenseAgreement/Crypt.txt")
+    End Function
+
+    <Fact>
+    Public Sub RegisteringAKeyIsRefusedAndNothingIsUnlocked()
+        Ui.Run(Sub()
+                   Dim main = StartAccepted()
+                   File.Delete(Files & "Final_Document.pdf")
+                   Instance.a = "Page14"
+                   Ui.Click(main.NextBtn)
+                   Assert.Equal("Page15", Instance.a)
+                   Assert.True(main.KeyCheck.Visible)
+
+                   main.KeyString.Text = "ABCD-1234-EFGH"
+                   Ui.Answer("OK")
+                   Ui.Click(main.KeyRegBtn)
+                   Assert.Contains("Sorry could not find this key!", Ui.Last)
+                   Assert.Equal("Empty", KeyText())
+                   Assert.False(File.Exists(Files & "Final_Document.pdf"))
+                   Assert.Equal("No", File.ReadAllText(Files & "JourneyComplete/JourneyCheck.txt"))
+                   Assert.Null(Ui.Open(Of MortgageReduction2012.FormStartup)())
+                   Assert.True(main.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AStoredKeyIsRefusedOnTheLastPage()
+        Ui.Run(Sub()
+                   Dim main = StartAccepted()
+                   File.WriteAllText(Files & "SaveFiles/LicenseAgreement/Crypt.txt", "ABCD-1234-EFGH")
+                   Instance.a = "Page14"
+                   Ui.Answer("OK")
+                   Ui.Click(main.NextBtn)
+                   Assert.Contains("Sorry there was an issue processing your request please try again!1", Ui.Last)
+                   Assert.Equal("Page14", Instance.a)
+                   Assert.Equal("ABCD-1234-EFGH", KeyText())
+                   Assert.Null(Ui.Open(Of MortgageReduction2012.FormStartup)())
+               End Sub)
+    End Sub
+
+End Class
