@@ -14,6 +14,9 @@ Public Class PDFmerger
         Try
             For Each file As String In files
                 Dim reader As New iTextSharp.text.pdf.PdfReader(file)
+                ' Only pages are copied. Left in, the file's form would be named in the merged
+                ' file's catalog without being written to it.
+                reader.Catalog.Remove(iTextSharp.text.pdf.PdfName.Acroform)
                 For page As Integer = 1 To reader.NumberOfPages
                     copy.AddPage(copy.GetImportedPage(reader, page))
                 Next
