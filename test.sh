@@ -3,7 +3,11 @@
 # user's Documents under Mono), and the licence server stand-in on 127.0.0.1:14330.
 set -uo pipefail
 cd "$(dirname "$0")"
-./setup.sh || exit 1
+if [ "${1:-}" != --built ]; then
+  ./setup.sh || exit 1
+  # One display for all the test runs.
+  [ -n "${DISPLAY:-}" ] || exec ./with-display.sh "$0" --built
+fi
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472"
 status=0 passed=0 failed=0
 python3 stubs/licence-server/licence_server.py 14330 &

@@ -410,7 +410,13 @@ Partial Public Class MortgageReduction2011
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        System.Diagnostics.Process.Start("https://www.e-junkie.com/ecom/gb.php?i=ITEM_ID&c=single&cl=CLIENT_ID")
+        Dim page As String = "https://www.e-junkie.com/ecom/gb.php?i=ITEM_ID&c=single&cl=CLIENT_ID"
+        Try
+            System.Diagnostics.Process.Start(page)
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono on Linux no longer hands a web page to the browser itself; xdg-open does.
+            System.Diagnostics.Process.Start("xdg-open", page)
+        End Try
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -16,6 +16,7 @@ namespace MortgageReduction2012.Tests
     public static class Ui
     {
         static readonly BlockingCollection<Action> work = new BlockingCollection<Action>();
+        static readonly System.Collections.Generic.List<System.Windows.Forms.Timer> pending = new System.Collections.Generic.List<System.Windows.Forms.Timer>();
 
         static Ui()
         {
@@ -36,6 +37,8 @@ namespace MortgageReduction2012.Tests
                     catch (Exception e) { failure = e; }
                     finally
                     {
+                        foreach (System.Windows.Forms.Timer t in pending) t.Dispose();
+                        pending.Clear();
                         foreach (Form f in Application.OpenForms.Cast<Form>().ToList()) f.Hide();
                         done.Set();
                     }
@@ -61,22 +64,34 @@ namespace MortgageReduction2012.Tests
         }
 
         /// <summary>
+        /// Acts on the next visible form of type T once it shows, for instance a modal dialog.
+        /// </summary>
+        public static void When<T>(Action<T> act, Func<T, bool> which = null) where T : Form
+        {
+            System.Windows.Forms.Timer timer = new System.Windows.Forms.Timer();
+            pending.Add(timer);
+            timer.Interval = 50;
+            timer.Tick += (s, e) =>
+            {
+                T form = Application.OpenForms.OfType<T>().FirstOrDefault(f => f.Visible && (which == null || which(f)));
+                if (form == null) return;
+                timer.Dispose();
+                act(form);
+            };
+            timer.Start();
+        }
+
+        /// <summary>
         /// Clicks the button named answer on the next message box, and keeps its text in Last.
         /// </summary>
         public static void Answer(string answer)
         {
-            System.Windows.Forms.Timer timer = new System.Windows.Forms.Timer();
-            timer.Interval = 50;
-            timer.Tick += (s, e) =>
+            When<Form>(box =>
             {
-                Form box = Application.OpenForms.Cast<Form>().FirstOrDefault(f => f.GetType().Name == "MessageBoxForm" && f.Visible);
-                if (box == null) return;
-                timer.Dispose();
                 Last = string.Join(" ", box.Controls.Cast<Control>().Select(c => c.Text)) + " " + MessageText(box);
                 Button button = box.Controls.OfType<Button>().FirstOrDefault(b => b.Text == answer);
                 if (button == null) box.Close(); else button.PerformClick();
-            };
-            timer.Start();
+            }, f => f.GetType().Name == "MessageBoxForm");
         }
 
         public static string Last = "";

@@ -42,7 +42,16 @@ namespace MortgageReduction2012
         /// </summary>
         public static void Tutorial()
         {
-            System.Diagnostics.Process.Start("http://tutorial.example/index.php?option=com_content&id=65");        
+            string page = "http://tutorial.example/index.php?option=com_content&id=65";
+            try
+            {
+                System.Diagnostics.Process.Start(page);
+            }
+            catch (System.ComponentModel.Win32Exception)
+            {
+                // Mono on Linux no longer hands a web page to the browser itself; xdg-open does.
+                System.Diagnostics.Process.Start("xdg-open", page);
+            }
         }
 
         protected override void Dispose(bool disposing)
