@@ -59,7 +59,8 @@ Public Class Journey
     ''' Closing from the title bar leaves JourneyCheck empty, so the whole application exits.
     ''' </summary>
     Private Sub Journey_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Instance.JourneyCheck = "" Then
+        ' Application.Exit closes this form too; calling it again from there never ends under Mono.
+        If e.CloseReason <> CloseReason.ApplicationExitCall AndAlso Instance.JourneyCheck = "" Then
             Application.Exit()
 
         End If

@@ -49,7 +49,8 @@ Public Class LicenseAgreement
     ''' application.
     ''' </summary>
     Private Sub LicenseAgreement_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Not MortgageReduction2011.Enabled Then
+        ' Application.Exit closes this form too; calling it again from there never ends under Mono.
+        If e.CloseReason <> CloseReason.ApplicationExitCall AndAlso Not MortgageReduction2011.Enabled Then
             Application.Exit()
         End If
     End Sub

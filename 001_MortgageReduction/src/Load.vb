@@ -28,7 +28,8 @@ Public Class Load
 
         ' Any close that did not load a modification, including the title-bar close button, ends
         ' the application.
-        If Instance.load = False Then
+        ' Application.Exit closes this form too; calling it again from there never ends under Mono.
+        If e.CloseReason <> CloseReason.ApplicationExitCall AndAlso Instance.load = False Then
             Application.Exit()
 
         End If

@@ -55,7 +55,7 @@ Partial Public Class MortgageReduction2011
     Private Function LiabilityCalc()
 
         Dim Liability As Double
-        Liability = (AutoPaymentFinaltxt.Text) + (CreditFinaltxt.Text)
+        Liability = CDbl(AutoPaymentFinaltxt.Text) + (CreditFinaltxt.Text)
         Liability += SecuredDebtsFinaltxt.Text
         Liability += GasolineFinaltxt.Text
         Liability += ElectricityFinaltxt.Text

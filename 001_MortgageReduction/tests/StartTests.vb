@@ -23,6 +23,26 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub CancellingTheLicenceOrTheLoadDialogEndsTheProgram()
+        Ui.Run(Sub()
+                   If Directory.Exists(Files) Then Directory.Delete(Files, True)
+                   Dim main = Start()
+                   Ui.Answer("Yes")
+                   Ui.Click(Ui.Open(Of LicenseAgreement)().Cancelbtn)
+                   Assert.Contains("Are you sure you would like to exit?", Ui.Last)
+                   Assert.True(main.IsDisposed)
+
+                   StartAccepted()
+                   File.WriteAllText(Files & "SaveFiles/Pat.txt", "")
+                   main = Start()
+                   Ui.Answer("Yes")
+                   Ui.Open(Of Load)().Close()
+                   Assert.Contains("Are you sure you would like to exit?", Ui.Last)
+                   Assert.True(main.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ClosingAsksFirstAndNoKeepsTheWizardOpen()
         Ui.Run(Sub()
                    Dim main = StartAccepted()

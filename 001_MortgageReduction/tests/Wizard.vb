@@ -13,6 +13,7 @@ Public Module Wizard
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
+        Application.DoEvents()
         Instance.BooleanCheck = False
         Instance.Startup = False
         Instance.load = False
@@ -27,10 +28,10 @@ Public Module Wizard
     End Function
 
     ''' <summary>
-    ''' A start after the licence was accepted, with no saved modification.
+    ''' A start after the licence was accepted, with no saved modification and no journey.
     ''' </summary>
     Public Function StartAccepted() As MortgageReduction2011
-        If Directory.Exists(Files & "SaveFiles") Then Directory.Delete(Files & "SaveFiles", True)
+        If Directory.Exists(Files) Then Directory.Delete(Files, True)
         Directory.CreateDirectory(Files & "SaveFiles/LicenseAgreement")
         File.WriteAllText(Files & "SaveFiles/LicenseAgreement/Crypt.txt", "Empty")
         Return Start()

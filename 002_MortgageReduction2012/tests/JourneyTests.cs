@@ -24,6 +24,7 @@ namespace MortgageReduction2012.Tests
         public static FormStartup Start()
         {
             Player();
+            Application.DoEvents();
             Directory.CreateDirectory(Files + "JourneyComplete");
             Progress.me = Progress.Load();
             FormStartup f = new FormStartup();

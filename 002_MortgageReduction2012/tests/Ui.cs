@@ -40,6 +40,8 @@ namespace MortgageReduction2012.Tests
                         foreach (System.Windows.Forms.Timer t in pending) t.Dispose();
                         pending.Clear();
                         foreach (Form f in Application.OpenForms.Cast<Form>().ToList()) f.Hide();
+                        // Takes up the quit that a test's Application.Exit left, as a new start would.
+                        Application.DoEvents();
                         done.Set();
                     }
                 });
@@ -82,16 +84,25 @@ namespace MortgageReduction2012.Tests
         }
 
         /// <summary>
-        /// Clicks the button named answer on the next message box, and keeps its text in Last.
+        /// Clicks the named buttons on the next message boxes, one box each, in order, and keeps
+        /// the text of the last box answered in Last.
         /// </summary>
-        public static void Answer(string answer)
+        public static void Answer(params string[] answers)
         {
-            When<Form>(box =>
+            System.Collections.Generic.Queue<string> left = new System.Collections.Generic.Queue<string>(answers);
+            Form answered = null;
+            Action<Form> reply = null;
+            reply = box =>
             {
+                if (box == answered) { When<Form>(reply, f => f.GetType().Name == "MessageBoxForm" && f != answered); return; }
+                answered = box;
                 Last = string.Join(" ", box.Controls.Cast<Control>().Select(c => c.Text)) + " " + MessageText(box);
+                string answer = left.Dequeue();
+                if (left.Count > 0) When<Form>(reply, f => f.GetType().Name == "MessageBoxForm" && f != answered);
                 Button button = box.Controls.OfType<Button>().FirstOrDefault(b => b.Text == answer);
                 if (button == null) box.Close(); else button.PerformClick();
-            }, f => f.GetType().Name == "MessageBoxForm");
+            };
+            When<Form>(reply, f => f.GetType().Name == "MessageBoxForm");
         }
 
         public static string Last = "";
