@@ -19,6 +19,9 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.Mortgage_Reduction.MortgageReduction2011
+            ' Its window is made before its Load disables it for the licence: under Mono a window made
+            ' disabled stays deaf to the mouse after the form is enabled again.
+            Dim window As IntPtr = Me.MainForm.Handle
         End Sub
     End Class
 
