@@ -27,10 +27,7 @@ Public Class LicenceTests
                    Assert.Null(Ui.Open(Of MortgageReduction2012.FormStartup)())
                    Assert.True(main.Visible)
 
-                   Dim browser = Path.GetTempFileName()
-                   File.WriteAllText(browser & ".sh", "#!/bin/sh" & vbLf & "echo ""$1"" > " & browser & vbLf)
-                   Diagnostics.Process.Start("chmod", "+x " & browser & ".sh").WaitForExit()
-                   Environment.SetEnvironmentVariable("BROWSER", browser & ".sh")
+                   Dim browser = Ui.Browser()
                    Ui.Click(main.Button1)
                    Assert.True(Ui.Until(Function() File.ReadAllText(browser).Contains("e-junkie.com/ecom/gb.php"), 5000), "Buy opens the purchase page")
                End Sub)

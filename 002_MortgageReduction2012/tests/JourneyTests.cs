@@ -107,10 +107,7 @@ namespace MortgageReduction2012.Tests
         {
             Ui.Run(() =>
             {
-                string browser = Path.GetTempFileName();
-                File.WriteAllText(browser + ".sh", "#!/bin/sh\necho \"$1\" > " + browser + "\n");
-                System.Diagnostics.Process.Start("chmod", "+x " + browser + ".sh").WaitForExit();
-                Environment.SetEnvironmentVariable("BROWSER", browser + ".sh");
+                string browser = Ui.Browser();
 
                 File.Delete(Files + "settings.xml");
                 Ui.Click(Start(), "bStart");

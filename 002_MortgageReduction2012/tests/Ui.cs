@@ -107,6 +107,19 @@ namespace MortgageReduction2012.Tests
 
         public static string Last = "";
 
+        /// <summary>
+        /// Makes xdg-open hand web pages to a browser that only writes each page it is given into
+        /// the file returned, for the test to read.
+        /// </summary>
+        public static string Browser()
+        {
+            string pages = System.IO.Path.GetTempFileName();
+            System.IO.File.WriteAllText(pages + ".sh", "#!/bin/sh\necho \"$1\" > " + pages + "\n");
+            System.Diagnostics.Process.Start("chmod", "+x " + pages + ".sh").WaitForExit();
+            Environment.SetEnvironmentVariable("BROWSER", pages + ".sh");
+            return pages;
+        }
+
         static string MessageText(Form box)
         {
             System.Reflection.FieldInfo field = box.GetType().GetField("msgbox_text", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance);
