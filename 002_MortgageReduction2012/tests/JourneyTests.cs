@@ -63,6 +63,14 @@ namespace MortgageReduction2012.Tests
             return form;
         }
 
+        /// <summary>
+        /// The name of the recording the player shows.
+        /// </summary>
+        static string Playing()
+        {
+            return FormAudioPlayer.me.Controls.Find("lName", false)[0].Text;
+        }
+
         static string Quote()
         {
             return Shown<FormQuote>().Controls[0].Text;
@@ -141,7 +149,7 @@ namespace MortgageReduction2012.Tests
                 FormStep2 step2 = Shown<FormStep2>();
                 Assert.Contains("Give up", Quote());
                 Ui.Click(step2, "bListen");
-                Assert.Equal("fax", FormAudioPlayer.me.Controls.Find("lName", false)[0].Text);
+                Assert.Equal("fax", Playing());
                 FormAudioPlayer.me.Stop();
                 Ui.Click(step2, "bOK");
 
@@ -151,7 +159,7 @@ namespace MortgageReduction2012.Tests
                 {
                     Ui.Click(step3, rep);
                     Assert.True(FormAudioPlayer.me.Visible);
-                    Assert.EndsWith("FinancialInterview", FormAudioPlayer.me.Controls.Find("lName", false)[0].Text);
+                    Assert.EndsWith("FinancialInterview", Playing());
                     FormAudioPlayer.me.Stop();
                 }
                 Ui.Click(step3, "bOK");
@@ -219,7 +227,7 @@ namespace MortgageReduction2012.Tests
                 Progress.me.ShowWindow();
                 journey = Shown<FormJourney>();
                 Ui.Click(journey, "eBoredRep");
-                Assert.Equal("BoredRepStatusUpdate", FormAudioPlayer.me.Controls.Find("lName", false)[0].Text);
+                Assert.Equal("BoredRepStatusUpdate", Playing());
                 FormAudioPlayer.me.Stop();
                 Ui.Click(journey, "bOK");
                 Assert.Equal(12, Progress.me.progress);
