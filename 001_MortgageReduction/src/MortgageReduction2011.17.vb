@@ -193,6 +193,7 @@ Partial Public Class MortgageReduction2011
                 Hardshiplbl.Text = "Explain why you want to keep your home"
 
                 HardshipPage = "Opening"
+                Harshiptxt.MaxLength = 283
 
                 HardshipTipBox.Text = "Explaining why you want to keep your home: " & vbNewLine & "Your goal in this area is to help your lender see why you want to keep this home. Aside from just the obvious which is to have a place to live. However, you want them to see you are emotionally attached to this home and actually want to stay here long term. The way you will do this is very simply by providing 1 power statements. A power statement is just  one sentence stating why you are attached. Then another sentence or two elaborating on it.  Some examples of a power statement for this area would be " & vbNewLine & vbNewLine & "(1) Talking about milestone you have done: " & vbNewLine & "Example-('I have been living in this home for the last 4 years.This is my first home I have ever had. This home to me symbolizes 13 years of saving and hard work to achieve a dream.')" & vbNewLine & vbNewLine & "(2) Talking about your kids: " & vbNewLine & "Example-('We have been living in this home for the last 10 years. Our kids ages 9 and 13 are just like us are very emotionally attached to this home. This is the only place they know and we would not want them to have to deal with the trauma of moving and changing schools.')" & vbNewLine & vbNewLine & "(3) Talking about your community: " & vbNewLine & "Example-('We have been living in this home for the last 7 years. We have forged a close bond with all our neighbors who we consider our best friends. We love the area and the sense of community and warmth this area we live in brings to us')"
 
@@ -273,12 +274,12 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(AutoInstxt.Text) = True Then AutoInstxt.Text = FormatCurrency(AutoInstxt.Text) Else AutoInstxt.Text = FormatCurrency(IntegerA)
             FinancialTipBox.Visible = False
             Tiptxt2.Visible = False
-            User.AutoPayment = AutoInstxt.Text
+            User.AutoInsurance = AutoInstxt.Text
         End If
     End Sub
 
     Private Sub Finalautoins_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Finalautoins.Enter
-        IntegerA = AutoPaymentFinaltxt.Text
+        IntegerA = Finalautoins.Text
         FinancialTipBox.Visible = True
         Tiptxt2.Visible = True
         Tiptxt2.Text = "Auto Insurance: " & vbNewLine & "- Review your insurance annually, with your agent, and ask if you are eligible for any discounts." & vbNewLine & "- Drive safely. Many insurance companies give safe driver discounts." & vbNewLine & "- Shop around. Compare different companies' rates for the same insurance." & vbNewLine & "- Look into bundling your insurance policies. Some companies offer discounts if you have more than one insurance policy with them."

@@ -23,8 +23,13 @@ Partial Public Class MortgageReduction2011
         ' swallowed here. No PDF opens and no message is shown.
         Try
             pdfmerger.PDFmerge(infiles, MyDocsPath & "\Mortgage Reduction Files\Final_Document.pdf")
-            ' Opens the merged file in whatever program Windows associates with .pdf.
-            Process.Start(MyDocsPath & "\Mortgage Reduction Files\Final_Document.pdf")
+            ' Opens the merged file in whatever program the system associates with .pdf.
+            Try
+                Process.Start(MyDocsPath & "\Mortgage Reduction Files\Final_Document.pdf")
+            Catch ex As System.ComponentModel.Win32Exception
+                ' Mono on Linux no longer hands a document to its viewer itself; xdg-open does, given slashes.
+                Process.Start("xdg-open", """" & MyDocsPath & "/Mortgage Reduction Files/Final_Document.pdf""")
+            End Try
         Catch ex As Exception
 
         End Try

@@ -46,7 +46,9 @@ Public Class PacketTests
     Public Sub ThePacketHoldsTheAnswersAndEveryDocumentInOrder()
         Ui.Run(Sub()
                    Dim main = StartAccepted()
+                   Dim viewer = Ui.Browser()
                    MakePacket(main, False, True)
+                   Assert.True(Ui.Until(Function() File.ReadAllText(viewer).Contains("/Mortgage Reduction Files/Final_Document.pdf"), 5000), "the packet opens in the PDF viewer")
 
                    Assert.Contains("Jane Q Borrower", PdfText(Files & "Final_RMA Interactive - Updated.pdf"))
                    Assert.Contains("$1,450.00", PdfText(Files & "Final_Financial worksheet reduction 2011.pdf"))

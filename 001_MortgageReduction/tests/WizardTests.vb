@@ -186,6 +186,18 @@ Public Class WizardTests
                    End While
                    Assert.Equal(New String() {"QuestionaireContinued5", "QuestionaireContinued4", "QuestionaireContinued3", "QuestionaireContinued2", "QuestionaireContinued", "Page2", "Page1"}, pages.ToArray())
                    Assert.True(InFront(main.Page1))
+
+                   ' The co-borrower's two other incomes come back into their own boxes from Page11.
+                   Enter(main.CoInvestmenttxt, "50")
+                   Enter(main.CoOthertxt, "20")
+                   Instance.a = "Page4.5"
+                   Ui.Click(main.NextBtn)
+                   CurrentUser.User.TaxType = "NotIncluded"
+                   Instance.a = "Page10"
+                   Ui.Click(main.NextBtn)
+                   Ui.Click(main.BackBtn)
+                   Assert.Equal("$50.00", main.CoInvestmenttxt.Text)
+                   Assert.Equal("$20.00", main.CoOthertxt.Text)
                End Sub)
     End Sub
 
@@ -276,11 +288,13 @@ Public Class WizardTests
         Ui.Run(Sub()
                    Dim main = StartAccepted()
                    Ui.Click(main.Beginbtn)
+                   CurrentUser.User.AutoPayment = 385
+                   Enter(main.AutoInstxt, "95")
                    For Each band In New Object() {New Object() {3250.0, "Yes"}, New Object() {3350.0, "Maybe"}, New Object() {2900.0, "Maybe"}, New Object() {3500.0, "No"}, New Object() {2700.0, "No"}}
                        CurrentUser.User.GrossIncome = band(0)
                        CurrentUser.User.NetIncome = band(0)
                        CurrentUser.User.Mortgage = 2000
-                       CurrentUser.User.Groceries = 1000
+                       CurrentUser.User.Groceries = 520
                        CurrentUser.User.TaxType = "NotIncluded"
                        Instance.a = "Page10"
                        Ui.Click(main.NextBtn)
@@ -288,6 +302,9 @@ Public Class WizardTests
                        Assert.True(InFront(main.Page11))
                        Assert.Equal(band(1), main.Traditionaltxt.Text)
                        Assert.Equal(CDbl(band(0)) - 3000, CDbl(main.CashFlowFinaltxt.Text))
+                       Assert.Equal("$385.00", main.AutoPaymentFinaltxt.Text)
+                       Enter(main.Finalautoins, "abc")
+                       Assert.Equal("$95.00", main.Finalautoins.Text)
                        Assert.True(Ui.Open(Of WindowsPlayer)() IsNot Nothing)
                        Ui.Click(main.BackBtn)
                        Assert.Equal("Page10", Instance.a)
@@ -329,6 +346,10 @@ Public Class WizardTests
                    Assert.Equal("Improve", Instance.HardshipPage)
                    Assert.Equal("Section 2", main.Harshiptxt.Text)
                    Assert.Contains("improve your situation", main.HardshipTipBox.Text)
+                   Ui.Click(main.BackBtn)
+                   Ui.Click(main.BackBtn)
+                   Assert.Equal("Opening", Instance.HardshipPage)
+                   Assert.Equal("9 / 283", main.Charlbl.Text)
                End Sub)
     End Sub
 

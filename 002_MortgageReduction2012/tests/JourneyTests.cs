@@ -33,10 +33,13 @@ namespace MortgageReduction2012.Tests
         }
 
         /// <summary>
-        /// The shared player, made again where a test ended the program and so closed it.
+        /// The shared player, made again where a test ended the program and so closed it. The
+        /// previous test's tray program goes, so its timer raises no alert during this test.
         /// </summary>
         static FormAudioPlayer Player()
         {
+            if (FormStartup.me != null)
+                FormStartup.me.Dispose();
             if (FormAudioPlayer.me.IsDisposed)
                 FormAudioPlayer.me = new FormAudioPlayer();
             FormAudioPlayer.me.Hide();
@@ -217,11 +220,12 @@ namespace MortgageReduction2012.Tests
                 Progress.me.reminder = 37;
                 Progress.me.ShowWindow();
                 FormJourney journey = Shown<FormJourney>();
-                Assert.Equal(37 * 100 / 120, CarPercent(journey));
+                Assert.Equal(37 * 100 / 120, CarPercent(journey, out _));
                 Assert.False(journey.Controls.Find("bOK", false)[0].Visible, "the lights wait for the reminder day");
 
                 Progress.me.reminder = 200;
-                Assert.Equal(100, CarPercent(journey));
+                Assert.Equal(100, CarPercent(journey, out Point car));
+                Assert.Equal(new Point(176, -47), car);
 
                 Progress.me.reminder = 12;
                 Progress.me.ShowWindow();
@@ -237,12 +241,37 @@ namespace MortgageReduction2012.Tests
             });
         }
 
-        static int CarPercent(FormJourney journey)
+        /// <summary>
+        /// Paints the car, drawn red, 200 pixels lower so it stays on the canvas; car is the
+        /// centre of where it lands on the road.
+        /// </summary>
+        static int CarPercent(FormJourney journey, out Point car)
         {
-            using (Bitmap canvas = new Bitmap(journey.ClientSize.Width, journey.ClientSize.Height))
-            using (Graphics g = Graphics.FromImage(canvas))
-                typeof(FormJourney).GetMethod("PaintCar", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(journey, new object[] { journey, new PaintEventArgs(g, journey.ClientRectangle) });
+            FieldInfo resources = typeof(Properties.Resources).GetField("resourceMan", BindingFlags.NonPublic | BindingFlags.Static);
+            resources.SetValue(null, new RedCar());
+            using (Bitmap canvas = new Bitmap(300, 800))
+            {
+                using (Graphics g = Graphics.FromImage(canvas))
+                {
+                    g.TranslateTransform(0, 200);
+                    typeof(FormJourney).GetMethod("PaintCar", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(journey, new object[] { journey, new PaintEventArgs(g, journey.ClientRectangle) });
+                }
+                resources.SetValue(null, null);
+                var red = from x in Enumerable.Range(0, canvas.Width) from y in Enumerable.Range(0, canvas.Height) where canvas.GetPixel(x, y).R > 128 select new Point(x, y);
+                car = new Point(red.Min(p => p.X) + 33, red.Min(p => p.Y) - 200 + 67);
+            }
             return (int)typeof(FormJourney).GetField("progresspos", BindingFlags.NonPublic | BindingFlags.Instance).GetValue(journey);
+        }
+
+        class RedCar : System.Resources.ResourceManager
+        {
+            public override object GetObject(string name, System.Globalization.CultureInfo culture)
+            {
+                Bitmap car = new Bitmap(66, 135);
+                using (Graphics g = Graphics.FromImage(car))
+                    g.Clear(Color.Red);
+                return car;
+            }
         }
 
         [Fact]
@@ -406,6 +435,8 @@ namespace MortgageReduction2012.Tests
                 Progress fresh = Progress.Load();
                 Assert.True(fresh.realynew);
                 Assert.False(fresh.started);
+                fresh.Save();
+                Assert.False(Progress.Load().realynew, "the fresh start is kept");
                 File.Delete(Files + "settings.xml");
                 Assert.True(Progress.Load().realynew);
             });

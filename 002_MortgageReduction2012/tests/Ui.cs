@@ -108,8 +108,8 @@ namespace MortgageReduction2012.Tests
         public static string Last = "";
 
         /// <summary>
-        /// Makes xdg-open hand web pages to a browser that only writes each page it is given into
-        /// the file returned, for the test to read.
+        /// Makes xdg-open hand web pages and files with no other viewer to a browser that only
+        /// writes each one it is given into the file returned, for the test to read.
         /// </summary>
         public static string Browser()
         {

@@ -155,7 +155,7 @@ namespace MortgageReduction2012
                 dy = road[i - 1].Y - road[i].Y;
 
                 double n = Math.Sqrt(dx * dx + dy * dy);
-                if (c + n > l)
+                if (c + n >= l)
                 {
                     // t is the share of this segment still left beyond l. It is measured back from
                     // road[i] toward road[i-1].

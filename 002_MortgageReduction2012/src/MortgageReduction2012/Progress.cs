@@ -171,17 +171,19 @@ namespace MortgageReduction2012
 		{
 			string startPath = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments);
 			string path = startPath + "\\Mortgage Reduction Files\\settings.xml";
+			TextReader textReader = null;
 			try
 			{
 				XmlSerializer serializer = new XmlSerializer(new Progress().GetType());
-				TextReader textReader = new StreamReader(path);
+				textReader = new StreamReader(path);
 				Progress progress = (Progress)serializer.Deserialize(textReader);
 				textReader.Close();
 				return progress;
 			}
 			catch
 			{
-				// A missing or unreadable file gives default values.
+				// A missing or unreadable file gives default values; the reader is closed so Save can write.
+				if (textReader != null) textReader.Close();
 				Progress progress = new Progress();
 				progress.realynew = true;
 				return progress;
