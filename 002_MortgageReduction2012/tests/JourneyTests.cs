@@ -257,7 +257,7 @@ namespace MortgageReduction2012.Tests
                     typeof(FormJourney).GetMethod("PaintCar", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(journey, new object[] { journey, new PaintEventArgs(g, journey.ClientRectangle) });
                 }
                 resources.SetValue(null, null);
-                var red = from x in Enumerable.Range(0, canvas.Width) from y in Enumerable.Range(0, canvas.Height) where canvas.GetPixel(x, y).R > 128 select new Point(x, y);
+                var red = (from x in Enumerable.Range(0, canvas.Width) from y in Enumerable.Range(0, canvas.Height) where canvas.GetPixel(x, y).R > 128 select new Point(x, y)).ToList();
                 car = new Point(red.Min(p => p.X) + 33, red.Min(p => p.Y) - 200 + 67);
             }
             return (int)typeof(FormJourney).GetField("progresspos", BindingFlags.NonPublic | BindingFlags.Instance).GetValue(journey);
