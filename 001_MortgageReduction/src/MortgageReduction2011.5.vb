@@ -518,12 +518,12 @@ Partial Public Class MortgageReduction2011
                 CurrentUser.User.CoGrossIncome = CType(CoGrossIncometxt.Text, Double)
                 CurrentUser.User.CoNetIncome = CType(CoNetIncometxt.Text, Double)
                 CurrentUser.User.CoSocialSecurityIncome = CType(CoSocialtxt.Text, Double)
-                CurrentUser.User.CoOtherAnnuities = CType(CoInvestmenttxt.Text, Double)
+                CurrentUser.User.CoOtherAnnuities = CType(CoOthertxt.Text, Double)
                 CurrentUser.User.CoTipsCommissionIncome = CType(CoTipstxt.Text, Double)
                 CurrentUser.User.CoRentsReceived = CType(CoRentsReceived.Text, Double)
                 CurrentUser.User.CoUnemploymentIncome = CType(CoUnemployment.Text, Double)
                 CurrentUser.User.CoFoodStampIncome = CType(CoWelfare.Text, Double)
-                CurrentUser.User.CoOtherIncome = CType(CoOthertxt.Text, Double)
+                CurrentUser.User.CoOtherIncome = CType(CoInvestmenttxt.Text, Double)
                 CurrentUser.User.CoAlimonyIncome = CType(CoChildSupport.Text, Double)
 
             Case "Page5"

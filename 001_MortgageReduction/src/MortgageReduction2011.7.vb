@@ -53,17 +53,17 @@ Partial Public Class MortgageReduction2011
         WelfareIncometxt.Text = FormatCurrency(CurrentUser.User.FoodStampIncome)
         InvestmentIncometxt.Text = FormatCurrency(CurrentUser.User.OtherIncome)
         AlimonyIncometxt.Text = FormatCurrency(CurrentUser.User.AlimonyIncome)
-        ' The co-borrower block pairs its boxes as NextPageHandler and LoadPerson do: CoOthertxt holds
-        ' CoOtherIncome, CoInvestmenttxt CoOtherAnnuities and CoChildSupport CoAlimonyIncome.
+        ' The co-borrower block mirrors the borrower block line for line. CoChildSupport holds
+        ' CoAlimonyIncome, the same way AlimonyIncometxt holds AlimonyIncome above.
         CoGrossIncometxt.Text = FormatCurrency(CurrentUser.User.CoGrossIncome)
         CoNetIncometxt.Text = FormatCurrency(CurrentUser.User.CoNetIncome)
         CoSocialtxt.Text = FormatCurrency(CurrentUser.User.CoSocialSecurityIncome)
-        CoOthertxt.Text = FormatCurrency(CurrentUser.User.CoOtherIncome)
+        CoOthertxt.Text = FormatCurrency(CurrentUser.User.CoOtherAnnuities)
         CoTipstxt.Text = FormatCurrency(CurrentUser.User.CoTipsCommissionIncome)
         CoRentsReceived.Text = FormatCurrency(CurrentUser.User.CoRentsReceived)
         CoUnemployment.Text = FormatCurrency(CurrentUser.User.CoUnemploymentIncome)
         CoWelfare.Text = FormatCurrency(CurrentUser.User.CoFoodStampIncome)
-        CoInvestmenttxt.Text = FormatCurrency(CurrentUser.User.CoOtherAnnuities)
+        CoInvestmenttxt.Text = FormatCurrency(CurrentUser.User.CoOtherIncome)
         CoChildSupport.Text = FormatCurrency(CurrentUser.User.CoAlimonyIncome)
         ' Listing Sheet
         Listingtxtbx.Text = CurrentUser.User.ListingDate

@@ -54,12 +54,12 @@ Partial Public Class MortgageReduction2011
         CoGrossIncometxt.Text = FormatCurrency(CurrentUser.User.CoGrossIncome)
         CoNetIncometxt.Text = FormatCurrency(CurrentUser.User.CoNetIncome)
         CoSocialtxt.Text = FormatCurrency(CurrentUser.User.CoSocialSecurityIncome)
-        CoOthertxt.Text = FormatCurrency(CurrentUser.User.CoOtherIncome)
+        CoOthertxt.Text = FormatCurrency(CurrentUser.User.CoOtherAnnuities)
         CoTipstxt.Text = FormatCurrency(CurrentUser.User.CoTipsCommissionIncome)
         CoRentsReceived.Text = FormatCurrency(CurrentUser.User.CoRentsReceived)
         CoUnemployment.Text = FormatCurrency(CurrentUser.User.CoUnemploymentIncome)
         CoWelfare.Text = FormatCurrency(CurrentUser.User.CoFoodStampIncome)
-        CoInvestmenttxt.Text = FormatCurrency(CurrentUser.User.CoOtherAnnuities)
+        CoInvestmenttxt.Text = FormatCurrency(CurrentUser.User.CoOtherIncome)
         CoChildSupport.Text = FormatCurrency(CurrentUser.User.CoAlimonyIncome)
 
         ' -- - Mort.gage.- --

@@ -187,7 +187,7 @@ Public Class WizardTests
                    Assert.Equal(New String() {"QuestionaireContinued5", "QuestionaireContinued4", "QuestionaireContinued3", "QuestionaireContinued2", "QuestionaireContinued", "Page2", "Page1"}, pages.ToArray())
                    Assert.True(InFront(main.Page1))
 
-                   ' The co-borrower's two other incomes come back into their own boxes from Page11.
+                   ' The co-borrower's pensions and other incomes reach their own lines on Page11 and come back from it.
                    Enter(main.CoInvestmenttxt, "50")
                    Enter(main.CoOthertxt, "20")
                    Instance.a = "Page4.5"
@@ -195,6 +195,8 @@ Public Class WizardTests
                    CurrentUser.User.TaxType = "NotIncluded"
                    Instance.a = "Page10"
                    Ui.Click(main.NextBtn)
+                   Assert.Equal("$20.00", main.CoRetirementIncometxt.Text)
+                   Assert.Equal("$50.00", main.CoOtherFinaltxt.Text)
                    Ui.Click(main.BackBtn)
                    Assert.Equal("$50.00", main.CoInvestmenttxt.Text)
                    Assert.Equal("$20.00", main.CoOthertxt.Text)
