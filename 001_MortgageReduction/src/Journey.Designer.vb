@@ -74,6 +74,7 @@ Partial Class Journey
         '
         'ContinueBtn
         '
+        Me.ContinueBtn.Enabled = False
         Me.ContinueBtn.Location = New System.Drawing.Point(269, 136)
         Me.ContinueBtn.Name = "ContinueBtn"
         Me.ContinueBtn.Size = New System.Drawing.Size(75, 23)

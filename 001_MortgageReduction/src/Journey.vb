@@ -2,8 +2,7 @@ Public Class Journey
 
     
     ''' <summary>
-    ''' Either choice enables Continue, but Continue is not disabled at design time, so clicking it
-    ''' with neither option checked takes the Else branch.
+    ''' Continue starts disabled; either choice enables it.
     ''' </summary>
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         ContinueBtn.Enabled = True

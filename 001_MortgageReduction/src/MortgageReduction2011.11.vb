@@ -104,10 +104,9 @@ Partial Class MortgageReduction2011
     End Sub
 
     Private Sub ResidenceNumtxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResidenceNumtxt.Leave
-        If IsNumeric(ResidenceNumtxt.Text) Then
+        If IsNumeric(ResidenceNumtxt.Text) AndAlso Math.Abs(CDbl(ResidenceNumtxt.Text)) < Integer.MaxValue Then
             ' Normalises the entry to a whole number. CInt rounds halves to even, so "2.5" becomes
-            ' 2 and "3.5" becomes 4. A value outside the Integer range throws here instead of
-            ' being restored.
+            ' 2 and "3.5" becomes 4. A value outside the Integer range is restored below instead.
             ResidenceNumtxt.Text = CStr(CInt(ResidenceNumtxt.Text))
         Else
             ' Restores the number captured on Enter.

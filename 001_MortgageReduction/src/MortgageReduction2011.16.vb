@@ -17,11 +17,9 @@ Partial Public Class MortgageReduction2011
         ' throws if the folder or file does not exist. Nothing here catches that, so the exception
         ' reaches the caller before any field has been changed.
         Dim info As String = My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Mortgage Reduction Files\SaveFiles\" & CurrentUser.User.Name & ".txt")
-        ' Every '#' is a field boundary and nothing is escaped, so a '#' inside a saved value
-        ' splits it in two. For example, a mailing address of "12 Main St #4" becomes two entries:
-        ' "12 Main St " goes to MailingAddress and "4" goes to EmailAddress. Every later entry
-        ' then lands one field too late, so the last entry of a full file falls past the last
-        ' Case.
+        ' Every '#' is a field boundary. Save writes a '#' typed inside a value as "%23" (and '%'
+        ' as "%25"), so a mailing address of "12 Main St #4" stays one entry; each entry is turned
+        ' back below before it is used.
         Dim infoArr As String() = info.Split(New [Char]() {"#"c})
         Dim entry As String
         ' k is the index of the entry being read. It starts at 0, and each Case sets it to its own
@@ -37,6 +35,7 @@ Partial Public Class MortgageReduction2011
 
         ' The text is read whole and walked once, and each entry is used exactly once, in order.
         For Each entry In infoArr
+            entry = entry.Replace("%23", "#").Replace("%25", "%")
 
             Select Case k
                 Case 0

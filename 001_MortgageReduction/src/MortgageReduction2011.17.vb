@@ -187,6 +187,7 @@ Partial Public Class MortgageReduction2011
 
                 ptStart.X = 115
                 Hardshiplbl.Location = ptStart
+                User.Reason = Harshiptxt.Text
                 Harshiptxt.Text = User.Opening
 
                 Hardshiplbl.Location = ptStart
@@ -213,6 +214,7 @@ Partial Public Class MortgageReduction2011
             Case "Improve"
 
                 ptStart.X = 147
+                User.Improve = Harshiptxt.Text
                 Harshiptxt.Text = User.Reason
 
                 Hardshiplbl.Location = ptStart
@@ -240,6 +242,7 @@ Partial Public Class MortgageReduction2011
                 'help
             Case "Help"
                 ptStart.X = 36
+                User.Help = Harshiptxt.Text
                 Harshiptxt.Text = User.Improve
 
                 Hardshiplbl.Location = ptStart

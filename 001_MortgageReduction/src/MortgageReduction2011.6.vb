@@ -20,7 +20,7 @@ Partial Public Class MortgageReduction2011
         infiles.Add(Application.StartupPath & "\PDFfiles\f4506t.pdf")
         infiles.Add(Application.StartupPath & "\PDFfiles\DodFrank-1.pdf")
         ' Any failure, such as a missing input file or an output file held open elsewhere, is
-        ' swallowed here. No PDF opens and no message is shown.
+        ' shown in a message. No PDF opens then.
         Try
             pdfmerger.PDFmerge(infiles, MyDocsPath & "\Mortgage Reduction Files\Final_Document.pdf")
             ' Opens the merged file in whatever program the system associates with .pdf.
@@ -31,7 +31,7 @@ Partial Public Class MortgageReduction2011
                 Process.Start("xdg-open", """" & MyDocsPath & "/Mortgage Reduction Files/Final_Document.pdf""")
             End Try
         Catch ex As Exception
-
+            MsgBox(ex.Message, , "Error")
         End Try
     End Sub
 
@@ -493,9 +493,9 @@ Partial Public Class MortgageReduction2011
         Dim MonthlyInterestRate As Double = 0.02 / 12
 
         ' Amortized payment over 480 monthly periods (40 years) on the full balance. For example,
-        ' a balance of 200,000 with (1 + 0.02/12)^480 ≈ 2.2241 gives 200,000 × 2.2241 × 0.00166 /
-        ' 1.2241 ≈ 603 per month. A zero balance gives a payment of 0.
-        MontlyPrincipleAndInterestMortgage = (MortgageBalance * ((1 + MonthlyInterestRate) ^ 480) * 0.00166) / ((1 + MonthlyInterestRate) ^ 480 - 1)
+        ' a balance of 200,000 with (1 + 0.02/12)^480 ≈ 2.2241 gives 200,000 × 2.2241 × (0.02/12) /
+        ' 1.2241 ≈ 606 per month. A zero balance gives a payment of 0.
+        MontlyPrincipleAndInterestMortgage = (MortgageBalance * ((1 + MonthlyInterestRate) ^ 480) * MonthlyInterestRate) / ((1 + MonthlyInterestRate) ^ 480 - 1)
 
         ' Test A: the current cost must exceed 31% of income. With 1,240 against 1,500 this
         ' passes. If the cost is exactly 1,240, it is denied.
@@ -507,7 +507,7 @@ Partial Public Class MortgageReduction2011
             ApprovedA.Visible = False
         End If
 
-        ' Test B: 31% of income must be above the new payment. With 1,240 against about 603 this
+        ' Test B: 31% of income must be above the new payment. With 1,240 against about 606 this
         ' passes.
         If PercentThirtyOne > MontlyPrincipleAndInterestMortgage Then
             DeniedB.Visible = False

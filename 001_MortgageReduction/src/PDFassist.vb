@@ -115,7 +115,7 @@ Public Class PDFassist
             fields.SetField("Check Box13", If(CurrentUser.User.HOAfeeYes, "Yes", "No"))
             fields.SetField("Check Box14", If(CurrentUser.User.HOAfeeNo, "Yes", "No"))
             fields.SetField("Check Box16", If(CurrentUser.User.CreditCounseling, "Yes", "No"))
-            fields.SetField("Check Box17", If(CurrentUser.User.CreditCounseling = False, "No", "Yes"))
+            fields.SetField("Check Box17", If(CurrentUser.User.CreditCounseling = False, "Yes", "No"))
             'Check Box 2.0 Unemployment
             fields.SetField("Check Box2.0", If(CurrentUser.User.Unemployment, "Yes", "No"))
             fields.SetField("Check Box2.1", If(CurrentUser.User.Underemployment, "Yes", "No"))

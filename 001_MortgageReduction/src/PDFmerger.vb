@@ -5,11 +5,12 @@ Public Class PDFmerger
 
     ''' <summary>
     ''' Writes every page of each file in files, in order, to output. Throws when an input is
-    ''' missing or not a PDF.
+    ''' missing or not a PDF. The output is closed either way, as closing the document leaves it open.
     ''' </summary>
     Public Sub PDFmerge(ByVal files As List(Of String), ByVal output As String)
         Dim doc As New iTextSharp.text.Document()
-        Dim copy As New iTextSharp.text.pdf.PdfCopy(doc, New System.IO.FileStream(output, System.IO.FileMode.Create))
+        Dim stream As New System.IO.FileStream(output, System.IO.FileMode.Create)
+        Dim copy As New iTextSharp.text.pdf.PdfCopy(doc, stream)
         doc.Open()
         Try
             For Each file As String In files
@@ -24,7 +25,11 @@ Public Class PDFmerger
                 reader.Close()
             Next
         Finally
-            doc.Close()
+            Try
+                doc.Close()
+            Finally
+                stream.Close()
+            End Try
         End Try
     End Sub
 

@@ -19,7 +19,9 @@ Public Class PacketTests
     End Function
 
     Shared Function Pages(ByVal file As String) As Integer
-        Return New iTextSharp.text.pdf.PdfReader(file).NumberOfPages
+        Dim reader As New iTextSharp.text.pdf.PdfReader(file)
+        Pages = reader.NumberOfPages
+        reader.Close()
     End Function
 
     ''' <summary>
@@ -39,6 +41,10 @@ Public Class PacketTests
         transfers.RMApdfTRANSFER()
         transfers.FinancialWorkSheetTransfer()
         transfers.HardShipTransfer()
+        Merge(main)
+    End Sub
+
+    Shared Sub Merge(ByVal main As MortgageReduction2011)
         GetType(MortgageReduction2011).GetMethod("StringMerger", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, Nothing)
     End Sub
 
@@ -50,7 +56,10 @@ Public Class PacketTests
                    MakePacket(main, False, True)
                    Assert.True(Ui.Until(Function() File.ReadAllText(viewer).Contains("/Mortgage Reduction Files/Final_Document.pdf"), 5000), "the packet opens in the PDF viewer")
 
-                   Assert.Contains("Jane Q Borrower", PdfText(Files & "Final_RMA Interactive - Updated.pdf"))
+                   Dim request = PdfText(Files & "Final_RMA Interactive - Updated.pdf")
+                   Assert.Contains("Jane Q Borrower", request)
+                   ' No credit counselling: its "no" box, the one field of the form that reads Yes or No, says Yes.
+                   Assert.Matches("(?m)^Yes$", request)
                    Assert.Contains("$1,450.00", PdfText(Files & "Final_Financial worksheet reduction 2011.pdf"))
                    Dim letter = PdfText(Files & "Final_Hardship Letter.pdf")
                    Assert.Contains("We have lived here for twelve years.", letter)
@@ -83,6 +92,12 @@ Public Class PacketTests
                    Dim final = PdfText(Files & "Final_Document.pdf")
                    Assert.DoesNotContain("We have lived here for twelve years.", final)
                    Assert.Equal(4 + Pages(Files & "Final_RMA Interactive - Updated.pdf") + Pages(Files & "Final_Financial worksheet reduction 2011.pdf"), Pages(Files & "Final_Document.pdf"))
+
+                   ' A merge that fails says why.
+                   File.Delete(Files & "Final_Financial worksheet reduction 2011.pdf")
+                   Ui.Answer("OK")
+                   Merge(main)
+                   Assert.Contains("Final_Financial worksheet reduction 2011.pdf", Ui.Last)
                End Sub)
     End Sub
 

@@ -98,7 +98,7 @@ Public Class WizardTests
         Ui.Click(main.Beginbtn)
         main.LoanIDtxt.Text = "LN-4455"
         main.Lendertxt.Text = "First Lender"
-        main.PropertyAddresstxt.Text = "12 Elm Street"
+        main.PropertyAddresstxt.Text = "12 Elm Street #4"
         Enter(main.MortgageBalancetxt, "250000")
         Ui.Click(main.NextBtn)
         main.Bankruptcychkyes.Checked = bankrupt
@@ -308,6 +308,8 @@ Public Class WizardTests
                        Enter(main.Finalautoins, "abc")
                        Assert.Equal("$95.00", main.Finalautoins.Text)
                        Assert.True(Ui.Open(Of WindowsPlayer)() IsNot Nothing)
+                       Ui.Click(main.NextBtn)
+                       Ui.Click(main.BackBtn)
                        Ui.Click(main.BackBtn)
                        Assert.Equal("Page10", Instance.a)
                        Assert.Null(Ui.Open(Of WindowsPlayer)())
@@ -348,6 +350,11 @@ Public Class WizardTests
                    Assert.Equal("Improve", Instance.HardshipPage)
                    Assert.Equal("Section 2", main.Harshiptxt.Text)
                    Assert.Contains("improve your situation", main.HardshipTipBox.Text)
+                   ' An edit is kept when Back leaves its section.
+                   main.Harshiptxt.Text = "Improved"
+                   Ui.Click(main.BackBtn)
+                   Ui.Click(main.NextBtn)
+                   Assert.Equal("Improved", main.Harshiptxt.Text)
                    Ui.Click(main.BackBtn)
                    Ui.Click(main.BackBtn)
                    Assert.Equal("Opening", Instance.HardshipPage)
@@ -376,6 +383,7 @@ Public Class WizardTests
                    Assert.Equal("Pat Saver", CurrentUser.User.Name)
                    Assert.Equal("LN-4455", CurrentUser.User.LoanId)
                    Assert.Equal("First Lender", CurrentUser.User.Lender)
+                   Assert.Equal("12 Elm Street #4", CurrentUser.User.PropertyAddress)
                    Assert.Equal(250000.0, CurrentUser.User.MortgageBalance)
                    Assert.True(CurrentUser.User.Bankruptcy)
                    Assert.Equal("Page3", Instance.a)
