@@ -99,7 +99,9 @@ namespace MortgageReduction2012.Tests
                 Raise(slider, "OnMouseDown", left);
                 Raise(slider, "OnMouseUp", left);
                 Assert.True(lower.Visible);
-                Assert.True(lower.Height > 0);
+                Assert.Equal(140, slider.Top);
+                Assert.Equal(130, upper.Height);
+                Assert.Equal(70, lower.Height);
             });
         }
 

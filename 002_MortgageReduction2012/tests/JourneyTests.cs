@@ -314,6 +314,7 @@ namespace MortgageReduction2012.Tests
                 Progress.me.ShowWindow();
                 Ui.Answer("Yes");
                 Ui.Click(Shown<FormJourney>(), "bModificationDenied");
+                Assert.Contains("modification was denied?", Ui.Last);
                 FormFinish2 bad = Shown<FormFinish2>();
                 Ui.Click(bad, "bOK");
                 Assert.False(bad.Visible);

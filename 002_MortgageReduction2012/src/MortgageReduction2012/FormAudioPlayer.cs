@@ -54,8 +54,9 @@ namespace MortgageReduction2012
                 }
                 catch
                 {
-                    // Any failure while opening or playing hides the player and skips the label
-                    // updates.
+                    // Any failure while opening or playing drops the player, so the next request
+                    // plays, and hides the form and skips the label updates.
+                    audio = null;
                     me.Hide();
                     return;
                 }

@@ -57,7 +57,7 @@ namespace MortgageReduction2012
 
         private void bModificationDenied_Click(object sender, EventArgs e)
         {
-            DialogResult r = MessageBox.Show("This will end the journey system which will restart all your progress if you decide to use the journey system later. Are you sure you were offered a trial modification?", "Mortgage Reduction 2011", MessageBoxButtons.YesNo);
+            DialogResult r = MessageBox.Show("This will end the journey system which will restart all your progress if you decide to use the journey system later. Are you sure your modification was denied?", "Mortgage Reduction 2011", MessageBoxButtons.YesNo);
             if (r != DialogResult.Yes) return;
 
             Close();
@@ -81,6 +81,7 @@ namespace MortgageReduction2012
             MessageBox.Show("Your car progress will not continue until you have faxed the required documents to you lender. It is advisable to always try to send documents within 72 hours to your lender waiting to long could potentially get your modification request denied.");
             FormQueryDays2 f2 = new FormQueryDays2();
             f2.ShowDialog();
+            f2.Dispose();
             // FormQueryDays2 sets the delay flag during the modal dialog. Only then does the
             // window switch to the fax state and this form close.
             if (Progress.me.delay)

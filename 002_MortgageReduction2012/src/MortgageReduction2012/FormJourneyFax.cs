@@ -42,6 +42,7 @@ namespace MortgageReduction2012
             // ShowDialog blocks until the picker closes. This window then closes only if a delay
             // is in effect, so dismissing the picker leaves the step open.
             Delay.ShowDialog();
+            Delay.Dispose();
 
             if (Progress.me.delay)
                 Close();

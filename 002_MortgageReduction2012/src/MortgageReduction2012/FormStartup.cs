@@ -306,6 +306,7 @@ namespace MortgageReduction2012
                 {
                     RegistryKey key = Registry.CurrentUser.CreateSubKey("SOFTWARE\\Microsoft\\Windows\\CurrentVersion\\Run");
                     key.DeleteValue("MortgageReduction2011", false);
+                    key.Close();
                 }
                 catch
                 {
@@ -362,8 +363,9 @@ namespace MortgageReduction2012
                 {
                     // Advanced before the blocking MessageBox, because its modal loop keeps
                     // delivering timer ticks. Doing it first stops the same alert from stacking.
-                    // With warningday at 10, the alert fires on day 10, then on day 30.
-                    Progress.me.warningday += 20;
+                    // With warningday at 10, the alert fires on day 10, then on day 30. A start
+                    // long after warningday moves it past today, so the stale alert shows once.
+                    while (now >= Progress.me.warningday) Progress.me.warningday += 20;
                     MessageBox.Show("Stay ahead alert.\nBe prepared to send in 1 month income verification for this month . In 10 days to your lender.", "Mortgage Reduction 2011");
                 }
                 // One-time alert from day 70. The flag is set before the box for the same reentry
@@ -387,6 +389,7 @@ namespace MortgageReduction2012
             {
                 RegistryKey key = Registry.CurrentUser.CreateSubKey("SOFTWARE\\Microsoft\\Windows\\CurrentVersion\\Run");
                 key.SetValue("MortgageReduction2011", Application.ExecutablePath);
+                key.Close();
             }
             catch
             {

@@ -31,6 +31,7 @@ namespace MortgageReduction2012
             FormQueryDays2 Delay = new FormQueryDays2();
 
             Delay.ShowDialog();
+            Delay.Dispose();
 
             if (Progress.me.delay)
                 Close();

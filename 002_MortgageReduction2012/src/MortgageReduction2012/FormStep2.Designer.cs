@@ -29,6 +29,7 @@ namespace MortgageReduction2012
 		{
 			FormQueryDays2 queryDays = new FormQueryDays2();
 			queryDays.ShowDialog();
+			queryDays.Dispose();
 			if (Progress.me.delay) Close();
 		}
 

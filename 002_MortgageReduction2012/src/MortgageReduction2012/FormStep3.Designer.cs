@@ -31,6 +31,7 @@ namespace MortgageReduction2012
 		{
 			FormQueryDays2 queryDays = new FormQueryDays2();
 			queryDays.ShowDialog();
+			queryDays.Dispose();
 			if (Progress.me.delay) Close();
 		}
 

@@ -100,6 +100,8 @@ namespace eComponents
                 g.DrawImage(ActiveImage, rb);
 
                 e.Graphics.DrawImage(bmp, 0, 0);
+                g.Dispose();
+                bmp.Dispose();
             }
             else
             {

@@ -26,11 +26,13 @@ namespace eComponents
             {
                 e.DrawBackground();
 
+                SolidBrush brush = new SolidBrush(this.ForeColor);
                 e.Graphics.DrawString(this.Items[e.Index].ToString(),
                     e.Font,
-                    new SolidBrush(this.ForeColor),
+                    brush,
                     new PointF(e.Bounds.X,e.Bounds.Y)
                 );
+                brush.Dispose();
             }
             base.OnDrawItem(e);
         }
@@ -39,7 +41,9 @@ namespace eComponents
         {
             // Fills the clip area with BackColor first, because UserPaint leaves nothing erased.
             Region r = new Region(e.ClipRectangle);
-            e.Graphics.FillRegion(new SolidBrush(this.BackColor), r);
+            SolidBrush brush = new SolidBrush(this.BackColor);
+            e.Graphics.FillRegion(brush, r);
+            brush.Dispose();
 
             if (Items.Count > 0)
             {
@@ -70,6 +74,7 @@ namespace eComponents
                     }
                 }
             }
+            r.Dispose();
             base.OnPaint(e);
         }
     }

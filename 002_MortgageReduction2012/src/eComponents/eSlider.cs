@@ -45,7 +45,7 @@ namespace eComponents
                 d1 = control1.Top - Top;
                 bounds1 = Control1.Bounds;
             }
-            restoreposition = Top - d0;
+            restoreposition = Top;
 
             initialized = true;
         }
@@ -102,6 +102,7 @@ namespace eComponents
 
         protected void ToggleClose()
         {
+            if (Control0 == null || Control1 == null) return;
             if (closed)
             {
                 closed = false;
