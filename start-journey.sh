@@ -4,4 +4,4 @@ set -euo pipefail
 cd "$(dirname "$0")"
 ./setup.sh
 mkdir -p "$HOME/Mortgage Reduction Files/JourneyComplete"
-exec ./with-display.sh mono 002_MortgageReduction2012/src/bin/Debug/net48/MortgageReduction2012.exe
+exec ./with-display.sh mono MortgageReduction2012/src/bin/Debug/net48/MortgageReduction2012.exe
