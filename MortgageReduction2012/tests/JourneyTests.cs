@@ -158,7 +158,7 @@ namespace MortgageReduction2012.Tests
 
                 FormStep3 step3 = Shown<FormStep3>();
                 Assert.Contains("Perseverance", Quote());
-                foreach (string rep in new[] { "bNiceRep", "eBoredRep", "eButton4" })
+                foreach (string rep in new[] { "bNiceRep", "eBoredRep", "eDifficultRep" })
                 {
                     Ui.Click(step3, rep);
                     Assert.True(FormAudioPlayer.me.Visible);

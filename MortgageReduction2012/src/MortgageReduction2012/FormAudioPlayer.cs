@@ -67,10 +67,7 @@ namespace MortgageReduction2012
 
                 Parse p = new Parse();
 
-                string name = "";
-                name = p.ParseFileName(s);
-
-                me.lName.Text = name;
+                me.lName.Text = p.ParseFileName(s);
 
                 me.Show();
             }

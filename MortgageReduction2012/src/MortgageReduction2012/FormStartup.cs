@@ -60,7 +60,7 @@ namespace MortgageReduction2012
             this.bStart.Size = new System.Drawing.Size(70, 35);
             this.bStart.TabIndex = 0;
             this.bStart.UseVisualStyleBackColor = true;
-            this.bStart.Click += new System.EventHandler(this.bStart_Click_1);
+            this.bStart.Click += new System.EventHandler(this.bStart_Click);
             // 
             // FormStartup
             // 
@@ -100,7 +100,7 @@ namespace MortgageReduction2012
             
             InitializeComponent();
             SysTrayApp();
-            FormStatus s = new FormStatus();
+            new FormStatus();
            
             // Outside a startup launch, only windows up to Step3 are reopened at once. The timer
             // is set to 100 ms so the first tick, which hides this form, comes almost immediately.
@@ -208,7 +208,7 @@ namespace MortgageReduction2012
             Progress.me.quote++;
             // Keeps the counter in the range 0..15.
             Progress.me.quote = Progress.me.quote % 16;
-            FormQuote f = new FormQuote("Inspirational quote: " + quote);
+            new FormQuote("Inspirational quote: " + quote);
 
         }
 
@@ -396,7 +396,7 @@ namespace MortgageReduction2012
             }
         }
 
-        private void bStart_Click_1(object sender, EventArgs e)
+        private void bStart_Click(object sender, EventArgs e)
         {
             this.Hide();
             // Clearing startup before ShowWindow means the opened window is handled as a normal

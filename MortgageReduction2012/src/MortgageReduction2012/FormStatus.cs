@@ -54,8 +54,7 @@ namespace MortgageReduction2012
         {
             if (Progress.me.started)
             {
-                // 10,000,000 ticks per second times 86,400 seconds gives one day.
-                TimeSpan d=new TimeSpan(1*10000000L*60L*60L*24L);
+                TimeSpan d=new TimeSpan(TimeSpan.TicksPerDay);
                 Progress.me.TimeStart=Progress.me.TimeStart.Subtract(d);
                 if (Progress.me.delay) Progress.me.TimeDelayStart=Progress.me.TimeDelayStart.Subtract(d);
             }

@@ -11,7 +11,7 @@ namespace MortgageReduction2012
         eComponents.eButton bDelay;
 		eComponents.eButton bNiceRep;
 		eComponents.eButton eBoredRep;
-		eComponents.eButton eButton4;
+		eComponents.eButton eDifficultRep;
 
 		private IContainer components = null;
 
@@ -21,7 +21,7 @@ namespace MortgageReduction2012
 			Show();
 		}
 
-		private void eButton1_Click(object sender, EventArgs e)
+		private void bOK_Click(object sender, EventArgs e)
 		{
 			Close();
 			Progress.me.Advance();
@@ -45,7 +45,7 @@ namespace MortgageReduction2012
 			FormAudioPlayer.me.PlaySound(Application.StartupPath + "\\MP3s\\BoredRepFinancialInterview.mp3");
 		}
 
-		private void eButton4_Click(object sender, EventArgs e)
+		private void eDifficultRep_Click(object sender, EventArgs e)
 		{
 			FormAudioPlayer.me.PlaySound(Application.StartupPath + "\\MP3s\\DifficultRepFinancialInterview.mp3");
 		}
@@ -74,7 +74,7 @@ namespace MortgageReduction2012
             this.bDelay = new eComponents.eButton();
             this.bOK = new eComponents.eButton();
             this.eBoredRep = new eComponents.eButton();
-            this.eButton4 = new eComponents.eButton();
+            this.eDifficultRep = new eComponents.eButton();
             this.SuspendLayout();
             // 
             // bNiceRep
@@ -117,7 +117,7 @@ namespace MortgageReduction2012
             this.bOK.Size = new System.Drawing.Size(41, 41);
             this.bOK.TabIndex = 0;
             this.bOK.Text = "bNext";
-            this.bOK.Click += new System.EventHandler(this.eButton1_Click);
+            this.bOK.Click += new System.EventHandler(this.bOK_Click);
             // 
             // eBoredRep
             // 
@@ -133,26 +133,26 @@ namespace MortgageReduction2012
             this.eBoredRep.Text = "bNext";
             this.eBoredRep.Click += new System.EventHandler(this.eBoredRep_Click);
             // 
-            // eButton4
+            // eDifficultRep
             // 
-            this.eButton4.BackColor = System.Drawing.Color.Transparent;
-            this.eButton4.DefaultImage = MortgageReduction2012.Properties.Resources.Difficult_Rep_Static;
-            this.eButton4.DisabledImage = null;
-            this.eButton4.HoveringImage = MortgageReduction2012.Properties.Resources.Difficult_Rep_Over;
-            this.eButton4.Location = new System.Drawing.Point(39, 458);
-            this.eButton4.Name = "eButton4";
-            this.eButton4.PressedImage = MortgageReduction2012.Properties.Resources.Difficult_Rep_Down;
-            this.eButton4.Size = new System.Drawing.Size(129, 48);
-            this.eButton4.TabIndex = 4;
-            this.eButton4.Text = "bNext";
-            this.eButton4.Click += new System.EventHandler(this.eButton4_Click);
+            this.eDifficultRep.BackColor = System.Drawing.Color.Transparent;
+            this.eDifficultRep.DefaultImage = MortgageReduction2012.Properties.Resources.Difficult_Rep_Static;
+            this.eDifficultRep.DisabledImage = null;
+            this.eDifficultRep.HoveringImage = MortgageReduction2012.Properties.Resources.Difficult_Rep_Over;
+            this.eDifficultRep.Location = new System.Drawing.Point(39, 458);
+            this.eDifficultRep.Name = "eDifficultRep";
+            this.eDifficultRep.PressedImage = MortgageReduction2012.Properties.Resources.Difficult_Rep_Down;
+            this.eDifficultRep.Size = new System.Drawing.Size(129, 48);
+            this.eDifficultRep.TabIndex = 4;
+            this.eDifficultRep.Text = "bNext";
+            this.eDifficultRep.Click += new System.EventHandler(this.eDifficultRep_Click);
             // 
             // FormStep3
             // 
             this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None;
             this.BackgroundImage = global::MortgageReduction2012.Properties.Resources.Step_3_BG;
             this.ClientSize = new System.Drawing.Size(679, 544);
-            this.Controls.Add(this.eButton4);
+            this.Controls.Add(this.eDifficultRep);
             this.Controls.Add(this.eBoredRep);
             this.Controls.Add(this.bNiceRep);
             this.Controls.Add(this.bDelay);

@@ -174,7 +174,7 @@ namespace MortgageReduction2012
 			TextReader textReader = null;
 			try
 			{
-				XmlSerializer serializer = new XmlSerializer(new Progress().GetType());
+				XmlSerializer serializer = new XmlSerializer(typeof(Progress));
 				textReader = new StreamReader(path);
 				Progress progress = (Progress)serializer.Deserialize(textReader);
 				textReader.Close();

@@ -64,10 +64,10 @@ namespace eComponents
 
             // Scales the bounds into background-image pixels. For example, a 1358-pixel-wide image
             // on a 679-pixel-wide parent maps X 100 to 200.
-            left = ((float)Bounds.X*(float)imageSize.Width/(float)parentBounds.Width);
-            right = ((float)(Bounds.X+Bounds.Width)*(float)imageSize.Width/(float)parentBounds.Width);
-            top = ((float)Bounds.Y*(float)imageSize.Height/(float)parentBounds.Height);
-            bottom = ((float)(Bounds.Y+Bounds.Height)*(float)imageSize.Height/(float)parentBounds.Height);
+            left = (float)Bounds.X*imageSize.Width/parentBounds.Width;
+            right = (float)(Bounds.X+Bounds.Width)*imageSize.Width/parentBounds.Width;
+            top = (float)Bounds.Y*imageSize.Height/parentBounds.Height;
+            bottom = (float)(Bounds.Y+Bounds.Height)*imageSize.Height/parentBounds.Height;
             return new RectangleF(left,top,right-left,bottom-top);
         }
 
