@@ -8,4 +8,4 @@ if ! dpkg -s "${packages[@]}" >/dev/null 2>&1; then
   apt-get update
   DEBIAN_FRONTEND=noninteractive apt-get install -y --no-install-recommends "${packages[@]}"
 fi
-dotnet build -nologo -v q 001_MortgageReduction/tests/MortgageReduction.Tests.vbproj
+dotnet build -nologo -v q MortgageReduction/tests/MortgageReduction.Tests.vbproj

@@ -7,4 +7,4 @@ cd "$(dirname "$0")"
 python3 stubs/licence-server/licence_server.py 14330 &
 server=$!
 trap 'kill $server 2>/dev/null' EXIT
-./with-display.sh mono 001_MortgageReduction/src/bin/Debug/net48/MortgageReduction.exe
+./with-display.sh mono MortgageReduction/src/bin/Debug/net48/MortgageReduction.exe

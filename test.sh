@@ -14,7 +14,7 @@ python3 stubs/licence-server/licence_server.py 14330 &
 server=$!
 trap 'kill $server 2>/dev/null' EXIT
 for tests in MortgageReduction2012/tests/bin/Debug/net48/MortgageReduction2012.Tests.dll \
-             001_MortgageReduction/tests/bin/Debug/net48/MortgageReduction.Tests.dll; do
+             MortgageReduction/tests/bin/Debug/net48/MortgageReduction.Tests.dll; do
   log=$(mktemp) bin=$(dirname "$tests")
   # The runner runs from beside the tests with their config, so the programs read their settings.
   cp "$runner"/* "$bin"/ && cp "$tests.config" "$bin/xunit.console.exe.config"
