@@ -5,14 +5,14 @@
 Public NotInheritable Class Instance
     '-------------------------------------------------
     ' Hardship Test
-    Public Shared IntegerA As Double
-    Public Shared a As String = ""
+    Public Shared PreviousValue As Double
+    Public Shared CurrentPage As String = ""
     Public Shared CarLocation As String = ""
     Public Shared HardshipPage As String = "Opening" ' Hardship page that we are currently on.
-    Public Shared BooleanCheck As Boolean = False 'Checks if the user went through every page
+    Public Shared Exiting As Boolean = False 'Set when the wizard closes itself: no exit prompt, and Load stops.
 
     ' Journey check
-    Public Shared JourneyCheck As String = ""    'Use to differentiate the properties based on table.
+    Public Shared JourneyCheck As String = ""    'The Journey dialog's choice: "Journey" or "Mortgage"; empty until one is made.
     Public Shared Startup As Boolean = False
     Public Shared load As Boolean = False
     '----------------------------------------------------

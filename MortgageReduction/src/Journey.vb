@@ -15,7 +15,7 @@ Public Class Journey
     
     Private Sub Exitbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Exitbtn.Click
 
-        Instance.BooleanCheck = True
+        Instance.Exiting = True
 
         Me.Close()
 
@@ -32,7 +32,7 @@ Public Class Journey
             ' content opens it.
             If fileReader = "Running" Then
 
-                Instance.BooleanCheck = True
+                Instance.Exiting = True
                 MsgBox("This application occurs to already be running.", , "Already Running!")
                 Application.Exit()
 
@@ -43,7 +43,7 @@ Public Class Journey
                 ' the application.
                 Instance.JourneyCheck = "Journey"
                 Me.Close()
-                Instance.BooleanCheck = True
+                Instance.Exiting = True
             End If
 
         Else

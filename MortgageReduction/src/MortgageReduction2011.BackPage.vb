@@ -76,13 +76,13 @@ Partial Public Class MortgageReduction2011
 
     End Sub
     ''' <summary>
-    ''' Instance.a holds the name of the page currently shown. Each case brings forward the page
-    ''' before it and writes that page's name into Instance.a, so the next Back continues from
+    ''' Instance.CurrentPage holds the name of the page currently shown. Each case brings forward the page
+    ''' before it and writes that page's name into Instance.CurrentPage, so the next Back continues from
     ''' there. The case labels, including "Page3.5", "Page4.5", "Page12.5" and "Page13.5", must
-    ''' match the names stored in Instance.a exactly, or Back does nothing.
+    ''' match the names stored in Instance.CurrentPage exactly, or Back does nothing.
     ''' </summary>
     Private Sub BackPageHandler()
-        Select Case Instance.a
+        Select Case Instance.CurrentPage
             Case "Page1"
                 Panel1.Visible = True
                 Panel2.Visible = False
@@ -93,12 +93,12 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.stretchToFit = True
                 ' Leaving Page1 returns to the opening panel, and the empty state name means no
                 ' page case matches after that.
-                Instance.a = ""
+                Instance.CurrentPage = ""
                 CarBackward()
             Case "Page2"
                 Page1.BringToFront()
                 PersonalBtn.BackgroundImage = My.Resources.GUI_108
-                Instance.a = "Page1"
+                Instance.CurrentPage = "Page1"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim FirstPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\2FirstPage.wmv")
@@ -107,7 +107,7 @@ Partial Public Class MortgageReduction2011
                 CarBackward()
             Case "BankruptPage"
                 Page2.BringToFront()
-                Instance.a = "Page2"
+                Instance.CurrentPage = "Page2"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim SecondPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\3SecondPageFirstQuestionaire.wmv")
@@ -119,10 +119,10 @@ Partial Public Class MortgageReduction2011
                 ' back skips it otherwise.
                 If CurrentUser.User.Bankruptcy Then
                     BankruptPage.BringToFront()
-                    Instance.a = "BankruptPage"
+                    Instance.CurrentPage = "BankruptPage"
                 Else
                     Page2.BringToFront()
-                    Instance.a = "Page2"
+                    Instance.CurrentPage = "Page2"
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
                     Dim SecondPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\3SecondPageFirstQuestionaire.wmv")
@@ -133,25 +133,25 @@ Partial Public Class MortgageReduction2011
 
             Case "QuestionaireContinued2"
                 QuestionaireContinued.BringToFront()
-                Instance.a = "QuestionaireContinued"
+                Instance.CurrentPage = "QuestionaireContinued"
                 CarBackward()
             Case "QuestionaireContinued3"
 
                 QuestionaireContinued2.BringToFront()
-                Instance.a = "QuestionaireContinued2"
+                Instance.CurrentPage = "QuestionaireContinued2"
                 CarBackward()
             Case "QuestionaireContinued4"
                 QuestionaireContinued3.BringToFront()
-                Instance.a = "QuestionaireContinued3"
+                Instance.CurrentPage = "QuestionaireContinued3"
                 CarBackward()
             Case "QuestionaireContinued5"
                 QuestionaireContinued4.BringToFront()
-                Instance.a = "QuestionaireContinued4"
+                Instance.CurrentPage = "QuestionaireContinued4"
                 CarBackward()
             Case "Page3"
 
                 QuestionaireContinued5.BringToFront()
-                Instance.a = "QuestionaireContinued5"
+                Instance.CurrentPage = "QuestionaireContinued5"
                 PropertyBtn.BackgroundImage = My.Resources.GUI_102
                 PersonalBtn.BackgroundImage = My.Resources.GUI_108
                 ' Pages without a guide clip hide the player and load an empty media item, so the
@@ -165,7 +165,7 @@ Partial Public Class MortgageReduction2011
 
             Case "Page3.5"
                 Page3.BringToFront()
-                Instance.a = "Page3"
+                Instance.CurrentPage = "Page3"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim ThirdPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\4BorrowerInformation.wmv")
@@ -177,7 +177,7 @@ Partial Public Class MortgageReduction2011
                 ' CoPage3 is shown only when there is a co-borrower. Without one, Back goes
                 ' straight to Page3.
                 If CurrentUser.User.CoBorrower = True Then
-                    Instance.a = "Page3.5"
+                    Instance.CurrentPage = "Page3.5"
                     CoPage3.BringToFront()
                     TvBox1.Visible = False
                     AxWindowsMediaPlayer1.Visible = False
@@ -185,7 +185,7 @@ Partial Public Class MortgageReduction2011
                     AxWindowsMediaPlayer1.currentMedia = ThirdPageClip
                     AxWindowsMediaPlayer1.stretchToFit = True
                 Else
-                    Instance.a = "Page3"
+                    Instance.CurrentPage = "Page3"
                     Page3.BringToFront()
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
@@ -200,7 +200,7 @@ Partial Public Class MortgageReduction2011
 
             Case "Page4.5"
                 Page4.BringToFront()
-                Instance.a = "Page4"
+                Instance.CurrentPage = "Page4"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim FourthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\5BorrowerIncome.wmv")
@@ -212,10 +212,10 @@ Partial Public Class MortgageReduction2011
                 ' Same co-borrower rule for CoPage4 between Page4 and Page5.
                 If CurrentUser.User.CoBorrower = True Then
                     CoPage4.BringToFront()
-                    Instance.a = "Page4.5"
+                    Instance.CurrentPage = "Page4.5"
                 Else
                     Page4.BringToFront()
-                    Instance.a = "Page4"
+                    Instance.CurrentPage = "Page4"
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
                     Dim FourthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\5BorrowerIncome.wmv")
@@ -226,7 +226,7 @@ Partial Public Class MortgageReduction2011
             Case "Page6"
 
                 Page5.BringToFront()
-                Instance.a = "Page5"
+                Instance.CurrentPage = "Page5"
                 TvBox1.Visible = False
                 AxWindowsMediaPlayer1.Visible = False
                 Dim FifthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia("")
@@ -235,7 +235,7 @@ Partial Public Class MortgageReduction2011
                 CarBackward()
             Case "Page7"
                 Page6.BringToFront()
-                Instance.a = "Page6"
+                Instance.CurrentPage = "Page6"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim FifthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\6MonthlyMortgage.wmv")
@@ -245,7 +245,7 @@ Partial Public Class MortgageReduction2011
             Case "Page8"
 
                 Page7.BringToFront()
-                Instance.a = "Page7"
+                Instance.CurrentPage = "Page7"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim FifthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\7AdditionalMonthlyExpendatures.wmv")
@@ -255,7 +255,7 @@ Partial Public Class MortgageReduction2011
             Case "Page9"
 
                 Page8.BringToFront()
-                Instance.a = "Page8"
+                Instance.CurrentPage = "Page8"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim FifthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\8Utilities.wmv")
@@ -264,7 +264,7 @@ Partial Public Class MortgageReduction2011
                 CarBackward()
             Case "Page10"
                 Page9.BringToFront()
-                Instance.a = "Page9"
+                Instance.CurrentPage = "Page9"
                 ResultsBtn.BackgroundImage = My.Resources.GUI_104
                 MonthlyBtn.BackgroundImage = My.Resources.GUI_110
                 TvBox1.Visible = False
@@ -275,7 +275,7 @@ Partial Public Class MortgageReduction2011
                 CarBackward()
             Case "Page11"
                 WindowsPlayer.Close()
-                Instance.a = "Page10"
+                Instance.CurrentPage = "Page10"
                 Page11.Visible = False
                 BackFillFields()
                 ' The housing cost passed to LoanModCalc is mortgage plus homeowners insurance
@@ -313,7 +313,7 @@ Partial Public Class MortgageReduction2011
 
                 CarBackward()
             Case "Page12"
-                Instance.a = "Page11"
+                Instance.CurrentPage = "Page11"
                 Page11.Visible = True
                 Page11.BringToFront()
                 TvBox1.Visible = False
@@ -325,7 +325,7 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarBackward()
             Case "Page12.5"
-                Instance.a = "Page12"
+                Instance.CurrentPage = "Page12"
                 Page12.BringToFront()
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
@@ -338,7 +338,7 @@ Partial Public Class MortgageReduction2011
                 tiptxt1.Visible = False
                 tiptxt1.Text = ""
             Case "Page13"
-                Instance.a = "Page12.5"
+                Instance.CurrentPage = "Page12.5"
                 Page13.Visible = False
                 Page12p5.BringToFront()
                 TipBox1.Visible = True
@@ -362,7 +362,7 @@ Partial Public Class MortgageReduction2011
                 ' Page13 is used for two states. With a hardship it is "Page13.5" and its tip text
                 ' is rebuilt. Otherwise it is "Page13".
                 If HardshipYes.Checked Then
-                    Instance.a = "Page13.5"
+                    Instance.CurrentPage = "Page13.5"
 
                     HardshipTipBox.Text = "Explain how a loan modification will help you " & vbCrLf & vbCrLf & "Here you just can put however you feel a modification would help you. " & vbCrLf & vbCrLf & "Example: " & vbCrLf & _
                                         "A modification would help us to have income to be able to pay all our other bills. Also, it will give us the ability to keep our home and make the new payments on time."
@@ -375,7 +375,7 @@ Partial Public Class MortgageReduction2011
                     ' Runs after the tip text is replaced, so its count reflects the new content.
                     Charcounter()
                 Else
-                    Instance.a = "Page13"
+                    Instance.CurrentPage = "Page13"
                 End If
                 Page13.Visible = True
                 Page13.BringToFront()
@@ -390,7 +390,7 @@ Partial Public Class MortgageReduction2011
                 KeyCheck.Visible = False
             Case "Page15"
 
-                Instance.a = "Page14"
+                Instance.CurrentPage = "Page14"
                 KeyCheck.Visible = False
                 NextBtn.Enabled = True
                 Page13.Visible = False

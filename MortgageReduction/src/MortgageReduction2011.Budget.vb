@@ -275,16 +275,16 @@ Partial Public Class MortgageReduction2011
     ''' not numeric.
     ''' </summary>
     Private Sub Gasolinetxt_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gasolinetxt.Enter
-        Instance.IntegerA = Gasolinetxt.Text
+        Instance.PreviousValue = Gasolinetxt.Text
     End Sub
 
     Private Sub Gasolinetxt_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gasolinetxt.Leave
         ' A non-numeric entry reverts to the value saved on Enter instead of reaching the sums.
-        ' Instance.IntegerA is shared by every field, and each field's Enter overwrites it.
+        ' Instance.PreviousValue is shared by every field, and each field's Enter overwrites it.
         If IsNumeric(Gasolinetxt.Text) = True Then
             Gasolinetxt.Text = FormatCurrency(Gasolinetxt.Text)
         Else
-            Gasolinetxt.Text = FormatCurrency(Instance.IntegerA)
+            Gasolinetxt.Text = FormatCurrency(Instance.PreviousValue)
         End If
     End Sub
 
@@ -294,26 +294,26 @@ Partial Public Class MortgageReduction2011
     End Sub
 
     Private Sub Electricitytxt_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Electricitytxt.Enter
-        Instance.IntegerA = Electricitytxt.Text
+        Instance.PreviousValue = Electricitytxt.Text
     End Sub
 
     Private Sub Electricitytxt_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Electricitytxt.Leave
         If IsNumeric(Electricitytxt.Text) = True Then
             Electricitytxt.Text = FormatCurrency(Electricitytxt.Text)
         Else
-            Electricitytxt.Text = FormatCurrency(Instance.IntegerA)
+            Electricitytxt.Text = FormatCurrency(Instance.PreviousValue)
         End If
     End Sub
 
     Private Sub WaterSewagetxt_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WaterSewagetxt.Enter
-        Instance.IntegerA = WaterSewagetxt.Text
+        Instance.PreviousValue = WaterSewagetxt.Text
     End Sub
 
     Private Sub WaterSewagetxt_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WaterSewagetxt.Leave
         If IsNumeric(WaterSewagetxt.Text) = True Then
             WaterSewagetxt.Text = FormatCurrency(WaterSewagetxt.Text)
         Else
-            WaterSewagetxt.Text = FormatCurrency(Instance.IntegerA)
+            WaterSewagetxt.Text = FormatCurrency(Instance.PreviousValue)
         End If
     End Sub
 End Class

@@ -16,10 +16,10 @@ Partial Public Class MortgageReduction2011
                 ' 12.35 is stored.
                 WaterFinaltxt.Text = FormatCurrency(WaterFinaltxt.Text)
             Else
-                ' Empty or non-numeric text fails IsNumeric, so the box shows Instance.IntegerA
+                ' Empty or non-numeric text fails IsNumeric, so the box shows Instance.PreviousValue
                 ' instead and that value is saved. The income Enter handler is what sets
-                ' Instance.IntegerA.
-                WaterFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                ' Instance.PreviousValue.
+                WaterFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             ' Only some expense branches hide the tip picture and its text: water, medications,
             ' bundle, auto payment, life and health insurance, groceries, electricity, credit and
@@ -33,28 +33,28 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(TelevisionFinaltxt.Text) Then
                 TelevisionFinaltxt.Text = FormatCurrency(TelevisionFinaltxt.Text)
             Else
-                TelevisionFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                TelevisionFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             CurrentUser.User.TVBill = CDbl(TelevisionFinaltxt.Text)
         ElseIf sender.Equals(SecuredDebtsFinaltxt) Then
             If IsNumeric(SecuredDebtsFinaltxt.Text) Then
                 SecuredDebtsFinaltxt.Text = FormatCurrency(SecuredDebtsFinaltxt.Text)
             Else
-                SecuredDebtsFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                SecuredDebtsFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             CurrentUser.User.SecuredDebts = CDbl(SecuredDebtsFinaltxt.Text)
         ElseIf sender.Equals(NaturalGasFinaltxt) Then
             If IsNumeric(NaturalGasFinaltxt.Text) Then
                 NaturalGasFinaltxt.Text = FormatCurrency(NaturalGasFinaltxt.Text)
             Else
-                NaturalGasFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                NaturalGasFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             CurrentUser.User.NaturalGasBill = CDbl(NaturalGasFinaltxt.Text)
         ElseIf sender.Equals(MedicationsFinaltxt) Then
             If IsNumeric(MedicationsFinaltxt.Text) Then
                 MedicationsFinaltxt.Text = FormatCurrency(MedicationsFinaltxt.Text)
             Else
-                MedicationsFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                MedicationsFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             FinancialTipBox.Visible = False
             Tiptxt2.Visible = False
@@ -63,7 +63,7 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(BundleFinaltxt.Text) Then
                 BundleFinaltxt.Text = FormatCurrency(BundleFinaltxt.Text)
             Else
-                BundleFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                BundleFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             FinancialTipBox.Visible = False
             Tiptxt2.Visible = False
@@ -72,7 +72,7 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(AutoPaymentFinaltxt.Text) Then
                 AutoPaymentFinaltxt.Text = FormatCurrency(AutoPaymentFinaltxt.Text)
             Else
-                AutoPaymentFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                AutoPaymentFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             FinancialTipBox.Visible = False
             Tiptxt2.Visible = False
@@ -81,7 +81,7 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(LifeInsuranceFinaltxt.Text) Then
                 LifeInsuranceFinaltxt.Text = FormatCurrency(LifeInsuranceFinaltxt.Text)
             Else
-                LifeInsuranceFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                LifeInsuranceFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             FinancialTipBox.Visible = False
             Tiptxt2.Visible = False
@@ -90,14 +90,14 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(InternetFinaltxt.Text) Then
                 InternetFinaltxt.Text = FormatCurrency(InternetFinaltxt.Text)
             Else
-                InternetFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                InternetFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             CurrentUser.User.InternetBill = CDbl(InternetFinaltxt.Text)
         ElseIf sender.Equals(HomePhoneFinaltxt) Then
             If IsNumeric(HomePhoneFinaltxt.Text) Then
                 HomePhoneFinaltxt.Text = FormatCurrency(HomePhoneFinaltxt.Text)
             Else
-                HomePhoneFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                HomePhoneFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             CurrentUser.User.PhoneBill = CDbl(HomePhoneFinaltxt.Text)
 
@@ -105,7 +105,7 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(HealthInsuranceFinaltxt.Text) Then
                 HealthInsuranceFinaltxt.Text = FormatCurrency(HealthInsuranceFinaltxt.Text)
             Else
-                HealthInsuranceFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                HealthInsuranceFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             FinancialTipBox.Visible = False
             Tiptxt2.Visible = False
@@ -114,7 +114,7 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(GroceryFinaltxt.Text) Then
                 GroceryFinaltxt.Text = FormatCurrency(GroceryFinaltxt.Text)
             Else
-                GroceryFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                GroceryFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             FinancialTipBox.Visible = False
             Tiptxt2.Visible = False
@@ -123,14 +123,14 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(GasolineFinaltxt.Text) Then
                 GasolineFinaltxt.Text = FormatCurrency(GasolineFinaltxt.Text)
             Else
-                GasolineFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                GasolineFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             CurrentUser.User.GasolineBill = CDbl(GasolineFinaltxt.Text)
         ElseIf sender.Equals(ElectricityFinaltxt) Then
             If IsNumeric(ElectricityFinaltxt.Text) Then
                 ElectricityFinaltxt.Text = FormatCurrency(ElectricityFinaltxt.Text)
             Else
-                ElectricityFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                ElectricityFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             FinancialTipBox.Visible = False
             Tiptxt2.Visible = False
@@ -139,7 +139,7 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(CreditFinaltxt.Text) Then
                 CreditFinaltxt.Text = FormatCurrency(CreditFinaltxt.Text)
             Else
-                CreditFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                CreditFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             FinancialTipBox.Visible = False
             Tiptxt2.Visible = False
@@ -148,14 +148,14 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(ChildCareFinaltxt.Text) Then
                 ChildCareFinaltxt.Text = FormatCurrency(ChildCareFinaltxt.Text)
             Else
-                ChildCareFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                ChildCareFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             CurrentUser.User.ChildCare = CDbl(ChildCareFinaltxt.Text)
         ElseIf sender.Equals(CellPhoneFinaltxt) Then
             If IsNumeric(CellPhoneFinaltxt.Text) Then
                 CellPhoneFinaltxt.Text = FormatCurrency(CellPhoneFinaltxt.Text)
             Else
-                CellPhoneFinaltxt.Text = FormatCurrency(Instance.IntegerA)
+                CellPhoneFinaltxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             FinancialTipBox.Visible = False
             Tiptxt2.Visible = False
@@ -167,34 +167,34 @@ Partial Public Class MortgageReduction2011
     End Sub
     ''' <summary>
     ''' Shared Enter handler for the 11 income boxes. It keeps the value shown on entry in
-    ''' Instance.IntegerA, which is the same value the expense Leave handler falls back to. Nothing
+    ''' Instance.PreviousValue, which is the same value the expense Leave handler falls back to. Nothing
     ''' in this handler writes the income back to the profile.
     ''' </summary>
     Private Sub SocialIncomeFinaltxt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles RentsReceivedtxt.Enter, SocialIncomeFinaltxt.Enter, GrossIncomeFinaltxt.Enter, OtherFinaltxt.Enter, CommissionFinaltxt.Enter, ChildSupportFinaltxt.Enter, WelfareIncomeFinaltxt.Enter, UnemploymentIncomeFinaltxt.Enter, RentalIncomeFinaltxt.Enter, RetirementIncomeFinaltxt.Enter, NetIncomeFinaltxt.Enter
         If sender.Equals(WelfareIncomeFinaltxt) Then
             ' CDbl needs text it can read as a number, such as "$1,200.00". An empty box or any
-            ' other text raises InvalidCastException before Instance.IntegerA changes.
-            Instance.IntegerA = CDbl(WelfareIncomeFinaltxt.Text)
+            ' other text raises InvalidCastException before Instance.PreviousValue changes.
+            Instance.PreviousValue = CDbl(WelfareIncomeFinaltxt.Text)
         ElseIf sender.Equals(UnemploymentIncomeFinaltxt) Then
-            Instance.IntegerA = CDbl(UnemploymentIncomeFinaltxt.Text)
+            Instance.PreviousValue = CDbl(UnemploymentIncomeFinaltxt.Text)
         ElseIf sender.Equals(SocialIncomeFinaltxt) Then
-            Instance.IntegerA = CDbl(SocialIncomeFinaltxt.Text)
+            Instance.PreviousValue = CDbl(SocialIncomeFinaltxt.Text)
         ElseIf sender.Equals(RentalIncomeFinaltxt) Then
-            Instance.IntegerA = CDbl(RentalIncomeFinaltxt.Text)
+            Instance.PreviousValue = CDbl(RentalIncomeFinaltxt.Text)
         ElseIf sender.Equals(RetirementIncomeFinaltxt) Then
-            Instance.IntegerA = CDbl(RetirementIncomeFinaltxt.Text)
+            Instance.PreviousValue = CDbl(RetirementIncomeFinaltxt.Text)
         ElseIf sender.Equals(RentsReceivedtxt) Then
-            Instance.IntegerA = CDbl(RentsReceivedtxt.Text)
+            Instance.PreviousValue = CDbl(RentsReceivedtxt.Text)
         ElseIf sender.Equals(OtherFinaltxt) Then
-            Instance.IntegerA = CDbl(OtherFinaltxt.Text)
+            Instance.PreviousValue = CDbl(OtherFinaltxt.Text)
         ElseIf sender.Equals(NetIncomeFinaltxt) Then
-            Instance.IntegerA = CDbl(NetIncomeFinaltxt.Text)
+            Instance.PreviousValue = CDbl(NetIncomeFinaltxt.Text)
         ElseIf sender.Equals(GrossIncomeFinaltxt) Then
-            Instance.IntegerA = CDbl(GrossIncomeFinaltxt.Text)
+            Instance.PreviousValue = CDbl(GrossIncomeFinaltxt.Text)
         ElseIf sender.Equals(CommissionFinaltxt) Then
-            Instance.IntegerA = CDbl(CommissionFinaltxt.Text)
+            Instance.PreviousValue = CDbl(CommissionFinaltxt.Text)
         ElseIf sender.Equals(ChildSupportFinaltxt) Then
-            Instance.IntegerA = CDbl(ChildSupportFinaltxt.Text)
+            Instance.PreviousValue = CDbl(ChildSupportFinaltxt.Text)
         End If
     End Sub
 #End Region

@@ -10,7 +10,7 @@ Partial Public Class MortgageReduction2011
     ''' </summary>
     Private Sub SocialIncomeFinaltxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles WelfareIncomeFinaltxt.Leave, UnemploymentIncomeFinaltxt.Leave, NetIncomeFinaltxt.Leave, GrossIncomeFinaltxt.Leave, SocialIncomeFinaltxt.Leave, RetirementIncomeFinaltxt.Leave, RentalIncomeFinaltxt.Leave, OtherFinaltxt.Leave, CommissionFinaltxt.Leave, ChildSupportFinaltxt.Leave
         ' Any text that IsNumeric accepts is kept and reformatted. Anything else, including an
-        ' empty box, is replaced by the value held in IntegerA, so clearing a field brings back
+        ' empty box, is replaced by the value held in PreviousValue, so clearing a field brings back
         ' that value rather than zero.
         If sender.Equals(WelfareIncomeFinaltxt) Then
             If IsNumeric(WelfareIncomeFinaltxt.Text) Then
@@ -19,7 +19,7 @@ Partial Public Class MortgageReduction2011
                 ' again reformats it without changing the amount.
                 WelfareIncomeFinaltxt.Text = FormatCurrency(WelfareIncomeFinaltxt.Text)
             Else
-                WelfareIncomeFinaltxt.Text = FormatCurrency((IntegerA))
+                WelfareIncomeFinaltxt.Text = FormatCurrency((PreviousValue))
             End If
             ' User receives the formatted string, currency symbol included, not a number. The
             ' property names differ from the box names, as here, where the welfare box fills
@@ -29,21 +29,21 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(UnemploymentIncomeFinaltxt.Text) Then
                 UnemploymentIncomeFinaltxt.Text = FormatCurrency(UnemploymentIncomeFinaltxt.Text)
             Else
-                UnemploymentIncomeFinaltxt.Text = FormatCurrency((IntegerA))
+                UnemploymentIncomeFinaltxt.Text = FormatCurrency((PreviousValue))
             End If
             User.UnemploymentIncome = UnemploymentIncomeFinaltxt.Text
         ElseIf sender.Equals(SocialIncomeFinaltxt) Then
             If IsNumeric(SocialIncomeFinaltxt.Text) Then
                 SocialIncomeFinaltxt.Text = FormatCurrency(SocialIncomeFinaltxt.Text)
             Else
-                SocialIncomeFinaltxt.Text = FormatCurrency((IntegerA))
+                SocialIncomeFinaltxt.Text = FormatCurrency((PreviousValue))
             End If
             User.SocialSecurityIncome = SocialIncomeFinaltxt.Text
         ElseIf sender.Equals(RetirementIncomeFinaltxt) Then
             If IsNumeric(RetirementIncomeFinaltxt.Text) Then
                 RetirementIncomeFinaltxt.Text = FormatCurrency(RetirementIncomeFinaltxt.Text)
             Else
-                RetirementIncomeFinaltxt.Text = FormatCurrency((IntegerA))
+                RetirementIncomeFinaltxt.Text = FormatCurrency((PreviousValue))
             End If
             ' The retirement box feeds OtherAnnuities.
             User.OtherAnnuities = RetirementIncomeFinaltxt.Text
@@ -51,35 +51,35 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(RentalIncomeFinaltxt.Text) Then
                 RentalIncomeFinaltxt.Text = FormatCurrency(RentalIncomeFinaltxt.Text)
             Else
-                RentalIncomeFinaltxt.Text = FormatCurrency((IntegerA))
+                RentalIncomeFinaltxt.Text = FormatCurrency((PreviousValue))
             End If
             User.RentsReceived = RentalIncomeFinaltxt.Text
         ElseIf sender.Equals(OtherFinaltxt) Then
             If IsNumeric(OtherFinaltxt.Text) Then
                 OtherFinaltxt.Text = FormatCurrency(OtherFinaltxt.Text)
             Else
-                OtherFinaltxt.Text = FormatCurrency((IntegerA))
+                OtherFinaltxt.Text = FormatCurrency((PreviousValue))
             End If
             User.OtherIncome = OtherFinaltxt.Text
         ElseIf sender.Equals(NetIncomeFinaltxt) Then
             If IsNumeric(NetIncomeFinaltxt.Text) Then
                 NetIncomeFinaltxt.Text = FormatCurrency(NetIncomeFinaltxt.Text)
             Else
-                NetIncomeFinaltxt.Text = FormatCurrency((IntegerA))
+                NetIncomeFinaltxt.Text = FormatCurrency((PreviousValue))
             End If
             User.NetIncome = NetIncomeFinaltxt.Text
         ElseIf sender.Equals(GrossIncomeFinaltxt) Then
             If IsNumeric(GrossIncomeFinaltxt.Text) Then
                 GrossIncomeFinaltxt.Text = FormatCurrency(GrossIncomeFinaltxt.Text)
             Else
-                GrossIncomeFinaltxt.Text = FormatCurrency((IntegerA))
+                GrossIncomeFinaltxt.Text = FormatCurrency((PreviousValue))
             End If
             User.GrossIncome = GrossIncomeFinaltxt.Text
         ElseIf sender.Equals(CommissionFinaltxt) Then
             If IsNumeric(CommissionFinaltxt.Text) Then
                 CommissionFinaltxt.Text = FormatCurrency(CommissionFinaltxt.Text)
             Else
-                CommissionFinaltxt.Text = FormatCurrency((IntegerA))
+                CommissionFinaltxt.Text = FormatCurrency((PreviousValue))
             End If
             ' The commission box feeds TipsCommissionIncome.
             User.TipsCommissionIncome = CommissionFinaltxt.Text
@@ -87,7 +87,7 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(ChildSupportFinaltxt.Text) Then
                 ChildSupportFinaltxt.Text = FormatCurrency(ChildSupportFinaltxt.Text)
             Else
-                ChildSupportFinaltxt.Text = FormatCurrency((IntegerA))
+                ChildSupportFinaltxt.Text = FormatCurrency((PreviousValue))
             End If
             ' The child support box feeds AlimonyIncome.
             User.AlimonyIncome = ChildSupportFinaltxt.Text
@@ -97,15 +97,15 @@ Partial Public Class MortgageReduction2011
         Me.CashFlow()
     End Sub
     ''' <summary>
-    ''' Saves each co-borrower field's text in IntegerA on entry, so the Leave handler can restore
-    ''' it when the new input is not numeric. IntegerA holds only one value, so it belongs to
+    ''' Saves each co-borrower field's text in PreviousValue on entry, so the Leave handler can restore
+    ''' it when the new input is not numeric. PreviousValue holds only one value, so it belongs to
     ''' whichever field was entered last. Five of the fields also open the tip panel.
     ''' </summary>
     Private Sub CoChildSupport_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles CoWelfare.Enter, CoUnemployment.Enter, CoTipstxt.Enter, CoSocialtxt.Enter, CoRentsReceived.Enter, CoOthertxt.Enter, CoNetIncometxt.Enter, CoInvestmenttxt.Enter, CoGrossIncometxt.Enter, CoChildSupport.Enter
         If sender.Equals(CoWelfare) Then
-            IntegerA = CoWelfare.Text
+            PreviousValue = CoWelfare.Text
         ElseIf sender.Equals(CoUnemployment) Then
-            IntegerA = CoUnemployment.Text
+            PreviousValue = CoUnemployment.Text
             ' Every field that shows TipBox1 and tiptxt1 here hides both again in
             ' CoChildSupport_Leave. A field that gains a tip here needs the matching hide there,
             ' or the panel stays open.
@@ -114,34 +114,34 @@ Partial Public Class MortgageReduction2011
             tiptxt1.Text = "If unemployment is your only source of household income you will not receive a permanent modification from your lender."
             tiptxt1.ScrollBars = RichTextBoxScrollBars.None
         ElseIf sender.Equals(CoTipstxt) Then
-            IntegerA = CoTipstxt.Text
+            PreviousValue = CoTipstxt.Text
         ElseIf sender.Equals(CoSocialtxt) Then
-            IntegerA = CoSocialtxt.Text
+            PreviousValue = CoSocialtxt.Text
             TipBox1.Visible = True
             tiptxt1.Visible = True
             tiptxt1.Text = "You will need to provide your social security awards letter for income verification. You can You can obtain a letter one of two ways. (1) Go to your social security office with your id and request an awards letter. (2) Call and request the rewards letter which will then be mailed to you."
             tiptxt1.ScrollBars = RichTextBoxScrollBars.None
         ElseIf sender.Equals(CoRentsReceived) Then
-            IntegerA = CoRentsReceived.Text
+            PreviousValue = CoRentsReceived.Text
         ElseIf sender.Equals(CoOthertxt) Then
-            IntegerA = CoOthertxt.Text
+            PreviousValue = CoOthertxt.Text
         ElseIf sender.Equals(CoNetIncometxt) Then
-            IntegerA = CoNetIncometxt.Text
+            PreviousValue = CoNetIncometxt.Text
             TipBox1.Visible = True
             tiptxt1.Visible = True
             tiptxt1.Text = "Your Net Income is the amount of money you earn after taxes. If you are being reviewed for a traditional modification by your lender, and they determine that you do not qualify for the government program (HAMP) your net income is included in their assessment when they determine whether or not your request for modification will be granted."
             ' The two longest tips get a vertical scrollbar. The shorter ones turn scrollbars off.
             tiptxt1.ScrollBars = RichTextBoxScrollBars.Vertical
         ElseIf sender.Equals(CoInvestmenttxt) Then
-            IntegerA = CoInvestmenttxt.Text
+            PreviousValue = CoInvestmenttxt.Text
         ElseIf sender.Equals(CoGrossIncometxt) Then
-            IntegerA = CoGrossIncometxt.Text
+            PreviousValue = CoGrossIncometxt.Text
             TipBox1.Visible = True
             tiptxt1.Visible = True
             tiptxt1.Text = "Gross Income: is the amount of money you earn before taxes. If your lender determines that you qualify for the HAMP program, then thirty one percent (31%) of this gross income would become your monthly payment. Example, if your total household gross income is $2,500/month, then your new modified payment will be $775.00/month or (2,500 x 0.31)"
             tiptxt1.ScrollBars = RichTextBoxScrollBars.Vertical
         ElseIf sender.Equals(CoChildSupport) Then
-            IntegerA = CoChildSupport.Text
+            PreviousValue = CoChildSupport.Text
             TipBox1.Visible = True
             tiptxt1.Visible = True
             tiptxt1.Text = "For alimony you will be required to provide documents such as a divorce settlement confirming alimony. If you recieve child support you will need to provide court agreement or document."
@@ -157,15 +157,15 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(CoWelfare.Text) Then
                 CoWelfare.Text = FormatCurrency(CoWelfare.Text)
             Else
-                ' A non-numeric entry falls back to the text saved in IntegerA when this field was
+                ' A non-numeric entry falls back to the text saved in PreviousValue when this field was
                 ' entered.
-                CoWelfare.Text = FormatCurrency((IntegerA))
+                CoWelfare.Text = FormatCurrency((PreviousValue))
             End If
         ElseIf sender.Equals(CoUnemployment) Then
             If IsNumeric(CoUnemployment.Text) Then
                 CoUnemployment.Text = FormatCurrency(CoUnemployment.Text)
             Else
-                CoUnemployment.Text = FormatCurrency((IntegerA))
+                CoUnemployment.Text = FormatCurrency((PreviousValue))
             End If
             ' Hides the tip shown by the Enter handler for this same field.
             TipBox1.Visible = False
@@ -174,13 +174,13 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(CoTipstxt.Text) Then
                 CoTipstxt.Text = FormatCurrency(CoTipstxt.Text)
             Else
-                CoTipstxt.Text = FormatCurrency((IntegerA))
+                CoTipstxt.Text = FormatCurrency((PreviousValue))
             End If
         ElseIf sender.Equals(CoSocialtxt) Then
             If IsNumeric(CoSocialtxt.Text) Then
                 CoSocialtxt.Text = FormatCurrency(CoSocialtxt.Text)
             Else
-                CoSocialtxt.Text = FormatCurrency((IntegerA))
+                CoSocialtxt.Text = FormatCurrency((PreviousValue))
             End If
             TipBox1.Visible = False
             tiptxt1.Visible = False
@@ -188,19 +188,19 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(CoRentsReceived.Text) Then
                 CoRentsReceived.Text = FormatCurrency(CoRentsReceived.Text)
             Else
-                CoRentsReceived.Text = FormatCurrency((IntegerA))
+                CoRentsReceived.Text = FormatCurrency((PreviousValue))
             End If
         ElseIf sender.Equals(CoOthertxt) Then
             If IsNumeric(CoOthertxt.Text) Then
                 CoOthertxt.Text = FormatCurrency(CoOthertxt.Text)
             Else
-                CoOthertxt.Text = FormatCurrency((IntegerA))
+                CoOthertxt.Text = FormatCurrency((PreviousValue))
             End If
         ElseIf sender.Equals(CoNetIncometxt) Then
             If IsNumeric(CoNetIncometxt.Text) Then
                 CoNetIncometxt.Text = FormatCurrency(CoNetIncometxt.Text)
             Else
-                CoNetIncometxt.Text = FormatCurrency((IntegerA))
+                CoNetIncometxt.Text = FormatCurrency((PreviousValue))
             End If
             TipBox1.Visible = False
             tiptxt1.Visible = False
@@ -208,13 +208,13 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(CoInvestmenttxt.Text) Then
                 CoInvestmenttxt.Text = FormatCurrency(CoInvestmenttxt.Text)
             Else
-                CoInvestmenttxt.Text = FormatCurrency((IntegerA))
+                CoInvestmenttxt.Text = FormatCurrency((PreviousValue))
             End If
         ElseIf sender.Equals(CoGrossIncometxt) Then
             If IsNumeric(CoGrossIncometxt.Text) Then
                 CoGrossIncometxt.Text = FormatCurrency(CoGrossIncometxt.Text)
             Else
-                CoGrossIncometxt.Text = FormatCurrency((IntegerA))
+                CoGrossIncometxt.Text = FormatCurrency((PreviousValue))
             End If
             TipBox1.Visible = False
             tiptxt1.Visible = False
@@ -222,7 +222,7 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(CoChildSupport.Text) Then
                 CoChildSupport.Text = FormatCurrency(CoChildSupport.Text)
             Else
-                CoChildSupport.Text = FormatCurrency((IntegerA))
+                CoChildSupport.Text = FormatCurrency((PreviousValue))
             End If
             TipBox1.Visible = False
             tiptxt1.Visible = False
@@ -303,30 +303,30 @@ Partial Public Class MortgageReduction2011
         End If
     End Sub
     ''' <summary>
-    ''' Saves the entry value of the co-borrower final income fields in IntegerA, the same shared
+    ''' Saves the entry value of the co-borrower final income fields in PreviousValue, the same shared
     ''' holder the other Enter and Leave handlers read and write.
     ''' </summary>
     Private Sub CoGrossIncomeFinaltxt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles CoGrossIncomeFinaltxt.Enter, CoSocialIncomeFinaltxt.Enter, CoOtherFinaltxt.Enter, CoNetIncomeFinaltxt.Enter, CoCommissionFinaltxt.Enter, CoChildSupportFinaltxt.Enter, CoRetirementIncometxt.Enter, CoWelfareIncomeFinaltxt.Enter, CoRentalIncometxt.Enter, CoUnemploymentFinaltxt.Enter
         If sender.Equals(CoWelfareIncomeFinaltxt) Then
-            IntegerA = CoWelfareIncomeFinaltxt.Text
+            PreviousValue = CoWelfareIncomeFinaltxt.Text
         ElseIf sender.Equals(CoUnemploymentFinaltxt) Then
-            IntegerA = CoUnemploymentFinaltxt.Text
+            PreviousValue = CoUnemploymentFinaltxt.Text
         ElseIf sender.Equals(CoSocialIncomeFinaltxt) Then
-            IntegerA = CoSocialIncomeFinaltxt.Text
+            PreviousValue = CoSocialIncomeFinaltxt.Text
         ElseIf sender.Equals(CoRetirementIncometxt) Then
-            IntegerA = CoRetirementIncometxt.Text
+            PreviousValue = CoRetirementIncometxt.Text
         ElseIf sender.Equals(CoRentalIncometxt) Then
-            IntegerA = CoRentalIncometxt.Text
+            PreviousValue = CoRentalIncometxt.Text
         ElseIf sender.Equals(CoOtherFinaltxt) Then
-            IntegerA = CoOtherFinaltxt.Text
+            PreviousValue = CoOtherFinaltxt.Text
         ElseIf sender.Equals(CoNetIncomeFinaltxt) Then
-            IntegerA = CoNetIncomeFinaltxt.Text
+            PreviousValue = CoNetIncomeFinaltxt.Text
         ElseIf sender.Equals(CoGrossIncomeFinaltxt) Then
-            IntegerA = CoGrossIncomeFinaltxt.Text
+            PreviousValue = CoGrossIncomeFinaltxt.Text
         ElseIf sender.Equals(CoCommissionFinaltxt) Then
-            IntegerA = CoCommissionFinaltxt.Text
+            PreviousValue = CoCommissionFinaltxt.Text
         ElseIf sender.Equals(CoChildSupportFinaltxt) Then
-            IntegerA = CoChildSupportFinaltxt.Text
+            PreviousValue = CoChildSupportFinaltxt.Text
         End If
     End Sub
 #End Region

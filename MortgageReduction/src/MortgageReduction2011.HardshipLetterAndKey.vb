@@ -6,10 +6,10 @@ Partial Public Class MortgageReduction2011
     End Sub
 
     Private Sub OfferAmount_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles OfferAmount.Enter
-        IntegerA = OfferAmount.Text
+        PreviousValue = OfferAmount.Text
     End Sub
     Private Sub OfferAmount_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles OfferAmount.Leave
-        If IsNumeric(OfferAmount.Text) = True Then OfferAmount.Text = FormatCurrency(OfferAmount.Text) Else OfferAmount.Text = FormatCurrency(IntegerA)
+        If IsNumeric(OfferAmount.Text) = True Then OfferAmount.Text = FormatCurrency(OfferAmount.Text) Else OfferAmount.Text = FormatCurrency(PreviousValue)
     End Sub
     Private Sub OfferDate_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles OfferDate.Enter
         TipBox1.Visible = True
@@ -123,7 +123,7 @@ Partial Public Class MortgageReduction2011
             Case "Help"
                 User.Help = Harshiptxt.Text
                 HardshipPage = "Help"
-                a = "Page14"
+                CurrentPage = "Page14"
                 Page13.Visible = False
                 Page14.BringToFront()
                 TvBox1.Visible = True
@@ -178,7 +178,7 @@ Partial Public Class MortgageReduction2011
                 HardshipTipBox.Text = "The hardship letter is an explanation of the hardship that has caused you to fall behind on your mortgage. Examples of a quality hardship letter may include, but are not limited to: " & vbNewLine & vbNewLine & "·" & vbTab & "Reduction in household income " & vbNewLine & "·" & vbTab & "Loss of job/income " & vbNewLine & "·" & vbTab & "Illness " & vbNewLine & "·" & vbTab & "Medical bills" & vbNewLine & "·" & vbTab & "Short term or permanent disability" & vbNewLine & "·" & vbTab & "Job Relocation" & vbNewLine & "·" & vbTab & "Military duty" & vbNewLine & "·" & vbTab & "Death of spouse or co-borrower" & vbNewLine & "·" & vbTab & "Marital Separation" & vbNewLine & "·" & vbTab & "Divorce" & vbNewLine & "·" & vbTab & "Damage to property (natural or unnatural disaster)" & vbNewLine & "·" & vbTab & "Adjustable rate mortgage reset" & vbNewLine & "·" & vbTab & "Other (please specify)" & vbNewLine & vbNewLine & vbNewLine & vbNewLine & "When writing a hardship letter you do not want to send your lender a two page explanation of why you have fallen behind on your payments. The goal is to quickly explain your hardship to your lender using bullet point details and dates. It is also helpful if you have any supporting documents that show your hardship."
 
                 HardshipPage = "Opening"
-                a = "Page13"
+                CurrentPage = "Page13"
                 HardshipQuestion.Visible = True
                 Harshiptxt.MaxLength = 283
                 Harshiptxt.Visible = False : Hardshiplbl.Visible = False
@@ -270,11 +270,11 @@ Partial Public Class MortgageReduction2011
     End Sub
 
     Private Sub AutoInstxt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles AutoInstxt.Enter
-        IntegerA = AutoInstxt.Text
+        PreviousValue = AutoInstxt.Text
     End Sub
     Private Sub AutoInstxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles AutoInstxt.Leave
         If sender.Equals(AutoInstxt) Then
-            If IsNumeric(AutoInstxt.Text) = True Then AutoInstxt.Text = FormatCurrency(AutoInstxt.Text) Else AutoInstxt.Text = FormatCurrency(IntegerA)
+            If IsNumeric(AutoInstxt.Text) = True Then AutoInstxt.Text = FormatCurrency(AutoInstxt.Text) Else AutoInstxt.Text = FormatCurrency(PreviousValue)
             FinancialTipBox.Visible = False
             Tiptxt2.Visible = False
             User.AutoInsurance = AutoInstxt.Text
@@ -282,7 +282,7 @@ Partial Public Class MortgageReduction2011
     End Sub
 
     Private Sub Finalautoins_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Finalautoins.Enter
-        IntegerA = Finalautoins.Text
+        PreviousValue = Finalautoins.Text
         FinancialTipBox.Visible = True
         Tiptxt2.Visible = True
         Tiptxt2.Text = "Auto Insurance: " & vbNewLine & "- Review your insurance annually, with your agent, and ask if you are eligible for any discounts." & vbNewLine & "- Drive safely. Many insurance companies give safe driver discounts." & vbNewLine & "- Shop around. Compare different companies' rates for the same insurance." & vbNewLine & "- Look into bundling your insurance policies. Some companies offer discounts if you have more than one insurance policy with them."
@@ -291,7 +291,7 @@ Partial Public Class MortgageReduction2011
     End Sub
     Private Sub Finalautoins_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Finalautoins.Leave
         If sender.Equals(Finalautoins) Then
-            If IsNumeric(Finalautoins.Text) = True Then Finalautoins.Text = FormatCurrency(Finalautoins.Text) Else Finalautoins.Text = FormatCurrency(IntegerA)
+            If IsNumeric(Finalautoins.Text) = True Then Finalautoins.Text = FormatCurrency(Finalautoins.Text) Else Finalautoins.Text = FormatCurrency(PreviousValue)
             FinancialTipBox.Visible = False
             Tiptxt2.Visible = False
             User.AutoInsurance = Finalautoins.Text
@@ -360,7 +360,7 @@ Partial Public Class MortgageReduction2011
                 End Try
                 If keyEnabled Then
                     My.Computer.FileSystem.WriteAllText(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Mortgage Reduction Files\SaveFiles\LicenseAgreement\Crypt.txt", Checker, False)
-                    a = "Page15"
+                    CurrentPage = "Page15"
                     Dim Cong As MsgBoxResult = MsgBox("Congratulations on completing this step of your journey. A pdf will appear with your documents you filled out. This system will then close and our Journey system application will appear. Which will help you the next step of the modification process.", MsgBoxStyle.OkOnly, "Congratulations")
 
 
@@ -390,7 +390,7 @@ Partial Public Class MortgageReduction2011
 
 
                     SaveMe()
-                    BooleanCheck = True
+                    Exiting = True
 
 
                     Me.Close()

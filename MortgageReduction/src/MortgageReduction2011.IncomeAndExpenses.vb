@@ -5,7 +5,7 @@ Partial Class MortgageReduction2011
     ''' One handler serves all ten income boxes. Each branch reformats only its own box when that
     ''' box loses focus, so the ElseIf order has no effect: a sender matches exactly one control. If
     ''' the text is numeric, it is rewritten as currency in the current culture, so "1234.5" becomes
-    ''' "$1,234.50" under en-US. Otherwise the value held in Instance.IntegerA is written back
+    ''' "$1,234.50" under en-US. Otherwise the value held in Instance.PreviousValue is written back
     ''' instead.
     ''' </summary>
     Private Sub AlimonyIncometxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlimonyIncometxt.Leave, GrossIncometxt.Leave, NetIncometxt.Leave, OtherIncometxt.Leave, RentsReceivedtxt.Leave, SocialIncometxt.Leave, TipsIncometxt.Leave, UnemploymentIncometxt.Leave, WelfareIncometxt.Leave, InvestmentIncometxt.Leave
@@ -16,16 +16,16 @@ Partial Class MortgageReduction2011
             If IsNumeric(WelfareIncometxt.Text) Then
                 WelfareIncometxt.Text = FormatCurrency(WelfareIncometxt.Text)
             Else
-                ' The fallback is whatever number Instance.IntegerA holds at this moment. It is
+                ' The fallback is whatever number Instance.PreviousValue holds at this moment. It is
                 ' shared with every other box on the form, so it is only meaningful if an Enter
                 ' handler stored this box's value beforehand.
-                WelfareIncometxt.Text = FormatCurrency(Instance.IntegerA)
+                WelfareIncometxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(UnemploymentIncometxt) Then
             If IsNumeric(UnemploymentIncometxt.Text) Then
                 UnemploymentIncometxt.Text = FormatCurrency(UnemploymentIncometxt.Text)
             Else
-                UnemploymentIncometxt.Text = FormatCurrency(Instance.IntegerA)
+                UnemploymentIncometxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             ' Only five income boxes hide the first tip panel when left: Unemployment, Social,
             ' Net, Gross and Alimony. The other income boxes leave its visibility as it was.
@@ -37,13 +37,13 @@ Partial Class MortgageReduction2011
                 ' panels.
                 TipsIncometxt.Text = FormatCurrency(TipsIncometxt.Text)
             Else
-                TipsIncometxt.Text = FormatCurrency(Instance.IntegerA)
+                TipsIncometxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(SocialIncometxt) Then
             If IsNumeric(SocialIncometxt.Text) Then
                 SocialIncometxt.Text = FormatCurrency(SocialIncometxt.Text)
             Else
-                SocialIncometxt.Text = FormatCurrency(Instance.IntegerA)
+                SocialIncometxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             TipBox1.Visible = False
             tiptxt1.Visible = False
@@ -51,19 +51,19 @@ Partial Class MortgageReduction2011
             If IsNumeric(RentsReceivedtxt.Text) Then
                 RentsReceivedtxt.Text = FormatCurrency(RentsReceivedtxt.Text)
             Else
-                RentsReceivedtxt.Text = FormatCurrency(Instance.IntegerA)
+                RentsReceivedtxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(OtherIncometxt) Then
             If IsNumeric(OtherIncometxt.Text) Then
                 OtherIncometxt.Text = FormatCurrency(OtherIncometxt.Text)
             Else
-                OtherIncometxt.Text = FormatCurrency(Instance.IntegerA)
+                OtherIncometxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(NetIncometxt) Then
             If IsNumeric(NetIncometxt.Text) Then
                 NetIncometxt.Text = FormatCurrency(NetIncometxt.Text)
             Else
-                NetIncometxt.Text = FormatCurrency(Instance.IntegerA)
+                NetIncometxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             TipBox1.Visible = False
             tiptxt1.Visible = False
@@ -73,13 +73,13 @@ Partial Class MortgageReduction2011
             If IsNumeric(InvestmentIncometxt.Text) Then
                 InvestmentIncometxt.Text = FormatCurrency(InvestmentIncometxt.Text)
             Else
-                InvestmentIncometxt.Text = FormatCurrency(Instance.IntegerA)
+                InvestmentIncometxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(GrossIncometxt) Then
             If IsNumeric(GrossIncometxt.Text) Then
                 GrossIncometxt.Text = FormatCurrency(GrossIncometxt.Text)
             Else
-                GrossIncometxt.Text = FormatCurrency(Instance.IntegerA)
+                GrossIncometxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             TipBox1.Visible = False
             tiptxt1.Visible = False
@@ -87,7 +87,7 @@ Partial Class MortgageReduction2011
             If IsNumeric(AlimonyIncometxt.Text) Then
                 AlimonyIncometxt.Text = FormatCurrency(AlimonyIncometxt.Text)
             Else
-                AlimonyIncometxt.Text = FormatCurrency(Instance.IntegerA)
+                AlimonyIncometxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             TipBox1.Visible = False
             tiptxt1.Visible = False
@@ -100,7 +100,7 @@ Partial Class MortgageReduction2011
     ''' the box to already contain a number when focus arrives.
     ''' </summary>
     Private Sub ResidenceNumtxt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResidenceNumtxt.Enter
-        Instance.IntegerA = CInt(ResidenceNumtxt.Text)
+        Instance.PreviousValue = CInt(ResidenceNumtxt.Text)
     End Sub
 
     Private Sub ResidenceNumtxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResidenceNumtxt.Leave
@@ -110,7 +110,7 @@ Partial Class MortgageReduction2011
             ResidenceNumtxt.Text = CStr(CInt(ResidenceNumtxt.Text))
         Else
             ' Restores the number captured on Enter.
-            ResidenceNumtxt.Text = CStr(CInt(Instance.IntegerA))
+            ResidenceNumtxt.Text = CStr(CInt(Instance.PreviousValue))
         End If
     End Sub
 
@@ -121,17 +121,17 @@ Partial Class MortgageReduction2011
     ''' </summary>
     Private Sub Othertxt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Othertxt.Enter, Medicationtxt.Enter, LifeInsurancetxt.Enter, HealthInsurancetxt.Enter, Groceriestxt.Enter, ChildCaretxt.Enter
         If sender.Equals(Othertxt) Then
-            Instance.IntegerA = CDbl(Othertxt.Text)
+            Instance.PreviousValue = CDbl(Othertxt.Text)
         ElseIf sender.Equals(Medicationtxt) Then
-            Instance.IntegerA = CDbl(Medicationtxt.Text)
+            Instance.PreviousValue = CDbl(Medicationtxt.Text)
         ElseIf sender.Equals(LifeInsurancetxt) Then
-            Instance.IntegerA = CDbl(LifeInsurancetxt.Text)
+            Instance.PreviousValue = CDbl(LifeInsurancetxt.Text)
         ElseIf sender.Equals(HealthInsurancetxt) Then
-            Instance.IntegerA = CDbl(HealthInsurancetxt.Text)
+            Instance.PreviousValue = CDbl(HealthInsurancetxt.Text)
         ElseIf sender.Equals(Groceriestxt) Then
-            Instance.IntegerA = CDbl(Groceriestxt.Text)
+            Instance.PreviousValue = CDbl(Groceriestxt.Text)
         ElseIf sender.Equals(ChildCaretxt) Then
-            Instance.IntegerA = CDbl(ChildCaretxt.Text)
+            Instance.PreviousValue = CDbl(ChildCaretxt.Text)
         End If
     End Sub
 
@@ -144,7 +144,7 @@ Partial Class MortgageReduction2011
             Else
                 ' The snapshot comes from Othertxt_Enter for this same box, because Enter always
                 ' precedes Leave for one control.
-                Othertxt.Text = FormatCurrency(Instance.IntegerA)
+                Othertxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(Medicationtxt) Then
             ' Medication uses the same restore rule. A value such as 12 becomes "$12.00" under
@@ -152,38 +152,38 @@ Partial Class MortgageReduction2011
             If IsNumeric(Medicationtxt.Text) Then
                 Medicationtxt.Text = FormatCurrency(Medicationtxt.Text)
             Else
-                Medicationtxt.Text = FormatCurrency(Instance.IntegerA)
+                Medicationtxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(LifeInsurancetxt) Then
             If IsNumeric(LifeInsurancetxt.Text) Then
                 LifeInsurancetxt.Text = FormatCurrency(LifeInsurancetxt.Text)
             Else
-                LifeInsurancetxt.Text = FormatCurrency(Instance.IntegerA)
+                LifeInsurancetxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(HealthInsurancetxt) Then
             If IsNumeric(HealthInsurancetxt.Text) Then
                 HealthInsurancetxt.Text = FormatCurrency(HealthInsurancetxt.Text)
             Else
-                HealthInsurancetxt.Text = FormatCurrency(Instance.IntegerA)
+                HealthInsurancetxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(Groceriestxt) Then
             If IsNumeric(Groceriestxt.Text) Then
                 Groceriestxt.Text = FormatCurrency(Groceriestxt.Text)
             Else
-                Groceriestxt.Text = FormatCurrency(Instance.IntegerA)
+                Groceriestxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(ChildCaretxt) Then
             If IsNumeric(ChildCaretxt.Text) Then
                 ChildCaretxt.Text = FormatCurrency(ChildCaretxt.Text)
             Else
-                ChildCaretxt.Text = FormatCurrency(Instance.IntegerA)
+                ChildCaretxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         End If
     End Sub
 
     ''' <summary>
     ''' Shared Enter handler for the final-expense boxes. Every branch snapshots the box's current
-    ''' value into Instance.IntegerA. Most branches also reveal FinancialTipBox and load advice for
+    ''' value into Instance.PreviousValue. Most branches also reveal FinancialTipBox and load advice for
     ''' that expense into Tiptxt2.
     ''' </summary>
     Private Sub GroceryFinaltxt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroceryFinaltxt.Enter, MedicationsFinaltxt.Enter, LifeInsuranceFinaltxt.Enter, HealthInsuranceFinaltxt.Enter, CreditFinaltxt.Enter, CellPhoneFinaltxt.Enter, AutoPaymentFinaltxt.Enter, ChildCareFinaltxt.Enter, BundleFinaltxt.Enter, InternetFinaltxt.Enter, HomePhoneFinaltxt.Enter, TelevisionFinaltxt.Enter, WaterFinaltxt.Enter, ElectricityFinaltxt.Enter, NaturalGasFinaltxt.Enter, GasolineFinaltxt.Enter, SecuredDebtsFinaltxt.Enter
@@ -191,7 +191,7 @@ Partial Class MortgageReduction2011
         ' shared box. Any property a branch skips keeps the value left by the previously entered
         ' box.
         If sender.Equals(WaterFinaltxt) Then
-            Instance.IntegerA = CDbl(WaterFinaltxt.Text)
+            Instance.PreviousValue = CDbl(WaterFinaltxt.Text)
 
             ' Both the frame and the text box are made visible. Showing only the frame would leave
             ' the tip text hidden.
@@ -216,9 +216,9 @@ Partial Class MortgageReduction2011
             ' Television, SecuredDebts, Internet, HomePhone and ChildCare only take the snapshot.
             ' Entering them does not show, hide or change the tip box, so whatever tip was last
             ' shown stays on screen.
-            Instance.IntegerA = CDbl(TelevisionFinaltxt.Text)
+            Instance.PreviousValue = CDbl(TelevisionFinaltxt.Text)
         ElseIf sender.Equals(MedicationsFinaltxt) Then
-            Instance.IntegerA = CDbl(MedicationsFinaltxt.Text)
+            Instance.PreviousValue = CDbl(MedicationsFinaltxt.Text)
 
             FinancialTipBox.Visible = True
             Tiptxt2.Visible = True
@@ -231,11 +231,11 @@ Partial Class MortgageReduction2011
             Tiptxt2.ScrollBars = ScrollBars.Vertical
 
         ElseIf sender.Equals(SecuredDebtsFinaltxt) Then
-            Instance.IntegerA = CDbl(SecuredDebtsFinaltxt.Text)
+            Instance.PreviousValue = CDbl(SecuredDebtsFinaltxt.Text)
         ElseIf sender.Equals(NaturalGasFinaltxt) Then
             ' Natural gas and electricity show identical text. Any change to one tip string should
             ' be copied to the other branch.
-            Instance.IntegerA = CDbl(NaturalGasFinaltxt.Text)
+            Instance.PreviousValue = CDbl(NaturalGasFinaltxt.Text)
 
             FinancialTipBox.Visible = True
             Tiptxt2.Visible = True
@@ -252,7 +252,7 @@ Partial Class MortgageReduction2011
             Tiptxt2.ScrollBars = ScrollBars.Vertical
 
         ElseIf sender.Equals(LifeInsuranceFinaltxt) Then
-            Instance.IntegerA = CDbl(LifeInsuranceFinaltxt.Text)
+            Instance.PreviousValue = CDbl(LifeInsuranceFinaltxt.Text)
 
             FinancialTipBox.Visible = True
             Tiptxt2.Visible = True
@@ -265,11 +265,11 @@ Partial Class MortgageReduction2011
             Tiptxt2.ScrollBars = ScrollBars.Vertical
 
         ElseIf sender.Equals(InternetFinaltxt) Then
-            Instance.IntegerA = CDbl(InternetFinaltxt.Text)
+            Instance.PreviousValue = CDbl(InternetFinaltxt.Text)
         ElseIf sender.Equals(HomePhoneFinaltxt) Then
-            Instance.IntegerA = CDbl(HomePhoneFinaltxt.Text)
+            Instance.PreviousValue = CDbl(HomePhoneFinaltxt.Text)
         ElseIf sender.Equals(HealthInsuranceFinaltxt) Then
-            Instance.IntegerA = CDbl(HealthInsuranceFinaltxt.Text)
+            Instance.PreviousValue = CDbl(HealthInsuranceFinaltxt.Text)
             ' Unlike the water, medication, gas and life-insurance branches, this one has no blank
             ' line before showing the box. The behaviour is the same.
             FinancialTipBox.Visible = True
@@ -284,7 +284,7 @@ Partial Class MortgageReduction2011
             Tiptxt2.ScrollBars = ScrollBars.Vertical
 
         ElseIf sender.Equals(GroceryFinaltxt) Then
-            Instance.IntegerA = CDbl(GroceryFinaltxt.Text)
+            Instance.PreviousValue = CDbl(GroceryFinaltxt.Text)
             FinancialTipBox.Visible = True
             Tiptxt2.Visible = True
 
@@ -298,7 +298,7 @@ Partial Class MortgageReduction2011
             Tiptxt2.ScrollBars = ScrollBars.Vertical
         ElseIf sender.Equals(GasolineFinaltxt) Then
             ' Gasoline and auto payment share the same Auto/Gas text. Edit both branches together.
-            Instance.IntegerA = CDbl(GasolineFinaltxt.Text)
+            Instance.PreviousValue = CDbl(GasolineFinaltxt.Text)
             FinancialTipBox.Visible = True
             Tiptxt2.Visible = True
 
@@ -311,7 +311,7 @@ Partial Class MortgageReduction2011
                             "- Do not let your car sit and idle when you are not using it. Idling uses more fuel than restarting the engine."
             Tiptxt2.ScrollBars = ScrollBars.Vertical
         ElseIf sender.Equals(ElectricityFinaltxt) Then
-            Instance.IntegerA = CDbl(ElectricityFinaltxt.Text)
+            Instance.PreviousValue = CDbl(ElectricityFinaltxt.Text)
             FinancialTipBox.Visible = True
             Tiptxt2.Visible = True
 
@@ -327,7 +327,7 @@ Partial Class MortgageReduction2011
             Tiptxt2.ScrollBars = ScrollBars.Vertical
 
         ElseIf sender.Equals(CreditFinaltxt) Then
-            Instance.IntegerA = CDbl(CreditFinaltxt.Text)
+            Instance.PreviousValue = CDbl(CreditFinaltxt.Text)
             FinancialTipBox.Visible = True
             Tiptxt2.Visible = True
 
@@ -342,9 +342,9 @@ Partial Class MortgageReduction2011
             Tiptxt2.ScrollBars = ScrollBars.None
 
         ElseIf sender.Equals(ChildCareFinaltxt) Then
-            Instance.IntegerA = CDbl(ChildCareFinaltxt.Text)
+            Instance.PreviousValue = CDbl(ChildCareFinaltxt.Text)
         ElseIf sender.Equals(CellPhoneFinaltxt) Then
-            Instance.IntegerA = CDbl(CellPhoneFinaltxt.Text)
+            Instance.PreviousValue = CDbl(CellPhoneFinaltxt.Text)
             FinancialTipBox.Visible = True
             Tiptxt2.Visible = True
 
@@ -358,7 +358,7 @@ Partial Class MortgageReduction2011
             Tiptxt2.ScrollBars = ScrollBars.Vertical
 
         ElseIf sender.Equals(BundleFinaltxt) Then
-            Instance.IntegerA = CDbl(BundleFinaltxt.Text)
+            Instance.PreviousValue = CDbl(BundleFinaltxt.Text)
             FinancialTipBox.Visible = True
             Tiptxt2.Visible = True
 
@@ -374,7 +374,7 @@ Partial Class MortgageReduction2011
         ElseIf sender.Equals(AutoPaymentFinaltxt) Then
             ' Same Auto/Gas advice as the gasoline box. Keep the two strings identical when
             ' editing.
-            Instance.IntegerA = CDbl(AutoPaymentFinaltxt.Text)
+            Instance.PreviousValue = CDbl(AutoPaymentFinaltxt.Text)
             FinancialTipBox.Visible = True
             Tiptxt2.Visible = True
 

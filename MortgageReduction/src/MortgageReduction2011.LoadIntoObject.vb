@@ -4,7 +4,7 @@ Partial Public Class MortgageReduction2011
 #Region "Save'n'Load? and Auto Save"
 
     ''' <summary>
-    ''' Fills CurrentUser.User from the user's save file, and restores Instance.a, the page marker,
+    ''' Fills CurrentUser.User from the user's save file, and restores Instance.CurrentPage, the page marker,
     ''' horizontal position of Car and the visibility of the media player. Fields are matched only
     ''' by their position in the file, so the order of the Cases must stay in step with the order in
     ''' which the file is written. Inserting a field anywhere but the end shifts every later value
@@ -883,7 +883,7 @@ Partial Public Class MortgageReduction2011
                     ' between record fields. AutoInsurance and the fields after it keep their
                     ' positions only while these three entries stay where they are.
                     k = 117
-                    Instance.a = entry
+                    Instance.CurrentPage = entry
                     Exit Select
                 Case 117
                     k = 118

@@ -15,10 +15,10 @@ Partial Public Class MortgageReduction2011
         Panel1.Visible = False
         Panel2.Visible = True
 
-        ' Instance.a holds the name of the page being left. Each case brings the panel before it to the
-        ' front and stores that panel's name in Instance.a, so the case labels run one step ahead of the
+        ' Instance.CurrentPage holds the name of the page being left. Each case brings the panel before it to the
+        ' front and stores that panel's name in Instance.CurrentPage, so the case labels run one step ahead of the
         ' panels they show.
-        Select Case Instance.a
+        Select Case Instance.CurrentPage
             Case "Page1"
                 ' Going back from Page1 returns to the opening panel and hides the page area.
                 Panel1.Visible = True
@@ -33,7 +33,7 @@ Partial Public Class MortgageReduction2011
             Case "Page2"
                 Page1.BringToFront()
                 PersonalBtn.BackgroundImage = My.Resources.GUI_108
-                Instance.a = "Page1"
+                Instance.CurrentPage = "Page1"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "2FirstPage.wmv")
@@ -41,7 +41,7 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "BankruptPage"
                 Page2.BringToFront()
-                Instance.a = "Page2"
+                Instance.CurrentPage = "Page2"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "3SecondPageFirstQuestionaire.wmv")
@@ -52,10 +52,10 @@ Partial Public Class MortgageReduction2011
                 ' goes straight from the questionnaire to Page2.
                 If CurrentUser.User.Bankruptcy Then
                     BankruptPage.BringToFront()
-                    Instance.a = "BankruptPage"
+                    Instance.CurrentPage = "BankruptPage"
                 Else
                     Page2.BringToFront()
-                    Instance.a = "Page2"
+                    Instance.CurrentPage = "Page2"
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
                     Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "3SecondPageFirstQuestionaire.wmv")
@@ -65,23 +65,23 @@ Partial Public Class MortgageReduction2011
 
             Case "QuestionaireContinued2"
                 QuestionaireContinued.BringToFront()
-                Instance.a = "QuestionaireContinued"
+                Instance.CurrentPage = "QuestionaireContinued"
 
             Case "QuestionaireContinued3"
                 QuestionaireContinued2.BringToFront()
-                Instance.a = "QuestionaireContinued2"
+                Instance.CurrentPage = "QuestionaireContinued2"
 
             Case "QuestionaireContinued4"
                 QuestionaireContinued3.BringToFront()
-                Instance.a = "QuestionaireContinued3"
+                Instance.CurrentPage = "QuestionaireContinued3"
 
             Case "QuestionaireContinued5"
                 QuestionaireContinued4.BringToFront()
-                Instance.a = "QuestionaireContinued4"
+                Instance.CurrentPage = "QuestionaireContinued4"
 
             Case "Page3"
                 QuestionaireContinued5.BringToFront()
-                Instance.a = "QuestionaireContinued5"
+                Instance.CurrentPage = "QuestionaireContinued5"
                 PropertyBtn.BackgroundImage = My.Resources.GUI_102
                 PersonalBtn.BackgroundImage = My.Resources.GUI_108
                 TvBox1.Visible = False
@@ -93,7 +93,7 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page3.5"
                 Page3.BringToFront()
-                Instance.a = "Page3"
+                Instance.CurrentPage = "Page3"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "4BorrowerInformation.wmv")
@@ -103,7 +103,7 @@ Partial Public Class MortgageReduction2011
                 ' With a co-borrower, CoPage3 sits between Page3 and Page4 under the name
                 ' "Page3.5" and has no narration.
                 If CurrentUser.User.CoBorrower = True Then
-                    Instance.a = "Page3.5"
+                    Instance.CurrentPage = "Page3.5"
                     CoPage3.BringToFront()
                     TvBox1.Visible = False
                     AxWindowsMediaPlayer1.Visible = False
@@ -111,7 +111,7 @@ Partial Public Class MortgageReduction2011
                     AxWindowsMediaPlayer1.currentMedia = newMedia6
                     AxWindowsMediaPlayer1.stretchToFit = True
                 Else
-                    Instance.a = "Page3"
+                    Instance.CurrentPage = "Page3"
                     Page3.BringToFront()
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
@@ -126,7 +126,7 @@ Partial Public Class MortgageReduction2011
                 PropertyBtn.BackgroundImage = My.Resources.GUI_109
             Case "Page4.5"
                 Page4.BringToFront()
-                Instance.a = "Page4"
+                Instance.CurrentPage = "Page4"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "5BorrowerIncome.wmv")
@@ -137,10 +137,10 @@ Partial Public Class MortgageReduction2011
                 ' co-borrower.
                 If CurrentUser.User.CoBorrower = True Then
                     CoPage4.BringToFront()
-                    Instance.a = "Page4.5"
+                    Instance.CurrentPage = "Page4.5"
                 Else
                     Page4.BringToFront()
-                    Instance.a = "Page4"
+                    Instance.CurrentPage = "Page4"
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
                     Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "5BorrowerIncome.wmv")
@@ -149,7 +149,7 @@ Partial Public Class MortgageReduction2011
                 End If
             Case "Page6"
                 Page5.BringToFront()
-                Instance.a = "Page5"
+                Instance.CurrentPage = "Page5"
                 TvBox1.Visible = False
                 AxWindowsMediaPlayer1.Visible = False
                 Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia("")
@@ -157,7 +157,7 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page7"
                 Page6.BringToFront()
-                Instance.a = "Page6"
+                Instance.CurrentPage = "Page6"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "6MonthlyMortgage.wmv")
@@ -165,7 +165,7 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page8"
                 Page7.BringToFront()
-                Instance.a = "Page7"
+                Instance.CurrentPage = "Page7"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "7AdditionalMonthlyExpendatures.wmv")
@@ -173,7 +173,7 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page9"
                 Page8.BringToFront()
-                Instance.a = "Page8"
+                Instance.CurrentPage = "Page8"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "8Utilities.wmv")
@@ -181,7 +181,7 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page10"
                 Page9.BringToFront()
-                Instance.a = "Page9"
+                Instance.CurrentPage = "Page9"
                 ResultsBtn.BackgroundImage = My.Resources.GUI_104
                 MonthlyBtn.BackgroundImage = My.Resources.GUI_110
                 TvBox1.Visible = False
@@ -190,7 +190,7 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.currentMedia = newMedia6
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page11"
-                Instance.a = "Page10"
+                Instance.CurrentPage = "Page10"
                 ' Page11 is hidden on the way back, and the Page12 case makes it visible again
                 ' only after FillFields has run.
                 Page11.Visible = False
@@ -224,7 +224,7 @@ Partial Public Class MortgageReduction2011
                     AxWindowsMediaPlayer1.stretchToFit = True
                 End If
             Case "Page12"
-                Instance.a = "Page11"
+                Instance.CurrentPage = "Page11"
                 FillFields()
                 Page11.Visible = True
                 Page11.BringToFront()
@@ -234,7 +234,7 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.currentMedia = newMedia6
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page12p5"
-                Instance.a = "Page12"
+                Instance.CurrentPage = "Page12"
                 Page12.BringToFront()
                 Page13.Visible = False
                 Page12.BringToFront()
@@ -244,7 +244,7 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.currentMedia = newMedia6
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page13"
-                Instance.a = "Page12p5"
+                Instance.CurrentPage = "Page12p5"
                 Page12p5.BringToFront()
                 TipBox1.Visible = True
                 tiptxt1.Visible = True
@@ -266,7 +266,7 @@ Partial Public Class MortgageReduction2011
                 Appendtxt2(TitlesList, FontStyle.Bold)
 
             Case "Page14"
-                Instance.a = "Page13"
+                Instance.CurrentPage = "Page13"
                 Page13.Visible = True
                 Page13.BringToFront()
                 TvBox1.Visible = True
@@ -282,12 +282,12 @@ Partial Public Class MortgageReduction2011
                 ' database lookup.
                 Dim Crypt = My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Mortgage Reduction Files\SaveFiles\LicenseAgreement\Crypt.txt")
                 If Crypt.Trim = "Empty" Then
-                    Instance.a = "Page15"
+                    Instance.CurrentPage = "Page15"
                     Page13.Visible = False
                     KeyCheck.BringToFront()
                     KeyCheck.Visible = True
                     NextBtn.Enabled = False
-                    ' Leaves the Select before the database is touched. Instance.a is still "Page15", so
+                    ' Leaves the Select before the database is touched. Instance.CurrentPage is still "Page15", so
                     ' the car still moves back below.
                     Exit Select
                 End If
@@ -317,7 +317,7 @@ Partial Public Class MortgageReduction2011
                         MsgBox("Sorry there was an issue processing your request please try again!1", MsgBoxStyle.OkOnly, "Error")
                         sqlread.Close()
                         sqlconn.Close()
-                        ' With no matching row the whole handler returns here, so Instance.a is left as
+                        ' With no matching row the whole handler returns here, so Instance.CurrentPage is left as
                         ' it was and the car does not move.
                         Exit Sub
                     End If
@@ -330,7 +330,7 @@ Partial Public Class MortgageReduction2011
                 ' Only a stored value equal to the file contents opens the document checklist.
                 ' Anything else keeps the user on KeyCheck with Next disabled.
                 If response = Crypt Then
-                    Instance.a = "Page14"
+                    Instance.CurrentPage = "Page14"
                     Page13.Visible = False
                     Page14.BringToFront()
                     TvBox1.Visible = True
@@ -339,7 +339,7 @@ Partial Public Class MortgageReduction2011
                     AxWindowsMediaPlayer1.currentMedia = newMedia
                     AxWindowsMediaPlayer1.stretchToFit = True
                 Else
-                    Instance.a = "Page15"
+                    Instance.CurrentPage = "Page15"
                     Page13.Visible = False
                     KeyCheck.BringToFront()
                     KeyCheck.Visible = True
@@ -350,7 +350,7 @@ Partial Public Class MortgageReduction2011
 
         ' The car is left in place whenever the handler ends on Page1. That covers both stepping
         ' back from Page2 and returning to the opening panel.
-        If Instance.a = "Page1" Then
+        If Instance.CurrentPage = "Page1" Then
 
         Else
             CarBackward()
@@ -365,7 +365,7 @@ Partial Public Class MortgageReduction2011
         Panel1.Visible = False
         Panel2.Visible = True
         Page1.BringToFront()
-        Instance.a = "Page1"
+        Instance.CurrentPage = "Page1"
         If Page1.Visible = True Then
             PersonalBtn.BackgroundImage = My.Resources.GUI_108
             AxWindowsMediaPlayer1.Visible = True

@@ -12,7 +12,7 @@ Partial Public Class MortgageReduction2011
     ''' or the currency text written by Leave; with en-US settings "$45.10" is saved as 45.1.
     ''' </summary>
     Private Sub NaturalGastxt_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NaturalGastxt.Enter
-        Instance.IntegerA = CDbl(NaturalGastxt.Text)
+        Instance.PreviousValue = CDbl(NaturalGastxt.Text)
     End Sub
 
     Private Sub NaturalGastxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NaturalGastxt.Leave
@@ -23,69 +23,69 @@ Partial Public Class MortgageReduction2011
         Else
             ' Rejected text such as "abc" is dropped and the value saved on Enter comes back in
             ' the same format, so the box does not keep non-numeric text after Leave.
-            NaturalGastxt.Text = FormatCurrency(Instance.IntegerA)
+            NaturalGastxt.Text = FormatCurrency(Instance.PreviousValue)
         End If
     End Sub
 
 
     Private Sub CellCosttxt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles CellCosttxt.Enter
-        Instance.IntegerA = CDbl(CellCosttxt.Text)
+        Instance.PreviousValue = CDbl(CellCosttxt.Text)
     End Sub
 
     Private Sub CellCosttxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CellCosttxt.Leave
         If IsNumeric(CellCosttxt.Text) Then
             CellCosttxt.Text = FormatCurrency(CellCosttxt.Text)
         Else
-            CellCosttxt.Text = FormatCurrency(Instance.IntegerA)
+            CellCosttxt.Text = FormatCurrency(Instance.PreviousValue)
         End If
     End Sub
 
     Private Sub Bundletxt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bundletxt.Enter
-        Instance.IntegerA = CDbl(Bundletxt.Text)
+        Instance.PreviousValue = CDbl(Bundletxt.Text)
     End Sub
 
     Private Sub Bundletxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bundletxt.Leave
         If IsNumeric(Bundletxt.Text) Then
             Bundletxt.Text = FormatCurrency(Bundletxt.Text)
         Else
-            Bundletxt.Text = FormatCurrency(Instance.IntegerA)
+            Bundletxt.Text = FormatCurrency(Instance.PreviousValue)
         End If
     End Sub
 
     Private Sub Internettxt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Internettxt.Enter
-        Instance.IntegerA = CDbl(Internettxt.Text)
+        Instance.PreviousValue = CDbl(Internettxt.Text)
     End Sub
 
     Private Sub Internettxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Internettxt.Leave
         If IsNumeric(Internettxt.Text) Then
             Internettxt.Text = FormatCurrency(Internettxt.Text)
         Else
-            Internettxt.Text = FormatCurrency(Instance.IntegerA)
+            Internettxt.Text = FormatCurrency(Instance.PreviousValue)
         End If
     End Sub
 
     Private Sub Cabletxt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cabletxt.Enter
-        Instance.IntegerA = CDbl(Cabletxt.Text)
+        Instance.PreviousValue = CDbl(Cabletxt.Text)
     End Sub
 
     Private Sub Cabletxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cabletxt.Leave
         If IsNumeric(Cabletxt.Text) Then
             Cabletxt.Text = FormatCurrency(Cabletxt.Text)
         Else
-            Cabletxt.Text = FormatCurrency(Instance.IntegerA)
+            Cabletxt.Text = FormatCurrency(Instance.PreviousValue)
         End If
     End Sub
 
 
     Private Sub HomePhoneCosttxt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles HomePhoneCosttxt.Enter
-        Instance.IntegerA = CDbl(HomePhoneCosttxt.Text)
+        Instance.PreviousValue = CDbl(HomePhoneCosttxt.Text)
     End Sub
 
     Private Sub HomePhoneCosttxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HomePhoneCosttxt.Leave
         If IsNumeric(HomePhoneCosttxt.Text) Then
             HomePhoneCosttxt.Text = FormatCurrency(HomePhoneCosttxt.Text)
         Else
-            HomePhoneCosttxt.Text = FormatCurrency(Instance.IntegerA)
+            HomePhoneCosttxt.Text = FormatCurrency(Instance.PreviousValue)
         End If
     End Sub
 
@@ -99,7 +99,7 @@ Partial Public Class MortgageReduction2011
         ' The value is saved before the tip is shown, so if the conversion fails the tip lines in
         ' that branch do not run.
         If sender.Equals(OtherSecuredDebtstxt) Then
-            Instance.IntegerA = CDbl(OtherSecuredDebtstxt.Text)
+            Instance.PreviousValue = CDbl(OtherSecuredDebtstxt.Text)
             TipBox1.Visible = True
             tiptxt1.Visible = True
             tiptxt1.Text = "Credit debt: The term Secured Debts, refer to any other monthly payments that you make " _
@@ -108,7 +108,7 @@ Partial Public Class MortgageReduction2011
             tiptxt1.ScrollBars = RichTextBoxScrollBars.None ' Scroll bar not needed because the text is very short.
 
         ElseIf sender.Equals(CreditCardPaymentstxt) Then
-            Instance.IntegerA = CDbl(CreditCardPaymentstxt.Text)
+            Instance.PreviousValue = CDbl(CreditCardPaymentstxt.Text)
             TipBox1.Visible = True
             tiptxt1.Visible = True
             tiptxt1.Text = "Credit Cards: When your lender reviews your credit report, they're only interested in the actual credit card " _
@@ -117,7 +117,7 @@ Partial Public Class MortgageReduction2011
             tiptxt1.ScrollBars = RichTextBoxScrollBars.None
 
         ElseIf sender.Equals(AutoPaymenttxt) Then
-            Instance.IntegerA = CDbl(AutoPaymenttxt.Text)
+            Instance.PreviousValue = CDbl(AutoPaymenttxt.Text)
             TipBox1.Visible = True
             tiptxt1.Visible = True
             tiptxt1.Text = "Cars: It is important that the amount you enter in this field is the combined total of all vehicles monthly payments " _
@@ -137,7 +137,7 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(OtherSecuredDebtstxt.Text) Then
                 OtherSecuredDebtstxt.Text = FormatCurrency(OtherSecuredDebtstxt.Text)
             Else
-                OtherSecuredDebtstxt.Text = FormatCurrency(Instance.IntegerA)
+                OtherSecuredDebtstxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             ' The tip is hidden here so it does not stay over the next box, whose Enter may show a
             ' different text or none.
@@ -149,7 +149,7 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(CreditCardPaymentstxt.Text) Then
                 CreditCardPaymentstxt.Text = FormatCurrency(CreditCardPaymentstxt.Text)
             Else
-                CreditCardPaymentstxt.Text = FormatCurrency(Instance.IntegerA)
+                CreditCardPaymentstxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             TipBox1.Visible = False
             tiptxt1.Visible = False
@@ -159,7 +159,7 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(AutoPaymenttxt.Text) Then
                 AutoPaymenttxt.Text = FormatCurrency(AutoPaymenttxt.Text)
             Else
-                AutoPaymenttxt.Text = FormatCurrency(Instance.IntegerA)
+                AutoPaymenttxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
             TipBox1.Visible = False
             tiptxt1.Visible = False
@@ -176,9 +176,9 @@ Partial Public Class MortgageReduction2011
         HomeownerAssociationtb.Enter, HomeownerInsurancePaymenttb.Enter, PropertTaxPaymenttb.Enter, SecondMortgagetb.Enter
 
         If sender.Equals(SecondMortgagetb) Then
-            Instance.IntegerA = CDbl(SecondMortgagetb.Text)
+            Instance.PreviousValue = CDbl(SecondMortgagetb.Text)
         ElseIf sender.Equals(PropertTaxPaymenttb) Then
-            Instance.IntegerA = CDbl(PropertTaxPaymenttb.Text)
+            Instance.PreviousValue = CDbl(PropertTaxPaymenttb.Text)
             TipBox1.Visible = True
             tiptxt1.Visible = True
             tiptxt1.Text = "Taxes and insurance: If you are unsure about how much you pay monthly for your property taxes, this figure can easily be achieved by dividing the yearly amount by twelve. Example, if your annual tax is $5,000, then you would divide that by twelve ($5,000/12) thus your monthly payments would be $416.66"
@@ -187,12 +187,12 @@ Partial Public Class MortgageReduction2011
             tiptxt1.ScrollBars = RichTextBoxScrollBars.None ' Scroll bar not needed because the text is very short.
 
         ElseIf sender.Equals(MortgagePaymenttb) Then
-            Instance.IntegerA = CDbl(MortgagePaymenttb.Text)
+            Instance.PreviousValue = CDbl(MortgagePaymenttb.Text)
         ElseIf sender.Equals(HomeownerInsurancePaymenttb) Then
-            Instance.IntegerA = CDbl(HomeownerInsurancePaymenttb.Text)
+            Instance.PreviousValue = CDbl(HomeownerInsurancePaymenttb.Text)
 
         ElseIf sender.Equals(HomeownerAssociationtb) Then
-            Instance.IntegerA = CDbl(HomeownerAssociationtb.Text)
+            Instance.PreviousValue = CDbl(HomeownerAssociationtb.Text)
         End If
     End Sub
 
@@ -206,13 +206,13 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(SecondMortgagetb.Text) Then
                 SecondMortgagetb.Text = FormatCurrency(SecondMortgagetb.Text)
             Else
-                SecondMortgagetb.Text = FormatCurrency(Instance.IntegerA)
+                SecondMortgagetb.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(PropertTaxPaymenttb) Then
             If IsNumeric(PropertTaxPaymenttb.Text) Then
                 PropertTaxPaymenttb.Text = FormatCurrency(PropertTaxPaymenttb.Text)
             Else
-                PropertTaxPaymenttb.Text = FormatCurrency(Instance.IntegerA)
+                PropertTaxPaymenttb.Text = FormatCurrency(Instance.PreviousValue)
             End If
             TipBox1.Visible = False
             tiptxt1.Visible = False
@@ -221,21 +221,21 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(MortgagePaymenttb.Text) Then
                 MortgagePaymenttb.Text = FormatCurrency(MortgagePaymenttb.Text)
             Else
-                MortgagePaymenttb.Text = FormatCurrency(Instance.IntegerA)
+                MortgagePaymenttb.Text = FormatCurrency(Instance.PreviousValue)
             End If
 
         ElseIf sender.Equals(HomeownerInsurancePaymenttb) Then
             If IsNumeric(HomeownerInsurancePaymenttb.Text) Then
                 HomeownerInsurancePaymenttb.Text = FormatCurrency(HomeownerInsurancePaymenttb.Text)
             Else
-                HomeownerInsurancePaymenttb.Text = FormatCurrency(Instance.IntegerA)
+                HomeownerInsurancePaymenttb.Text = FormatCurrency(Instance.PreviousValue)
             End If
 
         ElseIf sender.Equals(HomeownerAssociationtb) Then
             If IsNumeric(HomeownerAssociationtb.Text) Then
                 HomeownerAssociationtb.Text = FormatCurrency(HomeownerAssociationtb.Text)
             Else
-                HomeownerAssociationtb.Text = FormatCurrency(Instance.IntegerA)
+                HomeownerAssociationtb.Text = FormatCurrency(Instance.PreviousValue)
             End If
         End If
 
@@ -245,14 +245,14 @@ Partial Public Class MortgageReduction2011
     ''' for a single box.
     ''' </summary>
     Private Sub MortgageBalancetxt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MortgageBalancetxt.Enter
-        Instance.IntegerA = CDbl(MortgageBalancetxt.Text)
+        Instance.PreviousValue = CDbl(MortgageBalancetxt.Text)
 
     End Sub
     Private Sub MortgageBalancetxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MortgageBalancetxt.Leave
         If IsNumeric(MortgageBalancetxt.Text) Then
             MortgageBalancetxt.Text = FormatCurrency(MortgageBalancetxt.Text)
         Else
-            MortgageBalancetxt.Text = FormatCurrency(Instance.IntegerA)
+            MortgageBalancetxt.Text = FormatCurrency(Instance.PreviousValue)
         End If
 
     End Sub
@@ -266,21 +266,21 @@ Partial Public Class MortgageReduction2011
         ' Each box matches exactly one branch, so the order of these tests does not change the
         ' result.
         If sender.Equals(Stocktxt) Then
-            Instance.IntegerA = CDbl(Stocktxt.Text)
+            Instance.PreviousValue = CDbl(Stocktxt.Text)
         ElseIf sender.Equals(OtherRealEstatetxt) Then
-            Instance.IntegerA = CDbl(OtherRealEstatetxt.Text)
+            Instance.PreviousValue = CDbl(OtherRealEstatetxt.Text)
 
         ElseIf sender.Equals(OtherCashtxt) Then
-            Instance.IntegerA = CDbl(OtherCashtxt.Text)
+            Instance.PreviousValue = CDbl(OtherCashtxt.Text)
         ElseIf sender.Equals(MoneyMarkettxt) Then
-            Instance.IntegerA = CDbl(MoneyMarkettxt.Text)
+            Instance.PreviousValue = CDbl(MoneyMarkettxt.Text)
 
         ElseIf sender.Equals(CheckingAccount2txt) Then
-            Instance.IntegerA = CDbl(CheckingAccount2txt.Text)
+            Instance.PreviousValue = CDbl(CheckingAccount2txt.Text)
         ElseIf sender.Equals(CheckingAccount1txt) Then
-            Instance.IntegerA = CDbl(CheckingAccount1txt.Text)
+            Instance.PreviousValue = CDbl(CheckingAccount1txt.Text)
         ElseIf sender.Equals(Cdtxt) Then
-            Instance.IntegerA = CDbl(Cdtxt.Text)
+            Instance.PreviousValue = CDbl(Cdtxt.Text)
 
         End If
     End Sub
@@ -295,26 +295,26 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(Stocktxt.Text) Then
                 Stocktxt.Text = FormatCurrency(Stocktxt.Text)
             Else
-                Stocktxt.Text = FormatCurrency(Instance.IntegerA)
+                Stocktxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(OtherRealEstatetxt) Then
             If IsNumeric(OtherRealEstatetxt.Text) Then
                 OtherRealEstatetxt.Text = FormatCurrency(OtherRealEstatetxt.Text)
             Else
-                OtherRealEstatetxt.Text = FormatCurrency(Instance.IntegerA)
+                OtherRealEstatetxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
         ElseIf sender.Equals(OtherCashtxt) Then
             If IsNumeric(OtherCashtxt.Text) Then
                 OtherCashtxt.Text = FormatCurrency(OtherCashtxt.Text)
             Else
-                OtherCashtxt.Text = FormatCurrency(Instance.IntegerA)
+                OtherCashtxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
 
         ElseIf sender.Equals(MoneyMarkettxt) Then
             If IsNumeric(MoneyMarkettxt.Text) Then
                 MoneyMarkettxt.Text = FormatCurrency(MoneyMarkettxt.Text)
             Else
-                MoneyMarkettxt.Text = FormatCurrency(Instance.IntegerA)
+                MoneyMarkettxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
 
 
@@ -322,21 +322,21 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(CheckingAccount2txt.Text) Then
                 CheckingAccount2txt.Text = FormatCurrency(CheckingAccount2txt.Text)
             Else
-                CheckingAccount2txt.Text = FormatCurrency(Instance.IntegerA)
+                CheckingAccount2txt.Text = FormatCurrency(Instance.PreviousValue)
             End If
 
         ElseIf sender.Equals(CheckingAccount1txt) Then
             If IsNumeric(CheckingAccount1txt.Text) Then
                 CheckingAccount1txt.Text = FormatCurrency(CheckingAccount1txt.Text)
             Else
-                CheckingAccount1txt.Text = FormatCurrency(Instance.IntegerA)
+                CheckingAccount1txt.Text = FormatCurrency(Instance.PreviousValue)
             End If
 
         ElseIf sender.Equals(Cdtxt) Then
             If IsNumeric(Cdtxt.Text) Then
                 Cdtxt.Text = FormatCurrency(Cdtxt.Text)
             Else
-                Cdtxt.Text = FormatCurrency(Instance.IntegerA)
+                Cdtxt.Text = FormatCurrency(Instance.PreviousValue)
             End If
 
         End If
@@ -351,10 +351,10 @@ Partial Public Class MortgageReduction2011
         WelfareIncometxt.Enter, UnemploymentIncometxt.Enter
 
         If sender.Equals(WelfareIncometxt) Then
-            Instance.IntegerA = CDbl(WelfareIncometxt.Text)
+            Instance.PreviousValue = CDbl(WelfareIncometxt.Text)
 
         ElseIf sender.Equals(UnemploymentIncometxt) Then
-            Instance.IntegerA = CDbl(UnemploymentIncometxt.Text)
+            Instance.PreviousValue = CDbl(UnemploymentIncometxt.Text)
             ' The tip is made visible before its text is set, and the same order is used in every
             ' tip branch. Only these tip-showing branches change the tip area.
             TipBox1.Visible = True
@@ -364,10 +364,10 @@ Partial Public Class MortgageReduction2011
             tiptxt1.ScrollBars = RichTextBoxScrollBars.None ' Scroll bar not needed because the text is very short.
 
         ElseIf sender.Equals(TipsIncometxt) Then
-            Instance.IntegerA = CDbl(TipsIncometxt.Text)
+            Instance.PreviousValue = CDbl(TipsIncometxt.Text)
 
         ElseIf sender.Equals(SocialIncometxt) Then
-            Instance.IntegerA = CDbl(SocialIncometxt.Text)
+            Instance.PreviousValue = CDbl(SocialIncometxt.Text)
 
             TipBox1.Visible = True
             tiptxt1.Visible = True
@@ -377,12 +377,12 @@ Partial Public Class MortgageReduction2011
             tiptxt1.ScrollBars = RichTextBoxScrollBars.None
 
         ElseIf sender.Equals(RentsReceivedtxt) Then
-            Instance.IntegerA = CDbl(RentsReceivedtxt.Text)
+            Instance.PreviousValue = CDbl(RentsReceivedtxt.Text)
         ElseIf sender.Equals(OtherIncometxt) Then
-            Instance.IntegerA = CDbl(OtherIncometxt.Text)
+            Instance.PreviousValue = CDbl(OtherIncometxt.Text)
 
         ElseIf sender.Equals(NetIncometxt) Then
-            Instance.IntegerA = CDbl(NetIncometxt.Text)
+            Instance.PreviousValue = CDbl(NetIncometxt.Text)
 
             TipBox1.Visible = True
             tiptxt1.Visible = True
@@ -395,10 +395,10 @@ Partial Public Class MortgageReduction2011
             tiptxt1.ScrollBars = RichTextBoxScrollBars.Vertical
 
         ElseIf sender.Equals(InvestmentIncometxt) Then
-            Instance.IntegerA = CDbl(InvestmentIncometxt.Text)
+            Instance.PreviousValue = CDbl(InvestmentIncometxt.Text)
 
         ElseIf sender.Equals(GrossIncometxt) Then
-            Instance.IntegerA = CDbl(GrossIncometxt.Text)
+            Instance.PreviousValue = CDbl(GrossIncometxt.Text)
             TipBox1.Visible = True
             tiptxt1.Visible = True
             ' The figure in this tip is 31% of monthly gross income: 2,500 x 0.31 = 775.
@@ -408,7 +408,7 @@ Partial Public Class MortgageReduction2011
             tiptxt1.ScrollBars = RichTextBoxScrollBars.Vertical
 
         ElseIf sender.Equals(AlimonyIncometxt) Then
-            Instance.IntegerA = CDbl(AlimonyIncometxt.Text)
+            Instance.PreviousValue = CDbl(AlimonyIncometxt.Text)
 
             TipBox1.Visible = True
             tiptxt1.Visible = True

@@ -10,8 +10,8 @@ Partial Public Class MortgageReduction2011
 
 #Region "NextPageButton"
     ''' <summary>
-    ''' Instance.a holds the name of the page on screen. Each case stores that page's controls into
-    ''' CurrentUser.User, brings the next panel forward and sets Instance.a to the next name. Names
+    ''' Instance.CurrentPage holds the name of the page on screen. Each case stores that page's controls into
+    ''' CurrentUser.User, brings the next panel forward and sets Instance.CurrentPage to the next name. Names
     ''' such as Page3.5 and Page12.5 are state names only, and the panel they show can carry another
     ''' name.
     ''' </summary>
@@ -24,10 +24,10 @@ Partial Public Class MortgageReduction2011
         'For example is we are on page 5 and click next the code will determine that and then call the coding action for the page 5
         'This code is in place to save each page from overwriting each page
         'In an MDI (Multiple Document Interface) would keep each page up after next is clicked 
-        Select Case Instance.a
+        Select Case Instance.CurrentPage
             Case "Page1"
                 Page2.BringToFront()
-                Instance.a = "Page2"
+                Instance.CurrentPage = "Page2"
                 'The Code above is is on the 1st page done all in the FormStartup
                 'The the information from the code above is transfered to the this program
                 'Seen in this code below. All the 'Shared Information' types from the class 'FormStartup'
@@ -46,7 +46,7 @@ Partial Public Class MortgageReduction2011
                     CurrentUser.User.MailingCheck = False
                 End If
                 ' CType to Double throws InvalidCastException when the box is blank or not a
-                ' number. There is no Try in this case, and Page2 and Instance.a are already
+                ' number. There is no Try in this case, and Page2 and Instance.CurrentPage are already
                 ' switched above, so the fields after the failing one are not stored on that
                 ' click.
                 CurrentUser.User.MortgageBalance = CType(MortgageBalancetxt.Text, Double)
@@ -126,10 +126,10 @@ Partial Public Class MortgageReduction2011
                     ' The bankruptcy page is only shown when Bankruptcy was just stored as True.
                     ' Otherwise it is skipped and its fields are not written.
                     BankruptPage.BringToFront()
-                    Instance.a = "BankruptPage"
+                    Instance.CurrentPage = "BankruptPage"
                 Else
                     QuestionaireContinued.BringToFront()
-                    Instance.a = "QuestionaireContinued"
+                    Instance.CurrentPage = "QuestionaireContinued"
                 End If
 
                 TvBox1.Visible = False
@@ -178,7 +178,7 @@ Partial Public Class MortgageReduction2011
                 ' QuestionaireContinued calls it again, so CarForward runs the same number of
                 ' times with or without the bankruptcy page.
                 QuestionaireContinued.BringToFront()
-                Instance.a = "QuestionaireContinued"
+                Instance.CurrentPage = "QuestionaireContinued"
 
             Case "QuestionaireContinued"
 
@@ -235,7 +235,7 @@ Partial Public Class MortgageReduction2011
                 End If
 
                 QuestionaireContinued2.BringToFront()
-                Instance.a = "QuestionaireContinued2"
+                Instance.CurrentPage = "QuestionaireContinued2"
                 CarForward()
 
             Case "QuestionaireContinued2"
@@ -258,7 +258,7 @@ Partial Public Class MortgageReduction2011
                 CurrentUser.User.CounselorEmail = CounselorEmail.Text
 
                 QuestionaireContinued3.BringToFront()
-                Instance.a = "QuestionaireContinued3"
+                Instance.CurrentPage = "QuestionaireContinued3"
                 CarForward()
 
             Case "QuestionaireContinued3"
@@ -309,7 +309,7 @@ Partial Public Class MortgageReduction2011
                 CurrentUser.User.HOAPaidTo = HOAPaidTo.Text
 
                 QuestionaireContinued4.BringToFront()
-                Instance.a = "QuestionaireContinued4"
+                Instance.CurrentPage = "QuestionaireContinued4"
                 CarForward()
 
             Case "QuestionaireContinued4"
@@ -349,7 +349,7 @@ Partial Public Class MortgageReduction2011
                 CurrentUser.User.InsurancePhoneNumber = InsuranceNumber.Text.Trim()
 
                 QuestionaireContinued5.BringToFront()
-                Instance.a = "QuestionaireContinued5"
+                Instance.CurrentPage = "QuestionaireContinued5"
                 CarForward()
 
             Case "QuestionaireContinued5"
@@ -370,7 +370,7 @@ Partial Public Class MortgageReduction2011
                 Page3.BringToFront()
                 PropertyBtn.BackgroundImage = My.Resources.GUI_109
                 PersonalBtn.BackgroundImage = My.Resources.GUI_101
-                Instance.a = "Page3"
+                Instance.CurrentPage = "Page3"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
                 Dim stat7 As IWMPMedia
@@ -390,7 +390,7 @@ Partial Public Class MortgageReduction2011
                 If CoBorrowchkyes.Checked = True Then
 
                     CoPage3.BringToFront()
-                    Instance.a = "Page3.5"
+                    Instance.CurrentPage = "Page3.5"
                     TvBox1.Visible = False
                     AxWindowsMediaPlayer1.Visible = False
                     Dim stat5 As IWMPMedia
@@ -399,7 +399,7 @@ Partial Public Class MortgageReduction2011
                     AxWindowsMediaPlayer1.stretchToFit = True
                 Else
                     Page4.BringToFront()
-                    Instance.a = "Page4"
+                    Instance.CurrentPage = "Page4"
                     MonthlyBtn.BackgroundImage = My.Resources.GUI_110
                     PropertyBtn.BackgroundImage = My.Resources.GUI_102
                     TvBox1.Visible = True
@@ -436,7 +436,7 @@ Partial Public Class MortgageReduction2011
                 ' and Page5 each call it once, so the count matches the path without a
                 ' co-borrower.
                 Page4.BringToFront()
-                Instance.a = "Page4"
+                Instance.CurrentPage = "Page4"
                 MonthlyBtn.BackgroundImage = My.Resources.GUI_110
                 PropertyBtn.BackgroundImage = My.Resources.GUI_102
 
@@ -463,7 +463,7 @@ Partial Public Class MortgageReduction2011
 
 
                     CoPage4.BringToFront()
-                    Instance.a = "Page4.5"
+                    Instance.CurrentPage = "Page4.5"
 
                     ' Both branches store the same income fields. Only the next page differs, so a
                     ' change to one list must be made in the other.
@@ -481,7 +481,7 @@ Partial Public Class MortgageReduction2011
                 Else
 
                     Page5.BringToFront()
-                    Instance.a = "Page5"
+                    Instance.CurrentPage = "Page5"
 
                     CurrentUser.User.GrossIncome = CType(GrossIncometxt.Text, Double)
                     CurrentUser.User.NetIncome = CType(NetIncometxt.Text, Double)
@@ -513,7 +513,7 @@ Partial Public Class MortgageReduction2011
                 Page5.BringToFront()
                 MonthlyPaylbl.Visible = False
                 OtherSecuredDebtstxt.Visible = False
-                Instance.a = "Page5"
+                Instance.CurrentPage = "Page5"
 
                 CurrentUser.User.CoGrossIncome = CType(CoGrossIncometxt.Text, Double)
                 CurrentUser.User.CoNetIncome = CType(CoNetIncometxt.Text, Double)
@@ -529,7 +529,7 @@ Partial Public Class MortgageReduction2011
             Case "Page5"
 
                 Page6.BringToFront()
-                Instance.a = "Page6"
+                Instance.CurrentPage = "Page6"
 
                 'The code for the Bool Controllers below are just about the same as the ones a couple pages ago
                 'The also store the information on the check boxes or radio buttons
@@ -569,7 +569,7 @@ Partial Public Class MortgageReduction2011
 
 
                 Page7.BringToFront()
-                Instance.a = "Page7"
+                Instance.CurrentPage = "Page7"
 
                 ' If no radio is checked, TaxType keeps its earlier value. If more than one were
                 ' checked, the last test wins.
@@ -618,7 +618,7 @@ Partial Public Class MortgageReduction2011
             Case "Page7"
 
                 Page8.BringToFront()
-                Instance.a = "Page8"
+                Instance.CurrentPage = "Page8"
 
                 ' Any conversion that throws ends this block silently. Fields after the failing
                 ' one keep their earlier values, and the page still moves on because Page8 was
@@ -654,7 +654,7 @@ Partial Public Class MortgageReduction2011
             Case "Page8"
 
                 Page9.BringToFront()
-                Instance.a = "Page9"
+                Instance.CurrentPage = "Page9"
 
                 ' Same silent Try as Page7. A bad entry leaves the remaining utility fields at
                 ' their earlier values.
@@ -698,7 +698,7 @@ Partial Public Class MortgageReduction2011
                 MonthlyBtn.BackgroundImage = My.Resources.GUI_103
                 ' One state, Page10, covers both Page10Approved and Page10Denied. The Page10 case
                 ' below does not check which one was shown.
-                Instance.a = "Page10"
+                Instance.CurrentPage = "Page10"
 
 
                 FillFields()
@@ -768,7 +768,7 @@ Partial Public Class MortgageReduction2011
 
             Case "Page10"
 
-                Instance.a = "Page11"
+                Instance.CurrentPage = "Page11"
 
                 If CurrentUser.User.CoBorrower = True Then
                     CoBorrowersFinalBox.Visible = True
@@ -798,7 +798,7 @@ Partial Public Class MortgageReduction2011
                 results.BringToFront()
 
             Case "Page11"
-                Instance.a = "Page12"
+                Instance.CurrentPage = "Page12"
 
                 ' Page11 was set Visible in the Page10 case, so it is hidden here before Page12
                 ' comes forward.
@@ -821,7 +821,7 @@ Partial Public Class MortgageReduction2011
                 'then updates the currentUser Class to reflect this information
                 'The class is what holds the information that handles delivering the information from
                 'One form to another in this project
-                Instance.a = "Page12.5"
+                Instance.CurrentPage = "Page12.5"
 
                 Page12p5.BringToFront()
 
@@ -900,7 +900,7 @@ Partial Public Class MortgageReduction2011
             Case "Page12.5"
 
 
-                Instance.a = "Page13"
+                Instance.CurrentPage = "Page13"
 
                 Page13.Visible = True
                 Page13.BringToFront()
@@ -950,7 +950,7 @@ Partial Public Class MortgageReduction2011
                 tiptxt1.Text = ""
             Case "Page13"
                 If HardshipYes.Checked = True Then
-                    Instance.a = "Page13.5"
+                    Instance.CurrentPage = "Page13.5"
                     HardshipQuestion.Visible = False
                     AxWindowsMediaPlayer1.Visible = False
 
@@ -993,7 +993,7 @@ Partial Public Class MortgageReduction2011
                     Appendtxt(textCollection, FontStyle.Bold)
 
                 Else
-                    Instance.a = "Page14"
+                    Instance.CurrentPage = "Page14"
                     Page13.Visible = False
                     Page14.BringToFront()
                     TvBox1.Visible = True
@@ -1021,7 +1021,7 @@ Partial Public Class MortgageReduction2011
                 ' The literal Empty in Crypt.txt means no key has been entered yet, so no database
                 ' lookup is made.
                 If ReadKey.Trim() = "Empty" Then
-                    Instance.a = "Page15"
+                    Instance.CurrentPage = "Page15"
                     Page13.Visible = False
                     KeyCheck.BringToFront()
                     KeyCheck.Visible = True
@@ -1054,7 +1054,7 @@ Partial Public Class MortgageReduction2011
                             MsgBox("Sorry there was an issue processing your request please try again!1", MsgBoxStyle.OkOnly, "Error")
                             Reader.Close()
                             sqlconn.Close()
-                            ' Instance.a is still Page14 here, so the next click on Next reads
+                            ' Instance.CurrentPage is still Page14 here, so the next click on Next reads
                             ' Crypt.txt and runs the query again.
                             Exit Sub
                         End If
@@ -1068,7 +1068,7 @@ Partial Public Class MortgageReduction2011
                     ' raw file text, so any padding sends the user to the key page even when a row
                     ' matched.
                     If Check = ReadKey Then
-                        Instance.a = "Page15"
+                        Instance.CurrentPage = "Page15"
 
                         Dim result As MsgBoxResult
 
@@ -1103,12 +1103,12 @@ Partial Public Class MortgageReduction2011
                         SaveMe()
                         ' Set before Me.Close because Close raises the closing events right away,
                         ' so they already see True.
-                        Instance.BooleanCheck = True
+                        Instance.Exiting = True
                         Me.Close()
 
 
                     Else
-                        Instance.a = "Page15"
+                        Instance.CurrentPage = "Page15"
                         Page13.Visible = False
                         KeyCheck.BringToFront()
                         KeyCheck.Visible = True

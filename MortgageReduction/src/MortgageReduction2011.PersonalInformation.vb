@@ -5,7 +5,7 @@ Partial Public Class MortgageReduction2011
     ''' <summary>
     ''' Shared Leave handler for the co-borrower income boxes. Numeric text is reformatted as
     ''' currency and copied to the matching CurrentUser.User field. Non-numeric or empty text is
-    ''' replaced by FormatCurrency(IntegerA), whatever IntegerA holds at that moment. CashFlow runs
+    ''' replaced by FormatCurrency(PreviousValue), whatever PreviousValue holds at that moment. CashFlow runs
     ''' after every one of these boxes, so the running total always reflects the last edit.
     ''' </summary>
     Private Sub CoUnemploymentFinaltxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CoGrossIncomeFinaltxt.Leave, CoSocialIncomeFinaltxt.Leave, CoOtherFinaltxt.Leave, CoNetIncomeFinaltxt.Leave, CoCommissionFinaltxt.Leave, CoChildSupportFinaltxt.Leave, CoRetirementIncometxt.Leave, CoWelfareIncomeFinaltxt.Leave, CoRentalIncometxt.Leave, CoUnemploymentFinaltxt.Leave
@@ -16,9 +16,9 @@ Partial Public Class MortgageReduction2011
                 ' keeps its value.
                 CoWelfareIncomeFinaltxt.Text = FormatCurrency(CoWelfareIncomeFinaltxt.Text)
             Else
-                ' The revert value is IntegerA, not this box's own earlier text, so a bad entry
-                ' shows whatever value IntegerA was last given.
-                CoWelfareIncomeFinaltxt.Text = FormatCurrency(IntegerA)
+                ' The revert value is PreviousValue, not this box's own earlier text, so a bad entry
+                ' shows whatever value PreviousValue was last given.
+                CoWelfareIncomeFinaltxt.Text = FormatCurrency(PreviousValue)
             End If
             ' The stored value is the formatted currency string, not a number. Anything reading
             ' CurrentUser.User must parse it back.
@@ -27,63 +27,63 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(CoUnemploymentFinaltxt.Text) Then
                 CoUnemploymentFinaltxt.Text = FormatCurrency(CoUnemploymentFinaltxt.Text)
             Else
-                CoUnemploymentFinaltxt.Text = FormatCurrency(IntegerA)
+                CoUnemploymentFinaltxt.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.CoUnemploymentIncome = CoUnemploymentFinaltxt.Text
         ElseIf sender.Equals(CoSocialIncomeFinaltxt) Then
             If IsNumeric(CoSocialIncomeFinaltxt.Text) Then
                 CoSocialIncomeFinaltxt.Text = FormatCurrency(CoSocialIncomeFinaltxt.Text)
             Else
-                CoSocialIncomeFinaltxt.Text = FormatCurrency(IntegerA)
+                CoSocialIncomeFinaltxt.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.CoSocialSecurityIncome = CoSocialIncomeFinaltxt.Text
         ElseIf sender.Equals(CoRetirementIncometxt) Then
             If IsNumeric(CoRetirementIncometxt.Text) Then
                 CoRetirementIncometxt.Text = FormatCurrency(CoRetirementIncometxt.Text)
             Else
-                CoRetirementIncometxt.Text = FormatCurrency(IntegerA)
+                CoRetirementIncometxt.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.CoOtherAnnuities = CoRetirementIncometxt.Text
         ElseIf sender.Equals(CoRentalIncometxt) Then
             If IsNumeric(CoRentalIncometxt.Text) Then
                 CoRentalIncometxt.Text = FormatCurrency(CoRentalIncometxt.Text)
             Else
-                CoRentalIncometxt.Text = FormatCurrency(IntegerA)
+                CoRentalIncometxt.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.CoRentsReceived = CoRentalIncometxt.Text
         ElseIf sender.Equals(CoOtherFinaltxt) Then
             If IsNumeric(CoOtherFinaltxt.Text) Then
                 CoOtherFinaltxt.Text = FormatCurrency(CoOtherFinaltxt.Text)
             Else
-                CoOtherFinaltxt.Text = FormatCurrency(IntegerA)
+                CoOtherFinaltxt.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.CoOtherIncome = CoOtherFinaltxt.Text
         ElseIf sender.Equals(CoNetIncomeFinaltxt) Then
             If IsNumeric(CoNetIncomeFinaltxt.Text) Then
                 CoNetIncomeFinaltxt.Text = FormatCurrency(CoNetIncomeFinaltxt.Text)
             Else
-                CoNetIncomeFinaltxt.Text = FormatCurrency(IntegerA)
+                CoNetIncomeFinaltxt.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.CoNetIncome = CoNetIncomeFinaltxt.Text
         ElseIf sender.Equals(CoGrossIncomeFinaltxt) Then
             If IsNumeric(CoGrossIncomeFinaltxt.Text) Then
                 CoGrossIncomeFinaltxt.Text = FormatCurrency(CoGrossIncomeFinaltxt.Text)
             Else
-                CoGrossIncomeFinaltxt.Text = FormatCurrency(IntegerA)
+                CoGrossIncomeFinaltxt.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.CoGrossIncome = CoGrossIncomeFinaltxt.Text
         ElseIf sender.Equals(CoCommissionFinaltxt) Then
             If IsNumeric(CoCommissionFinaltxt.Text) Then
                 CoCommissionFinaltxt.Text = FormatCurrency(CoCommissionFinaltxt.Text)
             Else
-                CoCommissionFinaltxt.Text = FormatCurrency(IntegerA)
+                CoCommissionFinaltxt.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.CoTipsCommissionIncome = CoCommissionFinaltxt.Text
         ElseIf sender.Equals(CoChildSupportFinaltxt) Then
             If IsNumeric(CoChildSupportFinaltxt.Text) Then
                 CoChildSupportFinaltxt.Text = FormatCurrency(CoChildSupportFinaltxt.Text)
             Else
-                CoChildSupportFinaltxt.Text = FormatCurrency(IntegerA)
+                CoChildSupportFinaltxt.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.CoAlimonyIncome = CoChildSupportFinaltxt.Text
         End If
@@ -283,13 +283,13 @@ Partial Public Class MortgageReduction2011
         ' Records the box's text on entry so the Leave handler can restore it if the user types
         ' something non-numeric.
         If sender.Equals(PropertyTaxFinaltxt) Then
-            IntegerA = PropertyTaxFinaltxt.Text
+            PreviousValue = PropertyTaxFinaltxt.Text
         ElseIf sender.Equals(MortgagePaymentFinal) Then
-            IntegerA = MortgagePaymentFinal.Text
+            PreviousValue = MortgagePaymentFinal.Text
         ElseIf sender.Equals(InsuranceFinaltxt) Then
-            IntegerA = InsuranceFinaltxt.Text
+            PreviousValue = InsuranceFinaltxt.Text
         ElseIf sender.Equals(AssociationFinaltxt) Then
-            IntegerA = AssociationFinaltxt.Text
+            PreviousValue = AssociationFinaltxt.Text
         End If
     End Sub
 
@@ -304,7 +304,7 @@ Partial Public Class MortgageReduction2011
             Else
                 ' Falls back to the value captured when the box got focus, so invalid input undoes
                 ' the edit rather than clearing it.
-                PropertyTaxFinaltxt.Text = FormatCurrency(IntegerA)
+                PropertyTaxFinaltxt.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.PropertyTax = PropertyTaxFinaltxt.Text
 
@@ -312,7 +312,7 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(MortgagePaymentFinal.Text) Then
                 MortgagePaymentFinal.Text = FormatCurrency(MortgagePaymentFinal.Text)
             Else
-                MortgagePaymentFinal.Text = FormatCurrency(IntegerA)
+                MortgagePaymentFinal.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.Mortgage = MortgagePaymentFinal.Text
 
@@ -320,14 +320,14 @@ Partial Public Class MortgageReduction2011
             If IsNumeric(InsuranceFinaltxt.Text) Then
                 InsuranceFinaltxt.Text = FormatCurrency(InsuranceFinaltxt.Text)
             Else
-                InsuranceFinaltxt.Text = FormatCurrency(IntegerA)
+                InsuranceFinaltxt.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.HomeownersInsurance = InsuranceFinaltxt.Text
         ElseIf sender.Equals(AssociationFinaltxt) Then
             If IsNumeric(AssociationFinaltxt.Text) Then
                 AssociationFinaltxt.Text = FormatCurrency(AssociationFinaltxt.Text)
             Else
-                AssociationFinaltxt.Text = FormatCurrency(IntegerA)
+                AssociationFinaltxt.Text = FormatCurrency(PreviousValue)
             End If
             CurrentUser.User.AssociationFees = AssociationFinaltxt.Text
         End If
@@ -338,7 +338,7 @@ Partial Public Class MortgageReduction2011
     Private Sub OtherFinalExpense_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtherFinalExpense.Enter
         ' Captures the starting value before the tip is shown, for the revert in
         ' OtherFinalExpense_Leave.
-        IntegerA = OtherFinalExpense.Text
+        PreviousValue = OtherFinalExpense.Text
         FinancialTipBox.Visible = True
         Tiptxt2.Visible = True
         Tiptxt2.Text = "Other: " & vbNewLine & "- Make a list of all purchaces made in one month. You may find that your are buying items that you do not need and can eliminate from your monthly budget." & vbNewLine &
@@ -361,7 +361,7 @@ Partial Public Class MortgageReduction2011
 
         Else
             ' Restores the value captured on Enter.
-            OtherFinalExpense.Text = FormatCurrency(IntegerA)
+            OtherFinalExpense.Text = FormatCurrency(PreviousValue)
         End If
         ' The tip is hidden after the value is stored on the same Leave, matching the Enter that
         ' showed it.
@@ -375,14 +375,14 @@ Partial Public Class MortgageReduction2011
 
     Private Sub SecondMortgageFinaltxt_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondMortgageFinaltxt.Enter
         ' Captured so SecondMortgageFinaltxt_Leave can revert to it.
-        IntegerA = SecondMortgageFinaltxt.Text
+        PreviousValue = SecondMortgageFinaltxt.Text
     End Sub
 
     Private Sub SecondMortgageFinaltxt_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondMortgageFinaltxt.Leave
         If IsNumeric(SecondMortgageFinaltxt.Text) Then
             SecondMortgageFinaltxt.Text = FormatCurrency(SecondMortgageFinaltxt.Text)
         Else
-            SecondMortgageFinaltxt.Text = FormatCurrency(IntegerA)
+            SecondMortgageFinaltxt.Text = FormatCurrency(PreviousValue)
         End If
         ' No CashFlow call here either, so the running total is not refreshed by this box.
         CurrentUser.User.SecondMortagePayment = SecondMortgageFinaltxt.Text
@@ -399,11 +399,11 @@ Partial Public Class MortgageReduction2011
 
         ' An empty page marker means no page has been shown yet. Page1 is opened and its intro
         ' video loaded before the save proceeds.
-        If a = "" Then
+        If CurrentPage = "" Then
             Panel1.Visible = False
             Panel2.Visible = True
             Page1.BringToFront()
-            a = "Page1"
+            CurrentPage = "Page1"
             If Page1.Visible = True Then
                 PersonalBtn.BackgroundImage = My.Resources.GUI_108
                 AxWindowsMediaPlayer1.Visible = True
@@ -423,7 +423,7 @@ Partial Public Class MortgageReduction2011
         End If
 
         ' Because of the Or, NextPageHandler runs for every page value except "Page14".
-        If a <> "Page14" Or a = "Page15" Then
+        If CurrentPage <> "Page14" Or CurrentPage = "Page15" Then
             Call NextPageHandler()
         End If
 

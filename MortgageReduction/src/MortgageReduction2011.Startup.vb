@@ -13,9 +13,9 @@ Partial Public Class MortgageReduction2011
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        ' The exit confirmation appears only for a normal user close. When BooleanCheck is set,
+        ' The exit confirmation appears only for a normal user close. When Exiting is set,
         ' the form closes without asking.
-        If Instance.BooleanCheck = False Then
+        If Instance.Exiting = False Then
             Dim ret As MsgBoxResult = MsgBox("Are you sure you would like to exit?", MsgBoxStyle.YesNo, "Exit?")
 
             If ret = MsgBoxResult.No Then
@@ -54,8 +54,8 @@ Partial Public Class MortgageReduction2011
         Dim pd As New PreventDuplicate
         pd.Main()
 
-        ' When BooleanCheck is already True, load stops before any page or dialog is prepared.
-        If Instance.BooleanCheck = True Then
+        ' When Exiting is already True, load stops before any page or dialog is prepared.
+        If Instance.Exiting = True Then
             Exit Sub
         End If
 
@@ -127,10 +127,10 @@ Partial Public Class MortgageReduction2011
 
             HandleVisibility()
         Else
-            ' After the first start, this form is made invisible. Setting BooleanCheck skips the
+            ' After the first start, this form is made invisible. Setting Exiting skips the
             ' exit prompt, and setting JourneyCheck makes Activated close the form.
             Me.Opacity = 0
-            Instance.BooleanCheck = True
+            Instance.Exiting = True
             Instance.JourneyCheck = "Journey"
         End If
 
@@ -139,8 +139,8 @@ Partial Public Class MortgageReduction2011
 
     Private Sub HandleVisibility()
 
-        ' KeyCheck stays visible only when Instance.a is "Page15".
-        If Instance.a <> "Page15" Then
+        ' KeyCheck stays visible only when Instance.CurrentPage is "Page15".
+        If Instance.CurrentPage <> "Page15" Then
             KeyCheck.Visible = False
         End If
 

@@ -16,7 +16,7 @@ Public Class PreventDuplicate
         Catch ex As System.IO.IOException
             lockFile.Close()
             MsgBox("Mortgage Reduction is already running.", MsgBoxStyle.Information, "Mortgage Reduction")
-            Instance.BooleanCheck = True
+            Instance.Exiting = True
             Application.Exit()
         End Try
     End Sub

@@ -12,9 +12,9 @@ Public Class LicenceTests
         Ui.Run(Sub()
                    Dim main = StartAccepted()
                    File.Delete(Files & "Final_Document.pdf")
-                   Instance.a = "Page14"
+                   Instance.CurrentPage = "Page14"
                    Ui.Click(main.NextBtn)
-                   Assert.Equal("Page15", Instance.a)
+                   Assert.Equal("Page15", Instance.CurrentPage)
                    Assert.True(main.KeyCheck.Visible)
 
                    main.KeyString.Text = "ABCD-1234-EFGH"
@@ -38,11 +38,11 @@ Public Class LicenceTests
         Ui.Run(Sub()
                    Dim main = StartAccepted()
                    File.WriteAllText(Files & "SaveFiles/LicenseAgreement/Crypt.txt", "ABCD-1234-EFGH")
-                   Instance.a = "Page14"
+                   Instance.CurrentPage = "Page14"
                    Ui.Answer("OK")
                    Ui.Click(main.NextBtn)
                    Assert.Contains("Sorry there was an issue processing your request please try again!1", Ui.Last)
-                   Assert.Equal("Page14", Instance.a)
+                   Assert.Equal("Page14", Instance.CurrentPage)
                    Assert.Equal("ABCD-1234-EFGH", KeyText())
                    Assert.Null(Ui.Open(Of MortgageReduction2012.FormStartup)())
                End Sub)

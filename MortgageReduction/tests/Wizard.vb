@@ -14,11 +14,11 @@ Public Module Wizard
             f.Dispose()
         Next
         Application.DoEvents()
-        Instance.BooleanCheck = False
+        Instance.Exiting = False
         Instance.Startup = False
         Instance.load = False
         Instance.JourneyCheck = ""
-        Instance.a = ""
+        Instance.CurrentPage = ""
         Instance.HardshipPage = "Opening"
         CurrentUser.User = New CurrentUser
         Mortgage_Reduction.My.MyProject.Forms.MortgageReduction2011 = Nothing

@@ -51,7 +51,7 @@ Public Class WizardTests
                                                 j.ContinueBtn.PerformClick()
                                             End Sub)
                    Assert.Contains("already be running", Ui.Last)
-                   Assert.True(Instance.BooleanCheck)
+                   Assert.True(Instance.Exiting)
 
                    main = StartFinished("No", Sub(j)
                                                   j.RadioButton2.Checked = True
@@ -62,7 +62,7 @@ Public Class WizardTests
                    Assert.True(main.Enabled)
 
                    StartFinished("No", Sub(j) j.Exitbtn.PerformClick())
-                   Assert.True(Instance.BooleanCheck)
+                   Assert.True(Instance.Exiting)
                    Assert.Equal("", Instance.JourneyCheck)
                End Sub)
     End Sub
@@ -83,7 +83,7 @@ Public Class WizardTests
                        Ui.Answer("OK")
                        Start()
                        Assert.Contains("already running", Ui.Last)
-                       Assert.True(Instance.BooleanCheck)
+                       Assert.True(Instance.Exiting)
                        Assert.Null(Ui.Open(Of LicenseAgreement)())
                    Finally
                        first.Kill()
@@ -103,7 +103,7 @@ Public Class WizardTests
         Ui.Click(main.NextBtn)
         main.Bankruptcychkyes.Checked = bankrupt
         Ui.Click(main.NextBtn)
-        While Instance.a <> "Page3"
+        While Instance.CurrentPage <> "Page3"
             Ui.Click(main.NextBtn)
         End While
     End Sub
@@ -118,18 +118,18 @@ Public Class WizardTests
                    main.LoanIDtxt.Text = "LN-4455"
                    Enter(main.MortgageBalancetxt, "250000")
                    Ui.Click(main.NextBtn)
-                   Assert.Equal("Page2", Instance.a)
+                   Assert.Equal("Page2", Instance.CurrentPage)
                    Assert.True(InFront(main.Page2))
                    Assert.Equal(car + 45, main.Car.Left)
                    Assert.Equal("LN-4455", CurrentUser.User.LoanId)
                    Assert.Equal(250000.0, CurrentUser.User.MortgageBalance)
 
                    Dim pages As New List(Of String)
-                   While Instance.a <> "Page14"
-                       If Instance.a = "Page3" Then main.FullNametxt.Text = "Pat Walker"
-                       If Instance.a = "Page4" Then Enter(main.GrossIncometxt, "5200")
+                   While Instance.CurrentPage <> "Page14"
+                       If Instance.CurrentPage = "Page3" Then main.FullNametxt.Text = "Pat Walker"
+                       If Instance.CurrentPage = "Page4" Then Enter(main.GrossIncometxt, "5200")
                        Ui.Click(main.NextBtn)
-                       pages.Add(Instance.a)
+                       pages.Add(Instance.CurrentPage)
                    End While
                    Assert.DoesNotContain("BankruptPage", pages)
                    Assert.DoesNotContain("Page3.5", pages)
@@ -149,21 +149,21 @@ Public Class WizardTests
                    Ui.Click(main.NextBtn)
                    main.Bankruptcychkyes.Checked = True
                    Ui.Click(main.NextBtn)
-                   Assert.Equal("BankruptPage", Instance.a)
+                   Assert.Equal("BankruptPage", Instance.CurrentPage)
                    Assert.True(CurrentUser.User.Bankruptcy)
-                   While Instance.a <> "Page3"
+                   While Instance.CurrentPage <> "Page3"
                        Ui.Click(main.NextBtn)
                    End While
                    main.CoBorrowchkyes.Checked = True
                    Ui.Click(main.NextBtn)
-                   Assert.Equal("Page3.5", Instance.a)
+                   Assert.Equal("Page3.5", Instance.CurrentPage)
                    Assert.True(CurrentUser.User.CoBorrower)
                    main.CoBorrowertxt.Text = "Sam Walker"
                    Ui.Click(main.NextBtn)
-                   Assert.Equal("Page4", Instance.a)
+                   Assert.Equal("Page4", Instance.CurrentPage)
                    Assert.Equal("Sam Walker", CurrentUser.User.CoBorrowerName)
                    Ui.Click(main.NextBtn)
-                   Assert.Equal("Page4.5", Instance.a)
+                   Assert.Equal("Page4.5", Instance.CurrentPage)
                End Sub)
     End Sub
 
@@ -173,16 +173,16 @@ Public Class WizardTests
                    Dim main = StartAccepted()
                    WalkToNamePage(main, False)
                    Ui.Click(main.NextBtn)
-                   Assert.Equal("Page4", Instance.a)
+                   Assert.Equal("Page4", Instance.CurrentPage)
                    Dim car = main.Car.Left
                    Ui.Click(main.BackBtn)
-                   Assert.Equal("Page3", Instance.a)
+                   Assert.Equal("Page3", Instance.CurrentPage)
                    Assert.True(InFront(main.Page3))
                    Assert.Equal(car - 45, main.Car.Left)
                    Dim pages As New List(Of String)
-                   While Instance.a <> "Page1"
+                   While Instance.CurrentPage <> "Page1"
                        Ui.Click(main.BackBtn)
-                       pages.Add(Instance.a)
+                       pages.Add(Instance.CurrentPage)
                    End While
                    Assert.Equal(New String() {"QuestionaireContinued5", "QuestionaireContinued4", "QuestionaireContinued3", "QuestionaireContinued2", "QuestionaireContinued", "Page2", "Page1"}, pages.ToArray())
                    Assert.True(InFront(main.Page1))
@@ -190,10 +190,10 @@ Public Class WizardTests
                    ' The co-borrower's pensions and other incomes reach their own lines on Page11 and come back from it.
                    Enter(main.CoInvestmenttxt, "50")
                    Enter(main.CoOthertxt, "20")
-                   Instance.a = "Page4.5"
+                   Instance.CurrentPage = "Page4.5"
                    Ui.Click(main.NextBtn)
                    CurrentUser.User.TaxType = "NotIncluded"
-                   Instance.a = "Page10"
+                   Instance.CurrentPage = "Page10"
                    Ui.Click(main.NextBtn)
                    Assert.Equal("$20.00", main.CoRetirementIncometxt.Text)
                    Assert.Equal("$50.00", main.CoOtherFinaltxt.Text)
@@ -258,7 +258,7 @@ Public Class WizardTests
         CurrentUser.User.GrossIncome = gross
         CurrentUser.User.Mortgage = mortgage
         CurrentUser.User.MortgageBalance = balance
-        Instance.a = "Page9"
+        Instance.CurrentPage = "Page9"
         Ui.Click(main.NextBtn)
     End Sub
 
@@ -268,7 +268,7 @@ Public Class WizardTests
                    Dim main = StartAccepted()
                    Ui.Click(main.Beginbtn)
                    TestModification(main, 5000, 2000, 200000)
-                   Assert.Equal("Page10", Instance.a)
+                   Assert.Equal("Page10", Instance.CurrentPage)
                    Assert.True(InFront(main.Page10Approved))
                    Assert.Equal("APPROVED", main.HAMPStatusFinaltxt.Text)
                    Assert.Equal("$1,550.00", main.NewMortgagetxt.Text)
@@ -298,9 +298,9 @@ Public Class WizardTests
                        CurrentUser.User.Mortgage = 2000
                        CurrentUser.User.Groceries = 520
                        CurrentUser.User.TaxType = "NotIncluded"
-                       Instance.a = "Page10"
+                       Instance.CurrentPage = "Page10"
                        Ui.Click(main.NextBtn)
-                       Assert.Equal("Page11", Instance.a)
+                       Assert.Equal("Page11", Instance.CurrentPage)
                        Assert.True(InFront(main.Page11))
                        Assert.Equal(band(1), main.Traditionaltxt.Text)
                        Assert.Equal(CDbl(band(0)) - 3000, CDbl(main.CashFlowFinaltxt.Text))
@@ -311,7 +311,7 @@ Public Class WizardTests
                        Ui.Click(main.NextBtn)
                        Ui.Click(main.BackBtn)
                        Ui.Click(main.BackBtn)
-                       Assert.Equal("Page10", Instance.a)
+                       Assert.Equal("Page10", Instance.CurrentPage)
                        Assert.Null(Ui.Open(Of WindowsPlayer)())
                    Next
                End Sub)
@@ -322,12 +322,12 @@ Public Class WizardTests
         Ui.Run(Sub()
                    Dim main = StartAccepted()
                    Ui.Click(main.Beginbtn)
-                   Instance.a = "Page12.5"
+                   Instance.CurrentPage = "Page12.5"
                    Ui.Click(main.NextBtn)
-                   Assert.Equal("Page13", Instance.a)
+                   Assert.Equal("Page13", Instance.CurrentPage)
                    main.HardshipYes.Checked = True
                    Ui.Click(main.NextBtn)
-                   Assert.Equal("Page13.5", Instance.a)
+                   Assert.Equal("Page13.5", Instance.CurrentPage)
                    Assert.True(main.Harshiptxt.Visible)
                    Assert.Contains("keep your home", main.HardshipTipBox.Text)
 
@@ -339,13 +339,13 @@ Public Class WizardTests
                        Assert.Equal("9 / " & main.Harshiptxt.MaxLength, main.Charlbl.Text)
                        Ui.Click(main.NextBtn)
                    Next
-                   Assert.Equal("Page14", Instance.a)
+                   Assert.Equal("Page14", Instance.CurrentPage)
                    Assert.Equal("Section 0", CurrentUser.User.Opening)
                    Assert.Equal("Section 1", CurrentUser.User.Reason)
                    Assert.Equal("Section 2", CurrentUser.User.Improve)
                    Assert.Equal("Section 3", CurrentUser.User.Help)
 
-                   Instance.a = "Page13.5"
+                   Instance.CurrentPage = "Page13.5"
                    Ui.Click(main.BackBtn)
                    Assert.Equal("Improve", Instance.HardshipPage)
                    Assert.Equal("Section 2", main.Harshiptxt.Text)
@@ -386,7 +386,7 @@ Public Class WizardTests
                    Assert.Equal("12 Elm Street #4", CurrentUser.User.PropertyAddress)
                    Assert.Equal(250000.0, CurrentUser.User.MortgageBalance)
                    Assert.True(CurrentUser.User.Bankruptcy)
-                   Assert.Equal("Page3", Instance.a)
+                   Assert.Equal("Page3", Instance.CurrentPage)
                    Assert.True(InFront(main.Page3))
                    Assert.Equal("Pat Saver", main.FullNametxt.Text)
                    Assert.False(load.Visible)
@@ -397,7 +397,7 @@ Public Class WizardTests
                    load.Loadbtn1.PerformClick()
                    Assert.Equal("", CurrentUser.User.Name)
                    Assert.True(main.Enabled)
-                   Assert.Equal("", Instance.a)
+                   Assert.Equal("", Instance.CurrentPage)
                End Sub)
     End Sub
 
@@ -405,7 +405,7 @@ Public Class WizardTests
     Public Sub SavingNeedsANameAndAsksBeforeOverwriting()
         Ui.Run(Sub()
                    Dim main = StartAccepted()
-                   Instance.a = "Page14"
+                   Instance.CurrentPage = "Page14"
                    Ui.Click(main.SaveBtn)
                    Assert.NotNull(Ui.Open(Of SavePopUp)())
                    Assert.Equal(New String() {"NewModification.txt"}, Directory.GetFiles(Files & "SaveFiles").Select(Function(f) Path.GetFileName(f)).ToArray())
