@@ -1,6 +1,6 @@
 Public Class Load
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loadbtn1.Click
+    Private Sub Loadbtn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loadbtn1.Click
 
 
         ' Every entry other than "NewModification" is taken as a saved modification name.
@@ -13,9 +13,7 @@ Public Class Load
             My.Forms.MortgageReduction2011.Enabled = True
             My.Forms.MortgageReduction2011.Opacity = 100
             My.Forms.MortgageReduction2011.AxWindowsMediaPlayer1.Visible = True
-            Dim media As WMPLib.IWMPMedia
-            media = My.Forms.MortgageReduction2011.AxWindowsMediaPlayer1.newMedia(Application.StartupPath + "\WMA\1Begin.wmv")
-            My.Forms.MortgageReduction2011.AxWindowsMediaPlayer1.currentMedia = media
+            My.Forms.MortgageReduction2011.AxWindowsMediaPlayer1.currentMedia = My.Forms.MortgageReduction2011.AxWindowsMediaPlayer1.newMedia(Application.StartupPath + "\WMA\1Begin.wmv")
             My.Forms.MortgageReduction2011.AxWindowsMediaPlayer1.stretchToFit = True
         End If
         ' Must be set before Me.Close(), because Load_FormClosing exits the application whenever

@@ -88,8 +88,7 @@ Partial Public Class MortgageReduction2011
                 Panel2.Visible = False
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim SecondPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\1Begin.wmv")
-                AxWindowsMediaPlayer1.currentMedia = SecondPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\1Begin.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 ' Leaving Page1 returns to the opening panel, and the empty state name means no
                 ' page case matches after that.
@@ -101,8 +100,7 @@ Partial Public Class MortgageReduction2011
                 Instance.CurrentPage = "Page1"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim FirstPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\2FirstPage.wmv")
-                AxWindowsMediaPlayer1.currentMedia = FirstPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\2FirstPage.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarBackward()
             Case "BankruptPage"
@@ -110,8 +108,7 @@ Partial Public Class MortgageReduction2011
                 Instance.CurrentPage = "Page2"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim SecondPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\3SecondPageFirstQuestionaire.wmv")
-                AxWindowsMediaPlayer1.currentMedia = SecondPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\3SecondPageFirstQuestionaire.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
 
             Case "QuestionaireContinued"
@@ -125,8 +122,7 @@ Partial Public Class MortgageReduction2011
                     Instance.CurrentPage = "Page2"
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
-                    Dim SecondPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\3SecondPageFirstQuestionaire.wmv")
-                    AxWindowsMediaPlayer1.currentMedia = SecondPageClip
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\3SecondPageFirstQuestionaire.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
                 End If
                 CarBackward()
@@ -158,8 +154,7 @@ Partial Public Class MortgageReduction2011
                 ' previous clip stops instead of playing behind the page.
                 TvBox1.Visible = False
                 AxWindowsMediaPlayer1.Visible = False
-                Dim ThirdPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia("")
-                AxWindowsMediaPlayer1.currentMedia = ThirdPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarBackward()
 
@@ -168,8 +163,7 @@ Partial Public Class MortgageReduction2011
                 Instance.CurrentPage = "Page3"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim ThirdPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\4BorrowerInformation.wmv")
-                AxWindowsMediaPlayer1.currentMedia = ThirdPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\4BorrowerInformation.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
 
             Case "Page4"
@@ -181,16 +175,14 @@ Partial Public Class MortgageReduction2011
                     CoPage3.BringToFront()
                     TvBox1.Visible = False
                     AxWindowsMediaPlayer1.Visible = False
-                    Dim ThirdPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia("")
-                    AxWindowsMediaPlayer1.currentMedia = ThirdPageClip
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                     AxWindowsMediaPlayer1.stretchToFit = True
                 Else
                     Instance.CurrentPage = "Page3"
                     Page3.BringToFront()
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
-                    Dim ThirdPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\4BorrowerInformation.wmv")
-                    AxWindowsMediaPlayer1.currentMedia = ThirdPageClip
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\4BorrowerInformation.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
 
                 End If
@@ -203,8 +195,7 @@ Partial Public Class MortgageReduction2011
                 Instance.CurrentPage = "Page4"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim FourthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\5BorrowerIncome.wmv")
-                AxWindowsMediaPlayer1.currentMedia = FourthPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\5BorrowerIncome.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
 
             Case "Page5"
@@ -218,8 +209,7 @@ Partial Public Class MortgageReduction2011
                     Instance.CurrentPage = "Page4"
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
-                    Dim FourthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\5BorrowerIncome.wmv")
-                    AxWindowsMediaPlayer1.currentMedia = FourthPageClip
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\5BorrowerIncome.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
                 End If
                 CarBackward()
@@ -229,8 +219,7 @@ Partial Public Class MortgageReduction2011
                 Instance.CurrentPage = "Page5"
                 TvBox1.Visible = False
                 AxWindowsMediaPlayer1.Visible = False
-                Dim FifthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia("")
-                AxWindowsMediaPlayer1.currentMedia = FifthPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarBackward()
             Case "Page7"
@@ -238,8 +227,7 @@ Partial Public Class MortgageReduction2011
                 Instance.CurrentPage = "Page6"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim FifthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\6MonthlyMortgage.wmv")
-                AxWindowsMediaPlayer1.currentMedia = FifthPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\6MonthlyMortgage.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarBackward()
             Case "Page8"
@@ -248,8 +236,7 @@ Partial Public Class MortgageReduction2011
                 Instance.CurrentPage = "Page7"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim FifthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\7AdditionalMonthlyExpendatures.wmv")
-                AxWindowsMediaPlayer1.currentMedia = FifthPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\7AdditionalMonthlyExpendatures.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarBackward()
             Case "Page9"
@@ -258,8 +245,7 @@ Partial Public Class MortgageReduction2011
                 Instance.CurrentPage = "Page8"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim FifthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\8Utilities.wmv")
-                AxWindowsMediaPlayer1.currentMedia = FifthPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\8Utilities.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarBackward()
             Case "Page10"
@@ -269,8 +255,7 @@ Partial Public Class MortgageReduction2011
                 MonthlyBtn.BackgroundImage = My.Resources.GUI_110
                 TvBox1.Visible = False
                 AxWindowsMediaPlayer1.Visible = False
-                Dim ThirdPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia("")
-                AxWindowsMediaPlayer1.currentMedia = ThirdPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarBackward()
             Case "Page11"
@@ -292,8 +277,7 @@ Partial Public Class MortgageReduction2011
                     Page10Approved.BringToFront()
 
                     AxWindowsMediaPlayer1.Visible = True
-                    Dim SeventhPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\Approved.wmv")
-                    AxWindowsMediaPlayer1.currentMedia = SeventhPageClip
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\Approved.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
                     NewMortgagetxt.Text = FormatCurrency(ThirtyOnePercent())
 
@@ -306,8 +290,7 @@ Partial Public Class MortgageReduction2011
                     CurrentMonthlyResulttxt.Text = FormatCurrency(MonthlyHouseHoldExpences)
 
                     AxWindowsMediaPlayer1.Visible = True
-                    Dim SeventhPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\Denied.wmv")
-                    AxWindowsMediaPlayer1.currentMedia = SeventhPageClip
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\Denied.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
                 End If
 
@@ -320,8 +303,7 @@ Partial Public Class MortgageReduction2011
                 Dim WindowsMediaPlayer As WindowsPlayer = WindowsPlayer
                 WindowsMediaPlayer.Show()
                 AxWindowsMediaPlayer1.Visible = False
-                Dim SeventhPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia("")
-                AxWindowsMediaPlayer1.currentMedia = SeventhPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarBackward()
             Case "Page12.5"
@@ -329,8 +311,7 @@ Partial Public Class MortgageReduction2011
                 Page12.BringToFront()
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim TwelvethPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\9Hardship.wmv")
-                AxWindowsMediaPlayer1.currentMedia = TwelvethPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\9Hardship.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarBackward()
                 ' Leaving Page12.5 hides and clears the tip, so Page12 shows no leftover text.
@@ -381,8 +362,7 @@ Partial Public Class MortgageReduction2011
                 Page13.BringToFront()
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim XthPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\10HardshipLetter.wmv")
-                AxWindowsMediaPlayer1.currentMedia = XthPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\10HardshipLetter.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarBackward()
                 ' Returning from Page14 or Page15 re-enables NextBtn and hides KeyCheck.
@@ -397,8 +377,7 @@ Partial Public Class MortgageReduction2011
                 Page14.BringToFront()
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim XiPageClip As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\11DocumentChecklist.wmv")
-                AxWindowsMediaPlayer1.currentMedia = XiPageClip
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\11DocumentChecklist.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarBackward()
         End Select
@@ -469,7 +448,7 @@ Partial Public Class MortgageReduction2011
     ''' Answering Yes hides the separate mailing address field. The field appears only when the
     ''' answer is not Yes.
     ''' </summary>
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MailingChkYes.CheckedChanged
+    Private Sub MailingChkYes_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MailingChkYes.CheckedChanged
         If MailingChkYes.Checked = True Then
             Label28.Visible = False
             MailingAddresstxt.Visible = False

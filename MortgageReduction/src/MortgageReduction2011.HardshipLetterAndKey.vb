@@ -128,8 +128,7 @@ Partial Public Class MortgageReduction2011
                 Page14.BringToFront()
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim media As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\11DocumentChecklist.wmv")
-                AxWindowsMediaPlayer1.currentMedia = media
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\11DocumentChecklist.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarForward()
         End Select
@@ -170,8 +169,7 @@ Partial Public Class MortgageReduction2011
                 Hardshiplbl.Text = "Explain why you want to keep your home"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim media As WMPLib.IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\10HardshipLetter.wmv")
-                AxWindowsMediaPlayer1.currentMedia = media
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\10HardshipLetter.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
 
 

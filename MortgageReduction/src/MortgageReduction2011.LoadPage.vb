@@ -27,8 +27,7 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.Visible = True
                 ' Narration videos are loaded by file name from the WMA folder beside the
                 ' executable.
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "1Begin.wmv")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "1Begin.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page2"
                 Page1.BringToFront()
@@ -36,16 +35,14 @@ Partial Public Class MortgageReduction2011
                 Instance.CurrentPage = "Page1"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "2FirstPage.wmv")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "2FirstPage.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "BankruptPage"
                 Page2.BringToFront()
                 Instance.CurrentPage = "Page2"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "3SecondPageFirstQuestionaire.wmv")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "3SecondPageFirstQuestionaire.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "QuestionaireContinued"
                 ' A user who reported bankruptcy steps back through BankruptPage. Everyone else
@@ -58,8 +55,7 @@ Partial Public Class MortgageReduction2011
                     Instance.CurrentPage = "Page2"
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
-                    Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "3SecondPageFirstQuestionaire.wmv")
-                    AxWindowsMediaPlayer1.currentMedia = newMedia6
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "3SecondPageFirstQuestionaire.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
                 End If
 
@@ -88,16 +84,14 @@ Partial Public Class MortgageReduction2011
                 AxWindowsMediaPlayer1.Visible = False
                 ' Pages without narration hide the player and load an empty media path in place of
                 ' a video file.
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia("")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page3.5"
                 Page3.BringToFront()
                 Instance.CurrentPage = "Page3"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "4BorrowerInformation.wmv")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "4BorrowerInformation.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page4"
                 ' With a co-borrower, CoPage3 sits between Page3 and Page4 under the name
@@ -107,16 +101,14 @@ Partial Public Class MortgageReduction2011
                     CoPage3.BringToFront()
                     TvBox1.Visible = False
                     AxWindowsMediaPlayer1.Visible = False
-                    Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia("")
-                    AxWindowsMediaPlayer1.currentMedia = newMedia6
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                     AxWindowsMediaPlayer1.stretchToFit = True
                 Else
                     Instance.CurrentPage = "Page3"
                     Page3.BringToFront()
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
-                    Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "4BorrowerInformation.wmv")
-                    AxWindowsMediaPlayer1.currentMedia = newMedia6
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "4BorrowerInformation.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
                 End If
 
@@ -129,8 +121,7 @@ Partial Public Class MortgageReduction2011
                 Instance.CurrentPage = "Page4"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "5BorrowerIncome.wmv")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "5BorrowerIncome.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page5"
                 ' Likewise CoPage4 is stored as "Page4.5" and is only reached when there is a
@@ -143,8 +134,7 @@ Partial Public Class MortgageReduction2011
                     Instance.CurrentPage = "Page4"
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
-                    Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "5BorrowerIncome.wmv")
-                    AxWindowsMediaPlayer1.currentMedia = newMedia6
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "5BorrowerIncome.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
                 End If
             Case "Page6"
@@ -152,32 +142,28 @@ Partial Public Class MortgageReduction2011
                 Instance.CurrentPage = "Page5"
                 TvBox1.Visible = False
                 AxWindowsMediaPlayer1.Visible = False
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia("")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page7"
                 Page6.BringToFront()
                 Instance.CurrentPage = "Page6"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "6MonthlyMortgage.wmv")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "6MonthlyMortgage.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page8"
                 Page7.BringToFront()
                 Instance.CurrentPage = "Page7"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "7AdditionalMonthlyExpendatures.wmv")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "7AdditionalMonthlyExpendatures.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page9"
                 Page8.BringToFront()
                 Instance.CurrentPage = "Page8"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "8Utilities.wmv")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "8Utilities.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page10"
                 Page9.BringToFront()
@@ -186,8 +172,7 @@ Partial Public Class MortgageReduction2011
                 MonthlyBtn.BackgroundImage = My.Resources.GUI_110
                 TvBox1.Visible = False
                 AxWindowsMediaPlayer1.Visible = False
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia("")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page11"
                 Instance.CurrentPage = "Page10"
@@ -209,8 +194,7 @@ Partial Public Class MortgageReduction2011
                 If LoanModCalc(monthlyexpenses, IncomeCalcGross, CurrentUser.User.MortgageBalance) = True Then
                     Page10Approved.BringToFront()
                     AxWindowsMediaPlayer1.Visible = True
-                    Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "Approved.wmv")
-                    AxWindowsMediaPlayer1.currentMedia = newMedia6
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "Approved.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
                     NewMortgagetxt.Text = FormatCurrency(ThirtyOnePercent)
 
@@ -219,8 +203,7 @@ Partial Public Class MortgageReduction2011
                     Percent31txt.Text = FormatCurrency(ThirtyOnePercent)
                     CurrentMonthlyResulttxt.Text = FormatCurrency(CurrentUser.User.Mortgage)
                     AxWindowsMediaPlayer1.Visible = True
-                    Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "Denied.wmv")
-                    AxWindowsMediaPlayer1.currentMedia = newMedia6
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "Denied.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
                 End If
             Case "Page12"
@@ -230,8 +213,7 @@ Partial Public Class MortgageReduction2011
                 Page11.BringToFront()
                 TvBox1.Visible = False
                 AxWindowsMediaPlayer1.Visible = False
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia("")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page12p5"
                 Instance.CurrentPage = "Page12"
@@ -240,8 +222,7 @@ Partial Public Class MortgageReduction2011
                 Page12.BringToFront()
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "9Hardship.wmv")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "9Hardship.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
             Case "Page13"
                 Instance.CurrentPage = "Page12p5"
@@ -271,8 +252,7 @@ Partial Public Class MortgageReduction2011
                 Page13.BringToFront()
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "10HardshipLetter.wmv")
-                AxWindowsMediaPlayer1.currentMedia = newMedia6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "10HardshipLetter.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
 
 
@@ -373,8 +353,7 @@ Partial Public Class MortgageReduction2011
 
         TvBox1.Visible = True
         AxWindowsMediaPlayer1.Visible = True
-        Dim newMedia6 As IWMPMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "2FirstPage.wmv")
-        AxWindowsMediaPlayer1.currentMedia = newMedia6
+        AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\" & "2FirstPage.wmv")
         AxWindowsMediaPlayer1.stretchToFit = True
         CarForward()
     End Sub

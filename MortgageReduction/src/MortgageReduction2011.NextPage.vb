@@ -54,13 +54,9 @@ Partial Public Class MortgageReduction2011
                 'Setting the amount I want to move forward ( I did it this way to keep the code readable)
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim stat8 As IWMPMedia
-                Dim tr9 As String
                 ' The guidance videos are loaded from the WMA folder beside the executable, by
                 ' file name.
-                tr9 = Application.StartupPath & "\WMA\3SecondPageFirstQuestionaire.wmv"
-                stat8 = AxWindowsMediaPlayer1.newMedia(tr9)
-                AxWindowsMediaPlayer1.currentMedia = stat8
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\3SecondPageFirstQuestionaire.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarForward()
 
@@ -373,11 +369,7 @@ Partial Public Class MortgageReduction2011
                 Instance.CurrentPage = "Page3"
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim stat7 As IWMPMedia
-                Dim tr8 As String
-                tr8 = Application.StartupPath & "\WMA\4BorrowerInformation.wmv"
-                stat7 = AxWindowsMediaPlayer1.newMedia(tr8)
-                AxWindowsMediaPlayer1.currentMedia = stat7
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\4BorrowerInformation.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarForward()
 
@@ -393,9 +385,7 @@ Partial Public Class MortgageReduction2011
                     Instance.CurrentPage = "Page3.5"
                     TvBox1.Visible = False
                     AxWindowsMediaPlayer1.Visible = False
-                    Dim stat5 As IWMPMedia
-                    stat5 = AxWindowsMediaPlayer1.newMedia("")
-                    AxWindowsMediaPlayer1.currentMedia = stat5
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                     AxWindowsMediaPlayer1.stretchToFit = True
                 Else
                     Page4.BringToFront()
@@ -404,11 +394,7 @@ Partial Public Class MortgageReduction2011
                     PropertyBtn.BackgroundImage = My.Resources.GUI_102
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
-                    Dim stat4 As IWMPMedia
-                    Dim tr4 As String
-                    tr4 = Application.StartupPath & "\WMA\5BorrowerIncome.wmv"
-                    stat4 = AxWindowsMediaPlayer1.newMedia(tr4)
-                    AxWindowsMediaPlayer1.currentMedia = stat4
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\5BorrowerIncome.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
 
 
@@ -448,11 +434,7 @@ Partial Public Class MortgageReduction2011
 
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim stat3 As IWMPMedia
-                Dim tr3 As String
-                tr3 = Application.StartupPath & "\WMA\5BorrowerIncome.wmv"
-                stat3 = AxWindowsMediaPlayer1.newMedia(tr3)
-                AxWindowsMediaPlayer1.currentMedia = stat3
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\5BorrowerIncome.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
 
             Case "Page4"
@@ -499,9 +481,7 @@ Partial Public Class MortgageReduction2011
 
                 TvBox1.Visible = False
                 AxWindowsMediaPlayer1.Visible = False
-                Dim stat6 As IWMPMedia
-                stat6 = AxWindowsMediaPlayer1.newMedia("")
-                AxWindowsMediaPlayer1.currentMedia = stat6
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarForward()
 
@@ -547,11 +527,7 @@ Partial Public Class MortgageReduction2011
 
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim stat2 As IWMPMedia
-                Dim tr2 As String
-                tr2 = Application.StartupPath & "\WMA\6MonthlyMortgage.wmv"
-                stat2 = AxWindowsMediaPlayer1.newMedia(tr2)
-                AxWindowsMediaPlayer1.currentMedia = stat2
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\6MonthlyMortgage.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
 
                 ' Visibility is decided once, on leaving Page5. Changing ScndYesRadio later does
@@ -607,11 +583,7 @@ Partial Public Class MortgageReduction2011
 
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim stat1 As IWMPMedia
-                Dim tr1 As String
-                tr1 = Application.StartupPath & "\WMA\7AdditionalMonthlyExpendatures.wmv"
-                stat1 = AxWindowsMediaPlayer1.newMedia(tr1)
-                AxWindowsMediaPlayer1.currentMedia = stat1
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\7AdditionalMonthlyExpendatures.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
 
                 CarForward()
@@ -643,11 +615,7 @@ Partial Public Class MortgageReduction2011
 
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim stat As IWMPMedia
-                Dim tr As String
-                tr = Application.StartupPath & "\WMA\8Utilities.wmv"
-                stat = AxWindowsMediaPlayer1.newMedia(tr)
-                AxWindowsMediaPlayer1.currentMedia = stat
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\8Utilities.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 CarForward()
 
@@ -684,9 +652,7 @@ Partial Public Class MortgageReduction2011
 
                 TvBox1.Visible = False
                 AxWindowsMediaPlayer1.Visible = False
-                Dim stat13 As IWMPMedia
-                stat13 = AxWindowsMediaPlayer1.newMedia("")
-                AxWindowsMediaPlayer1.currentMedia = stat13
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                 AxWindowsMediaPlayer1.stretchToFit = True
 
                 CarForward()
@@ -717,11 +683,7 @@ Partial Public Class MortgageReduction2011
 
                     AxWindowsMediaPlayer1.Visible = True
 
-                    Dim stat5 As IWMPMedia
-                    Dim tr7 As String
-                    tr7 = Application.StartupPath & "\WMA\Approved.wmv"
-                    stat5 = AxWindowsMediaPlayer1.newMedia(tr7)
-                    AxWindowsMediaPlayer1.currentMedia = stat5
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\Approved.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
 
                     ' FormatCurrency uses the current culture, so 1500 shows as $1,500.00 under
@@ -739,11 +701,7 @@ Partial Public Class MortgageReduction2011
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
 
-                    Dim stat6 As IWMPMedia
-                    Dim tr6 As String
-                    tr6 = Application.StartupPath & "\WMA\Denied.wmv"
-                    stat6 = AxWindowsMediaPlayer1.newMedia(tr6)
-                    AxWindowsMediaPlayer1.currentMedia = stat6
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\Denied.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
 
 
@@ -785,9 +743,7 @@ Partial Public Class MortgageReduction2011
                 TvBox1.Visible = False
                 'Now set the media players properties below to be invisible and to stop the video
                 AxWindowsMediaPlayer1.Visible = False
-                Dim alpha As IWMPMedia
-                alpha = AxWindowsMediaPlayer1.newMedia("")
-                AxWindowsMediaPlayer1.currentMedia = alpha
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
                 AxWindowsMediaPlayer1.stretchToFit = True
                 'Now a function below to open up a new form
                 CarForward()
@@ -806,11 +762,7 @@ Partial Public Class MortgageReduction2011
                 Page12.BringToFront()
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim stat9 As IWMPMedia
-                Dim tr10 As String
-                tr10 = Application.StartupPath & "\WMA\9Hardship.wmv"
-                stat9 = AxWindowsMediaPlayer1.newMedia(tr10)
-                AxWindowsMediaPlayer1.currentMedia = stat9
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\9Hardship.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
 
                 CarForward()
@@ -930,11 +882,7 @@ Partial Public Class MortgageReduction2011
                 HardshipQuestion.Visible = True
                 TvBox1.Visible = True
                 AxWindowsMediaPlayer1.Visible = True
-                Dim stat10 As IWMPMedia
-                Dim tr11 As String
-                tr11 = Application.StartupPath & "\WMA\10HardshipLetter.wmv"
-                stat10 = AxWindowsMediaPlayer1.newMedia(tr11)
-                AxWindowsMediaPlayer1.currentMedia = stat10
+                AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\10HardshipLetter.wmv")
                 AxWindowsMediaPlayer1.stretchToFit = True
 
                 CarForward()
@@ -957,9 +905,7 @@ Partial Public Class MortgageReduction2011
                     Hardshiplbl.Visible = True
                     Harshiptxt.Visible = True
 
-                    Dim stat11 As IWMPMedia
-                    stat11 = AxWindowsMediaPlayer1.newMedia("")
-                    AxWindowsMediaPlayer1.currentMedia = stat11
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia("")
 
                     TvBox1.Visible = False
 
@@ -998,11 +944,7 @@ Partial Public Class MortgageReduction2011
                     Page14.BringToFront()
                     TvBox1.Visible = True
                     AxWindowsMediaPlayer1.Visible = True
-                    Dim stat12 As IWMPMedia
-                    Dim tr12 As String
-                    tr12 = Application.StartupPath & "\WMA\11DocumentChecklist.wmv"
-                    stat12 = AxWindowsMediaPlayer1.newMedia(tr12)
-                    AxWindowsMediaPlayer1.currentMedia = stat12
+                    AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\11DocumentChecklist.wmv")
                     AxWindowsMediaPlayer1.stretchToFit = True
 
 

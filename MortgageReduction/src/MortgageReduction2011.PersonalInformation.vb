@@ -411,11 +411,9 @@ Partial Public Class MortgageReduction2011
             TvBox1.Visible = True
             AxWindowsMediaPlayer1.Visible = True
 
-            Dim media As WMPLib.IWMPMedia
             ' The video path is relative to the application folder, so the WMA folder must ship
             ' beside the executable.
-            media = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\2FirstPage.wmv")
-            AxWindowsMediaPlayer1.currentMedia = media
+            AxWindowsMediaPlayer1.currentMedia = AxWindowsMediaPlayer1.newMedia(Application.StartupPath & "\WMA\2FirstPage.wmv")
 
 
             AxWindowsMediaPlayer1.stretchToFit = True

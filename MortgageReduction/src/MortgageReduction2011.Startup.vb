@@ -68,8 +68,8 @@ Partial Public Class MortgageReduction2011
             ' it. For example, "Yes#No" starts the Journey and "No#Yes" does not.
             For Each word In words
                 If word = "Yes" Then
-                    Dim news As New Journey
-                    news.ShowDialog()
+                    Dim journeyDialog As New Journey
+                    journeyDialog.ShowDialog()
                     ' If the Journey dialog leaves JourneyCheck as "Journey", loading stops here
                     ' and Activated then closes this form.
                     If Instance.JourneyCheck = "Journey" Then
@@ -101,11 +101,11 @@ Partial Public Class MortgageReduction2011
                     SavedResults.Add(strFileName)
                 Next
 
-                Dim l As Load = New Load()
-                l.Show()
+                Dim loadDialog As Load = New Load()
+                loadDialog.Show()
                 Me.Opacity = 0
-                l.BringToFront()
-                l.ListBox1.DataSource = SavedResults
+                loadDialog.BringToFront()
+                loadDialog.ListBox1.DataSource = SavedResults
             End If
 
             ' The licence counts as accepted when a LicenseAgreement folder exists inside

@@ -270,7 +270,6 @@ Public Class PDFassist
     Function SurplusCalc()
         Dim calc As Double = IncomeCalc()
         calc = calc - LiabilityCalc()
-        Dim money = FormatCurrency(calc)
         ' The result is plain number text, not currency, with a leading minus when expenses are
         ' larger. For example, 3000 income less 3250 expenses gives "-250".
         Dim st = calc.ToString
